@@ -1,0 +1,57 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label499 As System.Windows.Forms.Label
+    Friend WithEvents Label498 As System.Windows.Forms.Label
+    Friend WithEvents Label497 As System.Windows.Forms.Label
+    Friend WithEvents Label496 As System.Windows.Forms.Label
+    Friend WithEvents Label495 As System.Windows.Forms.Label
+    Friend WithEvents Label494 As System.Windows.Forms.Label
+    Friend WithEvents Label493 As System.Windows.Forms.Label
+    Friend WithEvents Label492 As System.Windows.Forms.Label
+    Friend WithEvents Label491 As System.Windows.Forms.Label
+    Friend WithEvents Label490 As System.Windows.Forms.Label
+    Friend WithEvents Label507 As System.Windows.Forms.Label
+    Friend WithEvents Label506 As System.Windows.Forms.Label
+    Friend WithEvents Label520 As System.Windows.Forms.Label
+    Friend WithEvents Label519 As System.Windows.Forms.Label
+    Friend WithEvents Label518 As System.Windows.Forms.Label
+    Friend WithEvents Label517 As System.Windows.Forms.Label
+    Friend WithEvents Label516 As System.Windows.Forms.Label
+    Friend WithEvents Label515 As System.Windows.Forms.Label
+    Friend WithEvents Label514 As System.Windows.Forms.Label
+    Friend WithEvents Label513 As System.Windows.Forms.Label
+    Friend WithEvents Label512 As System.Windows.Forms.Label
+    Friend WithEvents Label511 As System.Windows.Forms.Label
+    Friend WithEvents Label510 As System.Windows.Forms.Label
+    Friend WithEvents Label509 As System.Windows.Forms.Label
+    Friend WithEvents Label508 As System.Windows.Forms.Label
+    Friend WithEvents cmbAisMsg8_1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label521 As System.Windows.Forms.Label
+    Friend WithEvents cmbAisMsg8_24 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_16 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_20 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_12 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_23 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_15 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_19 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_11 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_22 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_14 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_18 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_10 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_21 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_13 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_17 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_9 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_31 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_27 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAisMsg8_30 As System.Windows.Forms.ComboBox
+End Class

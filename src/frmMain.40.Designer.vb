@@ -1,0 +1,66 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtmmbRetardoRespuestaRadiomodem As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblmmbRetardoRespuestaRadiomodem As System.Windows.Forms.Label
+    Friend WithEvents lblmmbRetardoRespuestaRadiomodemS As System.Windows.Forms.Label
+    Friend WithEvents txtTiempoIridiumOff As System.Windows.Forms.TextBox
+    Friend WithEvents lblTiempoIridiumOffMin As System.Windows.Forms.Label
+    Friend WithEvents lblTiempoIridiumOnMin As System.Windows.Forms.Label
+    Friend WithEvents txtTiempoIridiumOn As System.Windows.Forms.TextBox
+    Friend WithEvents lblTiempoIridiumOff As System.Windows.Forms.Label
+    Friend WithEvents lblTiempoIridiumOn As System.Windows.Forms.Label
+    Friend WithEvents chkPulsanteEntradaAnal1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPulsanteEntradaAnal2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPulsanteEntradaAnal3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPulsanteEntradaAnal4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPulsanteEntradaAnal5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPulsanteEntradaAnal6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkmmbEntradaAP_Habilitada As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPulsanteEntradaAP As System.Windows.Forms.CheckBox
+    Friend WithEvents lblmmbAnal1FactorX As System.Windows.Forms.Label
+    Friend WithEvents txtmmbAnal1FactorA As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmbmmbSignoAnal1FactorB As System.Windows.Forms.ComboBox
+    Friend WithEvents txtmmbAnal1FactorB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmbmmbSignoAnal2FactorB As System.Windows.Forms.ComboBox
+    Friend WithEvents lblmmbAnal2FactorX As System.Windows.Forms.Label
+    Friend WithEvents lblmmbAnal2Factor As System.Windows.Forms.Label
+    Friend WithEvents txtmmbAnal2FactorB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents txtmmbAnal2FactorA As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmbmmbSignoAnal3FactorB As System.Windows.Forms.ComboBox
+    Friend WithEvents lblmmbAnal3FactorX As System.Windows.Forms.Label
+    Friend WithEvents txtmmbAnal3FactorB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents txtmmbAnal3FactorA As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmbmmbSignoAnal4FactorB As System.Windows.Forms.ComboBox
+    Friend WithEvents lblmmbAnal4FactorX As System.Windows.Forms.Label
+    Friend WithEvents txtmmbAnal4FactorB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents txtmmbAnal4FactorA As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmbmmbSignoAnal5FactorB As System.Windows.Forms.ComboBox
+    Friend WithEvents lblmmbAnal5FactorX As System.Windows.Forms.Label
+    Friend WithEvents txtmmbAnal5FactorB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents txtmmbAnal5FactorA As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmbmmbSignoAnal6FactorB As System.Windows.Forms.ComboBox
+    Friend WithEvents lblmmbAnal6FactorX As System.Windows.Forms.Label
+    Friend WithEvents txtmmbAnal6FactorB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents txtmmbAnal6FactorA As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmbmmbSignoAPotFactorB As System.Windows.Forms.ComboBox
+    Friend WithEvents lblmmbAPotFactorx As System.Windows.Forms.Label
+    Friend WithEvents txtmmbAPotFactorB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents txtmmbAPotFactorA As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblmmbAPotFactor As System.Windows.Forms.Label
+    Friend WithEvents lblmmbMinimaAnal1 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbMinimaAnal1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblmmbMinimaAnal2 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbMinimaAnal2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblmmbMinimaAnal3 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbMinimaAnal3 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblmmbMinimaAnal4 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbMinimaAnal4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblmmbMinimaAnal5 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbMinimaAnal5 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblmmbMinimaAnal6 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbMinimaAnal6 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblmmbMinimaAnalAP As System.Windows.Forms.Label
+    Friend WithEvents txtmmbMinimaAnalAP As System.Windows.Forms.MaskedTextBox
+
+End Class
