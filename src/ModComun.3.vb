@@ -4,6 +4,13 @@ Option Explicit On
 Partial Module ModComun
 #Region "Seleccion de idiomas"
     ''' <summary>
+    ''' Aplica el idioma cargado a la interfaz: los combos de texto
+    ''' </summary>
+    Public Sub CambiarIdiomaInterface()
+        CambiarIdiomasCombos()
+    End Sub
+
+    ''' <summary>
     ''' Cambia de idioma los combos de texto
     ''' </summary>
     Private Sub CambiarIdiomasCombos()

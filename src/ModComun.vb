@@ -2,6 +2,12 @@ Partial Module ModComun
 
     Public mvarCadenasRecursos() As String
 
+    'Índices de mensajes del fichero de idioma
+    Public Enum Idioma_Mensaje
+        MANTENIMIENTO_NO_PUERTO = 1003
+        MANTENIMIENTO_NO_ID = 1017
+    End Enum
+
 
     Public Sub Borrar_Formulario(Optional ByVal TabEntrada As TabPage = Nothing)
         Dim Fila As Integer

@@ -30,7 +30,7 @@ Partial Module Mod_MMB02_LeerParametros
 
 
             If CInt(des(6)) = 1 Then
-                frmMain.dgvMMBEstado.Item(3, fila).Value = mvarCadenasRecursos.item(624)
+                frmMain.dgvMMBEstado.Item(3, fila).Value = mvarCadenasRecursos(624)
             End If
 
             ' fec is reused below for the position text.
@@ -57,11 +57,11 @@ Partial Module Mod_MMB02_LeerParametros
             ' Only 0 and 1 write a state and advance celda. For any other number, column 3 is
             ' skipped and every later value lands one column to the left.
             If CInt(des(6)) = 0 Then
-                frmMain.dgvMMBEstado.Item(celda, fila).Value = mvarCadenasRecursos.item(625)
+                frmMain.dgvMMBEstado.Item(celda, fila).Value = mvarCadenasRecursos(625)
                 celda += 1
             End If
             If CInt(des(6)) = 1 Then
-                frmMain.dgvMMBEstado.Item(celda, fila).Value = mvarCadenasRecursos.item(624)
+                frmMain.dgvMMBEstado.Item(celda, fila).Value = mvarCadenasRecursos(624)
                 celda += 1
             End If
 

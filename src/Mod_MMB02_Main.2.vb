@@ -715,7 +715,7 @@ Partial Module Mod_MMB02_Main
                             ' Field 11 on page 4: the port combo is at position 5, the frame
                             ' frequency at 4, the power unit combo alone at 3, and the RadioCraft
                             ' power at 2.
-                            If CharAt(valor, 5) = "0" Then .cmbmmbPuertoMidavo.Visible = False : .lblmmbPuertoMidavo.Visible = False Else .cmbmmbPuertoMidavo.Visible = True : .lblmmbPuertoMidavo.Visible = True
+                            If CharAt(valor, 5) = "0" Then .cmbmmbPuertoAimar.Visible = False : .lblmmbPuertoAimar.Visible = False Else .cmbmmbPuertoAimar.Visible = True : .lblmmbPuertoAimar.Visible = True
                             If CharAt(valor, 4) = "0" Then .nudmmbFrecuenciaTramaMMB02.Visible = False : .lblmmbFrecuenciaTramaMMB02.Visible = False Else .nudmmbFrecuenciaTramaMMB02.Visible = True : .lblmmbFrecuenciaTramaMMB02.Visible = True
                             If CharAt(valor, 3) = "0" Then .cmbmmbUnidadAnalogicaPotencia.Visible = False Else .cmbmmbUnidadAnalogicaPotencia.Visible = True
                             If CharAt(valor, 2) = "0" Then .cmbmmbPotenciaRadioCraft.Visible = False : .lblmmbPotenciaRadioCraft.Visible = False Else .cmbmmbPotenciaRadioCraft.Visible = True : .lblmmbPotenciaRadioCraft.Visible = True

@@ -9,6 +9,8 @@ Partial Public Class frmMain
 
 #Region "Eventos"
 
+    Public Delegate Sub DatosRecibidosEventHandler(ByVal datos As String)
+    Public Delegate Sub Delegate_ProcesarTrama_Entrada(ByVal trama As String)
     Public Event DatosRecibidos As DatosRecibidosEventHandler
 
 #End Region
@@ -141,7 +143,9 @@ Partial Public Class frmMain
                     salidaNemea = salidaNemea + "0,"
                     salidaNemea = salidaNemea + arrDatos(32) + ","
                     salidaNemea = salidaNemea + arrDatos(33) + ","
-                    salidaNemea = salidaNemea + arrDatos(34) + "," 'd1
+                    salidaNemea = salidaNemea + arrDatos(34) 'd1
+                    salidaNemea = salidaNemea + Mod_Funciones.CheckSum(salidaNemea)
+                    Return salidaNemea
                 Case Else
                     salidaNemea = "$MT300,01,," + arrDatos(1) + ","
                     salidaNemea = salidaNemea + arrDatos(2) + arrDatos(3) + arrDatos(4) + "," 'bi
@@ -356,7 +360,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Gestiona cuando se reciben datos a través de TCP
     ''' </summary>
-    Private Sub WinSockCliente_DatosRecibidos(ByVal datos As String)
+    Private Sub WinSockCliente_DatosRecibidos(ByVal datos As String) Handles Me.DatosRecibidos
         ' When called off the UI thread, the call is queued with BeginInvoke without waiting;
         ' otherwise the frame is processed right away.
         If Me.InvokeRequired Then

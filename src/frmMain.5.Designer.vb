@@ -14,7 +14,7 @@ Partial Class frmMain
         Me.TabMensaje6.Controls.Add(Me.nudnudmmbFI)
         Me.TabMensaje6.Controls.Add(Me.lblmmbRaconAis1)
         Me.TabMensaje6.Controls.Add(Me.lblmmbFrecuenciaTramaMMB02)
-        Me.TabMensaje6.Controls.Add(Me.lblmmbPuertoMidavo)
+        Me.TabMensaje6.Controls.Add(Me.lblmmbPuertoAimar)
         Me.TabMensaje6.Controls.Add(Me.lblmmbPeriodoTXAis)
         Me.TabMensaje6.Controls.Add(Me.nudmmbNumeroMMSI)
         Me.TabMensaje6.Controls.Add(Me.nudmmbPeriodoTXAis)
@@ -38,15 +38,15 @@ Partial Class frmMain
         Me.nudmmbFrecuenciaTramaMMB02.Size = New System.Drawing.Size(42, 20)
         Me.nudmmbFrecuenciaTramaMMB02.TabIndex = 200
         '
-        'cmbmmbPuertoMidavo
+        'cmbmmbPuertoAimar
         '
-        Me.cmbmmbPuertoMidavo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbmmbPuertoMidavo.FormattingEnabled = True
-        Me.cmbmmbPuertoMidavo.Items.AddRange(New Object() {"Deshabilitado", "DGPS", "METEO", "RS485"})
-        Me.cmbmmbPuertoMidavo.Location = New System.Drawing.Point(223, 232)
-        Me.cmbmmbPuertoMidavo.Name = "cmbmmbPuertoMidavo"
-        Me.cmbmmbPuertoMidavo.Size = New System.Drawing.Size(107, 21)
-        Me.cmbmmbPuertoMidavo.TabIndex = 199
+        Me.cmbmmbPuertoAimar.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbmmbPuertoAimar.FormattingEnabled = True
+        Me.cmbmmbPuertoAimar.Items.AddRange(New Object() {"Deshabilitado", "DGPS", "METEO", "RS485"})
+        Me.cmbmmbPuertoAimar.Location = New System.Drawing.Point(223, 232)
+        Me.cmbmmbPuertoAimar.Name = "cmbmmbPuertoAimar"
+        Me.cmbmmbPuertoAimar.Size = New System.Drawing.Size(107, 21)
+        Me.cmbmmbPuertoAimar.TabIndex = 199
         '
         'cmbmmbRaconAis2
         '
@@ -120,14 +120,14 @@ Partial Class frmMain
         Me.lblmmbFrecuenciaTramaMMB02.TabIndex = 194
         Me.lblmmbFrecuenciaTramaMMB02.Text = "Frecuencia trama $MMB02 (min.) :"
         '
-        'lblmmbPuertoMidavo
+        'lblmmbPuertoAimar
         '
-        Me.lblmmbPuertoMidavo.AutoSize = True
-        Me.lblmmbPuertoMidavo.Location = New System.Drawing.Point(34, 235)
-        Me.lblmmbPuertoMidavo.Name = "lblmmbPuertoMidavo"
-        Me.lblmmbPuertoMidavo.Size = New System.Drawing.Size(185, 13)
-        Me.lblmmbPuertoMidavo.TabIndex = 191
-        Me.lblmmbPuertoMidavo.Text = "Puerto estación metereológica Midavo :"
+        Me.lblmmbPuertoAimar.AutoSize = True
+        Me.lblmmbPuertoAimar.Location = New System.Drawing.Point(34, 235)
+        Me.lblmmbPuertoAimar.Name = "lblmmbPuertoAimar"
+        Me.lblmmbPuertoAimar.Size = New System.Drawing.Size(185, 13)
+        Me.lblmmbPuertoAimar.TabIndex = 191
+        Me.lblmmbPuertoAimar.Text = "Puerto estación metereológica Midavo :"
         '
         'lblmmbPeriodoTXAis
         '

@@ -1,0 +1,29 @@
+'------------------------------------------------------------------------------
+' Recursos del proyecto (My Project\Resources.resx).
+'------------------------------------------------------------------------------
+
+Option Strict On
+Option Explicit On
+
+Namespace My.Resources
+
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("Transceiver.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property actualizar() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("actualizar"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
