@@ -552,7 +552,7 @@ Partial Public Class frmMain
             Me.cmbEstadoRegistroBalizas.Items.Clear()
             Me.cmbMMBEstadoRegistroBalizas.Items.Clear()
             For Each tabPageAux In TabControlPrincipal.TabPages
-                If Not (tabPageAux.Name = "tabTelemando") And Not (tabPageAux.Name = "tabFirmware") And Not (tabPageAux.Name = "tabConfiguracion") Then
+                If Not (tabPageAux.Name = "tabTelemando") And Not (tabPageAux.Name = "TabFirmware") And Not (tabPageAux.Name = "tabConfiguracion") Then
                     Borrar_Formulario(tabPageAux)
                 End If
             Next

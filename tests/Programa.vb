@@ -1,0 +1,216 @@
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Threading
+Imports Transceiver
+
+''' <summary>
+''' Runs the program through its own start (My.MyApplication, whose main form is the default
+''' frmMain) on an STA thread, and drives it from the tests: every call runs on that thread, and
+''' the modal dialogs a job opens (MsgBox, InputBox, file dialogs) are read and answered by a timer
+''' on that thread.
+''' </summary>
+Public NotInheritable Class Programa
+
+    Private Shared mForm As frmMain
+
+    ''' <summary>The program shared by the tests, started once.</summary>
+    Public Shared ReadOnly Property Form As frmMain
+        Get
+            If mForm Is Nothing Then
+                mForm = Arrancar()
+                Ejecutar(Sub()
+                             mForm.nudtimeOutRadio.Value = 3000
+                             mForm.nudTimeOutCable.Value = 3000
+                             mForm.nudMaxReintentos.Value = 1
+                         End Sub)
+            End If
+            Return mForm
+        End Get
+    End Property
+
+    ''' <summary>Starts a new instance of the program on its own thread and returns its main form.</summary>
+    Public Shared Function Arrancar() As frmMain
+        Dim antes As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim hilo As New Thread(Sub() Call (New Transceiver.My.MyApplication).Run(New String() {}))
+        hilo.SetApartmentState(ApartmentState.STA)
+        hilo.IsBackground = True
+        hilo.Start()
+        Dim limite As Date = Now.AddSeconds(60)
+        Do While Now < limite
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                If TypeOf f Is frmMain AndAlso Not antes.Contains(f) AndAlso f.IsHandleCreated Then
+                    Hilos(f) = hilo
+                    Return DirectCast(f, frmMain)
+                End If
+            Next
+            Thread.Sleep(100)
+        Loop
+        Throw New TimeoutException("the program did not start")
+    End Function
+
+    Public Shared ReadOnly Hilos As New Dictionary(Of Form, Thread)
+
+    ''' <summary>
+    ''' Runs the action on the program's thread. Each dialog it opens is answered in turn with
+    ''' the next of the answers (a MsgBoxResult for a message box, a String for an InputBox or a
+    ''' file dialog, Nothing to cancel); with none left, a message box gets its first button.
+    ''' Returns the text of every message box and InputBox shown.
+    ''' </summary>
+    Public Shared Function Ejecutar(ByVal accion As Action, ByVal ParamArray respuestas() As Object) As List(Of String)
+        Return EjecutarEn(Form, accion, respuestas)
+    End Function
+
+    Public Shared Function EjecutarEn(ByVal f As Form, ByVal accion As Action, ByVal ParamArray respuestas() As Object) As List(Of String)
+        Dim textos As New List(Of String)
+        Dim cola As New Queue(Of Object)(respuestas)
+        Dim fallo As Exception = Nothing
+        Dim hecho As New ManualResetEvent(False)
+        f.BeginInvoke(New Action(Sub()
+                                     Dim temporizador As New System.Windows.Forms.Timer With {.Interval = 150}
+                                     AddHandler temporizador.Tick, Sub() ResponderDialogos(f, textos, cola)
+                                     temporizador.Start()
+                                     Try
+                                         accion()
+                                     Catch ex As Exception
+                                         fallo = ex
+                                     Finally
+                                         temporizador.Stop()
+                                         temporizador.Dispose()
+                                         hecho.Set()
+                                     End Try
+                                 End Sub))
+        If Not hecho.WaitOne(TimeSpan.FromSeconds(240)) Then Throw New TimeoutException("the job did not end; dialogs: " & String.Join(" | ", textos))
+        If fallo IsNot Nothing Then Throw New Exception("the job failed", fallo)
+        Return textos
+    End Function
+
+    ''' <summary>Reads a value on the program's thread.</summary>
+    Public Shared Function Leer(Of T)(ByVal funcion As Func(Of T)) As T
+        Return DirectCast(Form.Invoke(funcion), T)
+    End Function
+
+    Private Shared Sub ResponderDialogos(ByVal principal As Form, ByVal textos As List(Of String), ByVal cola As Queue(Of Object))
+        For Each dlg As Form In Application.OpenForms.Cast(Of Form).ToList
+            If dlg Is principal OrElse TypeOf dlg Is frmMain OrElse Not dlg.Visible Then Continue For
+            Dim respuesta As Object = If(cola.Count > 0, cola.Dequeue(), Nothing)
+            Dim tipo As Type = dlg.GetType
+            If tipo.Name = "MessageBoxForm" Then
+                textos.Add(CStr(Campo(dlg, "msgbox_text")))
+                Dim botones() As Button = DirectCast(Campo(dlg, "buttons"), Button())
+                Dim pulsar As Button = botones.First(Function(b) b IsNot Nothing)
+                If respuesta IsNot Nothing Then pulsar = botones.First(Function(b) b IsNot Nothing AndAlso b.DialogResult = CType(CInt(respuesta), DialogResult))
+                pulsar.PerformClick()
+            ElseIf tipo.Name = "DialogForm" Then
+                Dim dialogo As Object = Campo(dlg, "owner")
+                If respuesta Is Nothing Then
+                    DirectCast(Campo(dialogo, "cancelButton"), Button).PerformClick()
+                Else
+                    DirectCast(Campo(dialogo, "fileNameComboBox"), ComboBox).Text = CStr(respuesta)
+                    DirectCast(Campo(dialogo, "openSaveButton"), Button).PerformClick()
+                End If
+            Else
+                'InputBox
+                Dim caja As TextBox = Controles(dlg).OfType(Of TextBox).FirstOrDefault
+                textos.Add(String.Join(" ", Controles(dlg).OfType(Of Label).Select(Function(l) l.Text)))
+                If caja IsNot Nothing And respuesta IsNot Nothing Then caja.Text = CStr(respuesta)
+                If respuesta Is Nothing Then
+                    dlg.DialogResult = DialogResult.Cancel
+                Else
+                    dlg.DialogResult = DialogResult.OK
+                End If
+            End If
+            Exit For
+        Next
+    End Sub
+
+    Private Shared Function Campo(ByVal objeto As Object, ByVal nombre As String) As Object
+        Dim t As Type = objeto.GetType
+        Do While t IsNot Nothing
+            Dim f As FieldInfo = t.GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+            If f IsNot Nothing Then Return f.GetValue(objeto)
+            t = t.BaseType
+        Loop
+        Return Nothing
+    End Function
+
+    Public Shared Function Controles(ByVal padre As Control) As IEnumerable(Of Control)
+        Dim lista As New List(Of Control)
+        For Each c As Control In padre.Controls
+            lista.Add(c)
+            lista.AddRange(Controles(c))
+        Next
+        Return lista
+    End Function
+
+    ''' <summary>Connects the program to the device stand-in over TCP (tab "Configuración").</summary>
+    Public Shared Sub Conectar()
+        Dim puerto As Integer = Dispositivo.Puerto
+        Ejecutar(Sub()
+                     If PuertoConectado Then Exit Sub
+                     Form.rbnConexionTCP.Checked = True
+                     Form.cboxListaIPsFavoritas.Text = "127.0.0.1"
+                     Form.nudConexionPuerto.Value = puerto
+                     Form.btnConectar.PerformClick()
+                 End Sub)
+        Assert.True(PuertoConectado)
+    End Sub
+
+End Class
+
+''' <summary>
+''' The device stand-in of stubs/ (a coordinator with its beacons), started once as a process on
+''' a free port of this machine. Its console lines (each request and reply) are kept.
+''' </summary>
+Public NotInheritable Class Dispositivo
+
+    Private Shared mPuerto As Integer
+    Private Shared proceso As Process
+    Public Shared ReadOnly Consola As New List(Of String)
+
+    Public Shared ReadOnly Property Puerto As Integer
+        Get
+            If proceso Is Nothing Then Iniciar()
+            Return mPuerto
+        End Get
+    End Property
+
+    Private Shared Sub Iniciar()
+        Dim libre As New TcpListener(IPAddress.Loopback, 0)
+        libre.Start()
+        mPuerto = CType(libre.LocalEndpoint, IPEndPoint).Port
+        libre.Stop()
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe")
+        Dim info As New ProcessStartInfo("mono", """" & exe & """ " & mPuerto) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        proceso = Process.Start(info)
+        Dim escuchando As New ManualResetEvent(False)
+        AddHandler proceso.OutputDataReceived, Sub(s, e)
+                                                   If e.Data Is Nothing Then Exit Sub
+                                                   SyncLock Consola
+                                                       Consola.Add(e.Data)
+                                                   End SyncLock
+                                                   If e.Data.Contains("listening") Then escuchando.Set()
+                                               End Sub
+        proceso.BeginOutputReadLine()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not proceso.HasExited Then proceso.Kill()
+        If Not escuchando.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("the device stand-in did not start")
+    End Sub
+
+    ''' <summary>The console lines printed since the given count.</summary>
+    Public Shared Function LineasDesde(ByVal desde As Integer) As List(Of String)
+        SyncLock Consola
+            Return Consola.Skip(desde).ToList
+        End SyncLock
+    End Function
+
+    Public Shared ReadOnly Property Lineas As Integer
+        Get
+            SyncLock Consola
+                Return Consola.Count
+            End SyncLock
+        End Get
+    End Property
+
+End Class
