@@ -145,6 +145,30 @@ Public NotInheritable Class Programa
         Return lista
     End Function
 
+    ''' <summary>
+    ''' Presses a button as the user does: its tab (and the tabs around it) are brought to the
+    ''' front first, since a hidden button cannot be pressed. Call it on the program's thread.
+    ''' </summary>
+    Public Shared Sub Pulsar(ByVal boton As Button)
+        Dim c As Control = boton
+        Do While c IsNot Nothing
+            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then DirectCast(c.Parent, TabControl).SelectedTab = DirectCast(c, TabPage)
+            c = c.Parent
+        Loop
+        If Not boton.CanSelect Then Throw New InvalidOperationException(boton.Name & " cannot be pressed: it is hidden or disabled")
+        boton.PerformClick()
+    End Sub
+
+    ''' <summary>Shows the superuser controls (radio tabs, debug panel): code 666/666 in the MMB02 telecommand.</summary>
+    Public Shared Sub ModoSuperusuario()
+        Ejecutar(Sub()
+                     If Form.pnlDebug.Visible Then Exit Sub
+                     Form.txtTelmmbNombre.Text = "666"
+                     Form.txtTelmmbNumeroBaliza.Text = "666"
+                     Pulsar(Form.btnTelemandoEnviar_MMB02)
+                 End Sub)
+    End Sub
+
     ''' <summary>Connects the program to the device stand-in over TCP (tab "Configuración").</summary>
     Public Shared Sub Conectar()
         Dim puerto As Integer = Dispositivo.Puerto
@@ -153,7 +177,7 @@ Public NotInheritable Class Programa
                      Form.rbnConexionTCP.Checked = True
                      Form.cboxListaIPsFavoritas.Text = "127.0.0.1"
                      Form.nudConexionPuerto.Value = puerto
-                     Form.btnConectar.PerformClick()
+                     Pulsar(Form.btnConectar)
                  End Sub)
         Assert.True(PuertoConectado)
     End Sub

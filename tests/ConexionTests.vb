@@ -1,0 +1,124 @@
+Imports Transceiver
+
+''' <summary>Tab "Configuración": the connection, the receive path and the log.</summary>
+Public Class ConexionTests
+
+    Private Shared Function ConChecksum(ByVal trama As String) As String
+        Return trama & CheckSum(trama)
+    End Function
+
+    ''' <summary>Frames raised by the receive path while the action runs.</summary>
+    Private Shared Function Recibidas(ByVal accion As Action) As List(Of String)
+        Dim lista As New List(Of String)
+        Dim f As frmMain = Programa.Form
+        Dim manejador As New frmMain.DatosRecibidosEventHandler(Sub(d) lista.Add(d))
+        AddHandler f.DatosRecibidos, manejador
+        Try
+            Programa.Ejecutar(accion)
+        Finally
+            RemoveHandler f.DatosRecibidos, manejador
+        End Try
+        Return lista
+    End Function
+
+    <Fact>
+    Public Sub ConectaConElDispositivoEnviaYRecibeYDesconecta()
+        Programa.Conectar()
+        Dim desde As Integer = Dispositivo.Lineas
+        Programa.Ejecutar(Sub()
+                              LastTramaBalizasRegistradas = ""
+                              Programa.Form.EnviarTrama("$MTUPC,17")
+                              Dim limite As Date = Now.AddSeconds(10)
+                              Do While LastTramaBalizasRegistradas = "" And Now < limite
+                                  Application.DoEvents()
+                              Loop
+                          End Sub)
+        Assert.StartsWith("$MT300,17,", Programa.Leer(Function() LastTramaBalizasRegistradas))
+        Assert.Contains(Dispositivo.LineasDesde(desde), Function(l) l.Contains(ConChecksum("$MTUPC,17")))
+        Dim log As String = Programa.Leer(Function() Programa.Form.rtxtLog.Text)
+        Assert.Contains(ConChecksum("$MTUPC,17"), log)
+        Assert.Contains("$MT300,17,", log)
+
+        Programa.Ejecutar(Sub() Programa.Pulsar(Programa.Form.btnConectar))
+        Assert.False(PuertoConectado)
+    End Sub
+
+    <Fact>
+    Public Sub UnPuertoSinDispositivoMuestraElErrorDeConexion()
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim cerrado As Integer = CType(libre.LocalEndpoint, Net.IPEndPoint).Port
+        libre.Stop()
+        Programa.Ejecutar(Sub() If PuertoConectado Then Programa.Pulsar(Programa.Form.btnConectar))
+        Dim textos = Programa.Ejecutar(Sub()
+                                           Programa.Form.rbnConexionTCP.Checked = True
+                                           Programa.Form.cboxListaIPsFavoritas.Text = "127.0.0.1"
+                                           Programa.Form.nudConexionPuerto.Value = cerrado
+                                           Programa.Pulsar(Programa.Form.btnConectar)
+                                       End Sub)
+        Assert.Single(textos)
+        Assert.StartsWith("943 Error: ", textos(0))
+        Assert.False(PuertoConectado)
+    End Sub
+
+    <Fact>
+    Public Sub UnaTramaSimuladaSeProcesaComoRecibida()
+        Programa.ModoSuperusuario()
+        Dim textos = Programa.Ejecutar(Sub()
+                                           Programa.Form.txtSimulacionEntrada.Text = ConChecksum("$MT300,14")
+                                           Programa.Pulsar(Programa.Form.btnSimularRecepcionTramas)
+                                       End Sub)
+        Assert.Equal({mvarCadenasRecursos(1071)}, textos)
+    End Sub
+
+    <Fact>
+    Public Sub LaRecepcionSeparaTramasAnyadeElChecksumUnaVezYConvierteElEstadoEthernet()
+        Dim f As frmMain = Programa.Form
+        Dim a As String = ConChecksum("$MT300,16,1")
+        Dim b As String = ConChecksum("$MT300,16,2")
+
+        ' Of a chunk, only the last complete frame goes on; an unfinished one waits for its CR.
+        Dim lista = Recibidas(Sub()
+                                  f.AnalizarDatosDeEntradaCOMoTCP("basura" & a & vbCr & b & vbCr & "$MT300,16")
+                                  f.AnalizarDatosDeEntradaCOMoTCP(",3*00" & vbCrLf)
+                              End Sub)
+        Assert.Equal({b, "$MT300,16,3*00"}, lista)
+
+        ' The checksum is added to a frame once; a typed frame that has one keeps it.
+        Programa.Ejecutar(Sub()
+                              f.chkActivarLog.Checked = True
+                              f.chkModoHyperterminal.Checked = False
+                              f.rtxtLog.Clear()
+                              mvarTipo_Conexion = PUERTO_TCPIP
+                              f.EnviarTrama("$MTUPC,17")
+                              f.EnviarTrama(ConChecksum("$MTUPC,16,2"))
+                          End Sub)
+        Dim log As String = Programa.Leer(Function() f.rtxtLog.Text).Replace(vbCr, "")
+        Assert.Contains(ConChecksum("$MTUPC,17") & vbLf, log)
+        Assert.Contains(ConChecksum("$MTUPC,16,2") & vbLf, log)
+        Assert.DoesNotContain(ConChecksum(ConChecksum("$MTUPC,16,2")), log)
+
+        ' Ethernet status text (fields separated by spaces) becomes a status frame when asked.
+        Dim campos As New List(Of String) From {"MMB02", "7", "15", "12", "26", "10", "20", "30", "4130", "1234", "1", "00210", "5678", "2"}
+        For i As Integer = 14 To 34
+            campos.Add("1")
+        Next
+        campos(28) = "8"
+        Dim estado As String = String.Join(" ", campos)
+        Dim sinConvertir = Recibidas(Sub()
+                                         f.chkProcesarTramasEstadoEthernet.Checked = False
+                                         f.AnalizarDatosDeEntradaCOMoTCP(estado & vbCr)
+                                     End Sub)
+        Assert.Empty(sinConvertir)
+        Dim convertida = Recibidas(Sub()
+                                       f.chkProcesarTramasEstadoEthernet.Checked = True
+                                       f.AnalizarDatosDeEntradaCOMoTCP(estado & vbCr)
+                                       f.chkProcesarTramasEstadoEthernet.Checked = False
+                                   End Sub)
+        Assert.Single(convertida)
+        Assert.StartsWith("$MMB02,01,,7,151226,102030,1,41301234,N,002105678,E,", convertida(0))
+        Dim sinSuma As String = convertida(0).Substring(0, convertida(0).Length - 3)
+        Assert.Equal(ConChecksum(sinSuma), convertida(0))
+    End Sub
+
+End Class
