@@ -207,7 +207,7 @@ Public NotInheritable Class Dispositivo
         mPuerto = CType(libre.LocalEndpoint, IPEndPoint).Port
         libre.Stop()
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe")
-        Dim info As New ProcessStartInfo("mono", """" & exe & """ " & mPuerto) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim info As New ProcessStartInfo("mono", """" & exe & """ " & mPuerto) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         proceso = Process.Start(info)
         Dim escuchando As New ManualResetEvent(False)
         AddHandler proceso.OutputDataReceived, Sub(s, e)
@@ -218,7 +218,7 @@ Public NotInheritable Class Dispositivo
                                                    If e.Data.Contains("listening") Then escuchando.Set()
                                                End Sub
         proceso.BeginOutputReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not proceso.HasExited Then proceso.Kill()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not proceso.HasExited Then proceso.Kill()
         If Not escuchando.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("the device stand-in did not start")
     End Sub
 

@@ -307,7 +307,8 @@ Public Class Simulator
         Return String.Join(",", Enumerable.Repeat("255", 32))
     End Function
 
-    ''' <summary>Accepts dd,MM,yy,HH,mm[,ss] as separate fields, or the digits ddMMyyHHmm[ss].</summary>
+    ''' <summary>Accepts dd,MM,yy,HH,mm[,ss] as separate fields, or the digits ddMMyyHHmm[ss] in any
+    ''' layout ("15/12/26 - 10:30"): the program's own request builder for code 23 is not in src.</summary>
     Private Shared Function ParseClock(f As String(), ByRef t As DateTime) As Boolean
         Dim p As New List(Of Integer)()
         Dim v As Integer
@@ -315,8 +316,8 @@ Public Class Simulator
             If Not Num(f(i), v) Then Exit For
             p.Add(v)
         Next
-        Dim digits = String.Concat(f.Skip(2)).Replace(" ", "")
-        If p.Count < 5 AndAlso (digits.Length = 10 OrElse digits.Length = 12) AndAlso digits.All(Function(ch) Char.IsDigit(ch)) Then
+        Dim digits = New String(String.Concat(f.Skip(2)).Where(Function(ch) Char.IsDigit(ch)).ToArray())
+        If p.Count < 5 AndAlso (digits.Length = 10 OrElse digits.Length = 12) Then
             p.Clear()
             For i = 0 To digits.Length - 1 Step 2
                 p.Add(CInt(digits.Substring(i, 2)))
