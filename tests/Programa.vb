@@ -41,7 +41,7 @@ Public NotInheritable Class Programa
         Dim limite As Date = Now.AddSeconds(60)
         Do While Now < limite
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf f Is frmMain AndAlso Not antes.Contains(f) AndAlso f.IsHandleCreated Then
+                If TypeOf f Is frmMain AndAlso Not antes.Contains(f) AndAlso f.IsHandleCreated AndAlso CBool(f.Invoke(Function() f.Visible)) Then
                     Hilos(f) = hilo
                     Return DirectCast(f, frmMain)
                 End If
