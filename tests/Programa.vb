@@ -55,8 +55,9 @@ Public NotInheritable Class Programa
 
     ''' <summary>
     ''' Runs the action on the program's thread. Each dialog it opens is answered in turn with
-    ''' the next of the answers (a MsgBoxResult for a message box, a String for an InputBox or a
-    ''' file dialog, Nothing to cancel); with none left, a message box gets its first button.
+    ''' the next of the answers when it fits (a MsgBoxResult for a message box; a String, or
+    ''' Programa.Cancelar, for an InputBox or a file dialog); a message box with no fitting
+    ''' answer gets its first button, and any other dialog is cancelled.
     ''' Returns the text of every message box and InputBox shown.
     ''' </summary>
     Public Shared Function Ejecutar(ByVal accion As Action, ByVal ParamArray respuestas() As Object) As List(Of String)
@@ -92,38 +93,49 @@ Public NotInheritable Class Programa
         Return DirectCast(Form.Invoke(funcion), T)
     End Function
 
+    ''' <summary>The answer that cancels a file dialog or an InputBox.</summary>
+    Public Shared ReadOnly Cancelar As New Object
+
     Private Shared Sub ResponderDialogos(ByVal principal As Form, ByVal textos As List(Of String), ByVal cola As Queue(Of Object))
-        For Each dlg As Form In Application.OpenForms.Cast(Of Form).ToList
-            If dlg Is principal OrElse TypeOf dlg Is frmMain OrElse Not dlg.Visible Then Continue For
-            Dim respuesta As Object = If(cola.Count > 0, cola.Dequeue(), Nothing)
-            Dim tipo As Type = dlg.GetType
-            If tipo.Name = "MessageBoxForm" Then
-                textos.Add(CStr(Campo(dlg, "msgbox_text")))
-                Dim botones() As Button = DirectCast(Campo(dlg, "buttons"), Button())
-                Dim pulsar As Button = botones.First(Function(b) b IsNot Nothing)
-                If respuesta IsNot Nothing Then pulsar = botones.First(Function(b) b IsNot Nothing AndAlso b.DialogResult = CType(CInt(respuesta), DialogResult))
-                pulsar.PerformClick()
-            ElseIf tipo.Name = "DialogForm" Then
-                Dim dialogo As Object = Campo(dlg, "owner")
-                If respuesta Is Nothing Then
-                    DirectCast(Campo(dialogo, "cancelButton"), Button).PerformClick()
+        Try
+            For Each dlg As Form In Application.OpenForms.Cast(Of Form).ToList
+                If dlg Is principal OrElse TypeOf dlg Is frmMain OrElse Not dlg.Visible Then Continue For
+                Dim siguiente As Object = If(cola.Count > 0, cola.Peek(), Nothing)
+                Dim tipo As Type = dlg.GetType
+                If tipo.Name = "MessageBoxForm" Then
+                    textos.Add(CStr(Campo(dlg, "msgbox_text")))
+                    If TypeOf siguiente Is MsgBoxResult Then
+                        dlg.DialogResult = CType(CInt(cola.Dequeue()), DialogResult)
+                    Else
+                        DirectCast(Campo(dlg, "buttons"), Button()).First(Function(b) b IsNot Nothing).PerformClick()
+                    End If
                 Else
-                    DirectCast(Campo(dialogo, "fileNameComboBox"), ComboBox).Text = CStr(respuesta)
-                    DirectCast(Campo(dialogo, "openSaveButton"), Button).PerformClick()
+                    Dim respuesta As String = Nothing
+                    If TypeOf siguiente Is String OrElse siguiente Is Cancelar Then
+                        cola.Dequeue()
+                        respuesta = TryCast(siguiente, String)
+                    End If
+                    If tipo.Name = "DialogForm" Then
+                        Dim dialogo As Object = Campo(dlg, "owner")
+                        If respuesta Is Nothing Then
+                            DirectCast(Campo(dialogo, "cancelButton"), Button).PerformClick()
+                        Else
+                            DirectCast(Campo(dialogo, "fileNameComboBox"), ComboBox).Text = respuesta
+                            DirectCast(Campo(dialogo, "openSaveButton"), Button).PerformClick()
+                        End If
+                    Else
+                        'InputBox
+                        textos.Add(String.Join(" ", Controles(dlg).OfType(Of Label).Select(Function(l) l.Text)))
+                        Dim caja As TextBox = Controles(dlg).OfType(Of TextBox).FirstOrDefault
+                        If caja IsNot Nothing And respuesta IsNot Nothing Then caja.Text = respuesta
+                        dlg.DialogResult = If(respuesta Is Nothing, DialogResult.Cancel, DialogResult.OK)
+                    End If
                 End If
-            Else
-                'InputBox
-                Dim caja As TextBox = Controles(dlg).OfType(Of TextBox).FirstOrDefault
-                textos.Add(String.Join(" ", Controles(dlg).OfType(Of Label).Select(Function(l) l.Text)))
-                If caja IsNot Nothing And respuesta IsNot Nothing Then caja.Text = CStr(respuesta)
-                If respuesta Is Nothing Then
-                    dlg.DialogResult = DialogResult.Cancel
-                Else
-                    dlg.DialogResult = DialogResult.OK
-                End If
-            End If
-            Exit For
-        Next
+                Exit For
+            Next
+        Catch ex As Exception
+            textos.Add("!! " & ex.Message)
+        End Try
     End Sub
 
     Private Shared Function Campo(ByVal objeto As Object, ByVal nombre As String) As Object
