@@ -165,6 +165,29 @@ Module Mod_MTU300_EscribirParametros
 
 
     ''' <summary>
+    ''' Nombre y número de la baliza a los que van las tramas de parámetros (escritura y lectura):
+    ''' vacíos con chkRS232Directo marcado; si no, txtIDBaliza y txtNumBaliza. Sin ninguno de los
+    ''' dos, y sin conexión directa, muestra el mensaje 1017 y devuelve False.
+    ''' </summary>
+    Public Function MTU300_DestinoTramas(ByRef IdRemoto As String, ByRef NumRemoto As String) As Boolean
+        If frmMain.chkRS232Directo.Checked Then
+            IdRemoto = ""
+            NumRemoto = ""
+        Else
+            ' In remote mode the beacon ID and number serve as the frame's address and are also
+            ' encoded into the data of frame 0.
+            If frmMain.txtIDBaliza.Text.Length = 0 And frmMain.txtNumBaliza.Text.Length = 0 Then
+                MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Exclamation, "Error")
+                Return False
+            Else
+                IdRemoto = frmMain.txtIDBaliza.Text
+                NumRemoto = frmMain.txtNumBaliza.Text
+            End If
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
     ''' Builds three frames at addresses 0, 35 and 75 with 35, 40 and 38 values. Each frame starts
     ''' where the previous one ends, since 0 + 35 = 35 and 35 + 40 = 75. Adding or removing a field
     ''' shifts every later address.
@@ -185,24 +208,11 @@ Module Mod_MTU300_EscribirParametros
         Dim valorInteger As Integer = 0
         Dim valorDecimal As String = ""
         Dim cont As Integer = 0
-        Dim IdRemoto As String
-        Dim NumRemoto As String
+        Dim IdRemoto As String = ""
+        Dim NumRemoto As String = ""
 
         'Comprobar si es conexión directa 
-        If frmMain.chkRS232Directo.Checked Then
-            IdRemoto = ""
-            NumRemoto = ""
-        Else
-            ' In remote mode the beacon ID and number serve as the frame's address and are also
-            ' encoded into the data of frame 0.
-            If frmMain.txtIDBaliza.Text.Length = 0 And frmMain.txtNumBaliza.Text.Length = 0 Then
-                MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Exclamation, "Error")
-                Exit Sub
-            Else
-                IdRemoto = frmMain.txtIDBaliza.Text
-                NumRemoto = frmMain.txtNumBaliza.Text
-            End If
-        End If
+        If Not MTU300_DestinoTramas(IdRemoto, NumRemoto) Then Exit Sub
 
         ' Frame 0 must come to exactly 35 values: 3 network values, 2 for minutes, 1 superframe
         ' value, 1 length, 14 ID slots, then 2+2+2+2+2 and four single values.

@@ -715,28 +715,12 @@ Module Mod_MTU300_Main
                 frmMain.txtEstadoResultado.Text = mvarCadenasRecursos(1055)
             End If
             'Fecha del registro.
-            If sVectorTrama(4).Length = 6 Then
-                ' A six-character date is split into pairs, so "150324" shows as "15-03-24". Any
-                ' other length is shown unchanged.
-                frmMain.txtEstadoFecha.Text = sVectorTrama(4).Substring(0, 2) & "-" & sVectorTrama(4).Substring(2, 2) & "-" & sVectorTrama(4).Substring(4)
-            Else
-                frmMain.txtEstadoFecha.Text = sVectorTrama(4)
-            End If
+            frmMain.txtEstadoFecha.Text = MTU300_FormatearFechaEstado(sVectorTrama(4))
             'Hora del registro.
-            If sVectorTrama(5).Length = 6 Then
-                ' A six-character time is split into pairs, so "123045" shows as "12:30:45". Any
-                ' other length is shown unchanged.
-                frmMain.txtEstadoHora.Text = sVectorTrama(5).Substring(0, 2) & ":" & sVectorTrama(5).Substring(2, 2) & ":" & sVectorTrama(5).Substring(4)
-            Else
-                frmMain.txtEstadoHora.Text = sVectorTrama(5)
-            End If
+            frmMain.txtEstadoHora.Text = MTU300_FormatearHoraEstado(sVectorTrama(5))
             'Latitud - Longitud
-            frmMain.txtEstadoLatitud.Text = sVectorTrama(7).Substring(0, 2) & "º" & sVectorTrama(7).Substring(2) & sVectorTrama(8)
-            ' Latitude takes its first two characters as degrees and longitude its first three,
-            ' then appends the rest and the hemisphere field. For example, "4123.45" with "N"
-            ' shows as "41º23.45N". A latitude shorter than 2 characters or a longitude shorter
-            ' than 3 makes Substring throw.
-            frmMain.txtEstadoLongitud.Text = sVectorTrama(9).Substring(0, 3) & "º" & sVectorTrama(9).Substring(3) & sVectorTrama(10)
+            frmMain.txtEstadoLatitud.Text = MTU300_FormatearLatitudEstado(sVectorTrama(7), sVectorTrama(8))
+            frmMain.txtEstadoLongitud.Text = MTU300_FormatearLongitudEstado(sVectorTrama(9), sVectorTrama(10))
             'Num Satelites - QGPS - Distancia a la baliza
             frmMain.txtEstadoNumSatelites.Text = sVectorTrama(11)
             frmMain.txtEstadoQGPS.Text = sVectorTrama(12)
@@ -848,15 +832,7 @@ Module Mod_MTU300_Main
             frmMain.txtEstadoCorriente.Text = sVectorTrama(17) & " A"
             frmMain.txtEstadoPanelAcumulado.Text = sVectorTrama(18) & " A"
             frmMain.txtEstadoPanelInstantaneo.Text = sVectorTrama(19) & " A"
-            ' The temperature byte uses 128 as a sign offset, so 133 shows as " - 5 ºC". 128
-            ' itself and anything below it show as positive.
-            If CInt(sVectorTrama(20)) > 128 Then 'Número negativo
-                Dim valor As Integer = 0
-                valor = CInt(sVectorTrama(20)) - 128
-                frmMain.txtEstadoTemp.Text = " - " & CStr(valor) & " ºC"
-            Else
-                frmMain.txtEstadoTemp.Text = sVectorTrama(20) & " ºC"
-            End If
+            frmMain.txtEstadoTemp.Text = MTU300_FormatearTemperaturaEstado(sVectorTrama(20))
 
             frmMain.txtEstadoRevoluciones.Text = sVectorTrama(21) & " RPM"
             frmMain.txtEstadoRSI.Text = sVectorTrama(22)
@@ -865,6 +841,63 @@ Module Mod_MTU300_Main
             MsgBox(Err.Description)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Fecha ddmmyy de una trama de estado, como se muestra en la pestaña de estado y en el resumen.
+    ''' </summary>
+    Public Function MTU300_FormatearFechaEstado(ByVal fecha As String) As String
+        If fecha.Length = 6 Then
+            ' A six-character date is split into pairs, so "150324" shows as "15-03-24". Any
+            ' other length is shown unchanged.
+            Return fecha.Substring(0, 2) & "-" & fecha.Substring(2, 2) & "-" & fecha.Substring(4)
+        Else
+            Return fecha
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Hora hhmmss de una trama de estado, como se muestra en la pestaña de estado y en el resumen.
+    ''' </summary>
+    Public Function MTU300_FormatearHoraEstado(ByVal hora As String) As String
+        If hora.Length = 6 Then
+            ' A six-character time is split into pairs, so "123045" shows as "12:30:45". Any
+            ' other length is shown unchanged.
+            Return hora.Substring(0, 2) & ":" & hora.Substring(2, 2) & ":" & hora.Substring(4)
+        Else
+            Return hora
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Latitude takes its first two characters as degrees and longitude its first three, then
+    ''' appends the rest and the hemisphere field. For example, "4123.45" with "N" shows as
+    ''' "41º23.45N". A latitude shorter than 2 characters or a longitude shorter than 3 makes
+    ''' Substring throw.
+    ''' </summary>
+    Public Function MTU300_FormatearLatitudEstado(ByVal latitud As String, ByVal hemisferio As String) As String
+        Return latitud.Substring(0, 2) & "º" & latitud.Substring(2) & hemisferio
+    End Function
+
+    ''' <summary>
+    ''' Longitud de una trama de estado: tres caracteres de grados, como en MTU300_FormatearLatitudEstado.
+    ''' </summary>
+    Public Function MTU300_FormatearLongitudEstado(ByVal longitud As String, ByVal hemisferio As String) As String
+        Return longitud.Substring(0, 3) & "º" & longitud.Substring(3) & hemisferio
+    End Function
+
+    ''' <summary>
+    ''' The temperature byte uses 128 as a sign offset, so 133 shows as " - 5 ºC". 128 itself and
+    ''' anything below it show as positive. A non-numeric value makes CInt throw.
+    ''' </summary>
+    Public Function MTU300_FormatearTemperaturaEstado(ByVal temperatura As String) As String
+        If CInt(temperatura) > 128 Then 'Número negativo
+            Dim valor As Integer = 0
+            valor = CInt(temperatura) - 128
+            Return " - " & CStr(valor) & " ºC"
+        Else
+            Return temperatura & " ºC"
+        End If
+    End Function
 
     '******************************************************************************************************
     '******************************************************************************************************
@@ -1157,130 +1190,758 @@ Module Mod_MTU300_Main
             ' The form is cleared only after the header and checksum pass, so a rejected file
             ' leaves the current values on screen.
             Borrar_Formulario(Nothing)
-            ' These codes must match the table in EscribirFicheroIridium. An unlisted code leaves
-            ' the text as Borrar_Formulario left it.
-            If buffer(35) = 0 Then
-                frmMain.txtTipoDispositivo.Text = "MTU300"
-            ElseIf buffer(35) = 1 Then
-                frmMain.txtTipoDispositivo.Text = "MFUHF"
-            ElseIf buffer(35) = 2 Then
-                frmMain.txtTipoDispositivo.Text = "MMB02"
-            ElseIf buffer(35) = 3 Then
-                frmMain.txtTipoDispositivo.Text = "MTU300-MF12"
-            ElseIf buffer(35) = 4 Then
-                frmMain.txtTipoDispositivo.Text = "MFVHF"
-            ElseIf buffer(35) = 5 Then
-                frmMain.txtTipoDispositivo.Text = "MTU200F"
-            ElseIf buffer(35) = 6 Then
-                frmMain.txtTipoDispositivo.Text = "MTU100"
-            ElseIf buffer(35) = 7 Then
-                frmMain.txtTipoDispositivo.Text = "MTU310"
-            ElseIf buffer(35) = 8 Then
-                frmMain.txtTipoDispositivo.Text = "MFSAT"
-            End If
-            frmMain.txtInfoDispositivo.Text = buffer(36)
-            frmMain.txtInfoFirmware.Text = buffer(37)
-            Dim tentero As Integer = buffer(38)
-            Dim tent2 As Integer = buffer(39)
-            ' This is big-endian, high byte first, so 3 and 232 give 3 * 256 + 232 = 1000.
-            frmMain.txtInfoNumSerie.Text = CStr(tentero * 256 + tent2)
-            ' Str puts a leading space before non-negative numbers, so 3 and 21 become " 3 -  21".
-            ' EscribirFicheroIridium splits on " - ", and CByte accepts the remaining spaces.
-            frmMain.txtInfoFechaFabricacion.Text = Str(buffer(40)) & " - " & Str(buffer(41))
-            Dim tTemp As String = ""
+            ' Bytes 35 to 41 of the file are the device info, addresses 249 to 255 of the beacon.
+            Dim tIdentidad(255) As Byte
+            Array.Copy(buffer, 35, tIdentidad, 249, 7)
+            MTU300_MostrarValorParametro(249, tIdentidad)
+            ' Data byte k of the file is address k. Each parameter is shown or hidden by its flag
+            ' and, when programmed, its value is written; in address order, so a file shorter
+            ' than the layout stops at the first programmed parameter it lacks.
+            Dim tDireccion As Integer
+            Dim tProgramado As Boolean
+            For tDireccion = 0 To 112
+                tProgramado = MTU300_ParametroProgramado(tConf, tDireccion)
+                MTU300_VisibilidadParametro(tDireccion, tProgramado)
+                If tProgramado Then MTU300_MostrarValorParametro(tDireccion, tDatos)
+            Next
+        Catch ex As Exception
+            MsgBox("2229 Error: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Indica si la dirección está marcada como programada en los 32 bytes de flags tConf (los del
+    ''' .sbd o los de la trama 82). El flag de la dirección k está en el byte k \ 8, bit k Mod 8, que
+    ''' en el texto de IntegerToBinaryString es la posición 7 - (k Mod 8): la dirección 0 es la
+    ''' posición 7 del byte 0, y las 21 y 22 son las posiciones 2 y 1 del byte 2. El número de baliza
+    ''' (21-22) cuenta como programado cuando lo está cualquiera de sus dos bytes. La visibilidad que
+    ''' resulta es lo que EscribirFicheroIridium guarda después como flag de programado.
+    ''' </summary>
+    Public Function MTU300_ParametroProgramado(ByVal tConf() As Byte, ByVal direccion As Integer) As Boolean
+        Dim tTempString As String = IntegerToBinaryString(tConf(direccion \ 8))
+        If direccion = 21 Then
+            ' The field is shown when either of the flags for bytes 21 and 22 is set.
+            Return Not (CharAt(tTempString, 2) = "0" And CharAt(tTempString, 1) = "0")
+        End If
+        Return CharAt(tTempString, 7 - (direccion Mod 8)) <> "0"
+    End Function
+
+    ''' <summary>
+    ''' Muestra u oculta el parámetro MTU300 que empieza en la dirección dada, con sus etiquetas.
+    ''' Es el código de visibilidad de LeerFicheroIridium, compartido con la trama 82 de parámetros
+    ''' visibles y con HacerVisiblesParametros_MTU300. Una dirección que no es la primera de un
+    ''' parámetro no cambia nada. Al ocultar, las activaciones externas, los tiempos de salida MTU200
+    ''' y los dos valores de radio-modem por desincronización vacían además su texto, como hacía
+    ''' el lector de .sbd.
+    ''' </summary>
+    Public Sub MTU300_VisibilidadParametro(ByVal direccion As Integer, ByVal programado As Boolean)
+        Select Case direccion
             '-MODO COMANDO
-            'ID de red
-            tTempString = IntegerToBinaryString(tConf(0))
-            ' VB names are case-insensitive, so tTempString is the same variable as tTempstring,
-            ' which held the file path. From here on it holds the binary text of one flag byte at
-            ' a time. The flag for data byte k is in flag byte k \ 8 at position 7 - (k Mod 8).
-            ' Data byte 0 is position 7 here, and data bytes 21 and 22 are positions 2 and 1 of
-            ' flag byte 2. Visibility set here is what EscribirFicheroIridium later saves as the
-            ' programmed flag.
-            If CharAt(tTempString, 7) = "0" Then
-                frmMain.txtIDred.Visible = False
-                frmMain.lblIDred.Visible = False
-            Else
-                frmMain.txtIDred.Visible = True
-                frmMain.lblIDred.Visible = True
+            Case 0 'ID de red
+                If Not programado Then
+                    frmMain.txtIDred.Visible = False
+                    frmMain.lblIDred.Visible = False
+                Else
+                    frmMain.txtIDred.Visible = True
+                    frmMain.lblIDred.Visible = True
+                End If
+            Case 1 'Última ID L conocida
+                If Not programado Then
+                    frmMain.txtUltimaIDL.Visible = False
+                    frmMain.lblUltimaIDConocida.Visible = False
+                Else
+                    frmMain.txtUltimaIDL.Visible = True
+                    frmMain.lblUltimaIDConocida.Visible = True
+                End If
+            Case 2 'Última ID H conocida
+                If Not programado Then
+                    frmMain.txtUltimaIDH.Visible = False
+                    frmMain.lblUltimaIDConocida.Visible = False
+                Else
+                    frmMain.txtUltimaIDH.Visible = True
+                    frmMain.lblUltimaIDConocida.Visible = True
+                End If
+            Case 3 'Máximo minutos sin notificación
+                If Not programado Then
+                    frmMain.txtMinutMaxSinNot.Visible = False
+                    frmMain.lblMinMaxSinNot.Visible = False
+                    frmMain.lblMinMaxSinNotMinu.Visible = False
+                Else
+                    frmMain.txtMinutMaxSinNot.Visible = True
+                    frmMain.lblMinMaxSinNot.Visible = True
+                    frmMain.lblMinMaxSinNotMinu.Visible = True
+                End If
+            Case 5 'Longitud 1 superframe
+                If Not programado Then
+                    frmMain.txtLongSuperframe.Visible = False
+                    frmMain.lblLongSuperframe.Visible = False
+                Else
+                    frmMain.txtLongSuperframe.Visible = True
+                    frmMain.lblLongSuperframe.Visible = True
+                End If
+            Case 6 'Longitud ID Baliza
+                If Not programado Then
+                    frmMain.txtIDBaliza.Visible = False
+                    frmMain.lblIdBaliza.Visible = False
+                Else
+                    frmMain.txtIDBaliza.Visible = True
+                    frmMain.lblIdBaliza.Visible = True
+                End If
+            Case 21 'Número baliza
+                If Not programado Then
+                    frmMain.txtNumBaliza.Visible = False
+                    frmMain.lblNumBaliza.Visible = False
+                Else
+                    frmMain.txtNumBaliza.Visible = True
+                    frmMain.lblNumBaliza.Visible = True
+                End If
+            '-MODO CONFIGURACION
+            Case 23 'Tensión baliza baja.
+                If Not programado Then
+                    frmMain.txtTensionBateriaBaja.Visible = False
+                    frmMain.lblTensionBateriaBaja.Visible = False
+                    frmMain.lblVTensionBateriaBaja.Visible = False
+                Else
+                    frmMain.txtTensionBateriaBaja.Visible = True
+                    frmMain.lblVTensionBateriaBaja.Visible = True
+                    frmMain.lblTensionBateriaBaja.Visible = True
+                End If
+            Case 25 'Máx corriente baliza
+                If Not programado Then
+                    frmMain.txtMaxCorrienteBaliza.Visible = False
+                    frmMain.lblMaxCorrienteBaliza.Visible = False
+                    frmMain.lblMtu300MaxACorrienteBaliza.Visible = False
+                Else
+                    frmMain.txtMaxCorrienteBaliza.Visible = True
+                    frmMain.lblMaxCorrienteBaliza.Visible = True
+                    frmMain.lblMtu300MaxACorrienteBaliza.Visible = True
+                End If
+            Case 27 'Corriente noche
+                If Not programado Then
+                    frmMain.txtCorrienteNoche.Visible = False
+                    frmMain.lblCorrienteNoche.Visible = False
+                    frmMain.lblACorrienteNoche.Visible = False
+                Else
+                    frmMain.txtCorrienteNoche.Visible = True
+                    frmMain.lblCorrienteNoche.Visible = True
+                    frmMain.lblACorrienteNoche.Visible = True
+                End If
+            Case 29 'Corriente detección noche
+                If Not programado Then
+                    frmMain.txtCorrienteDetecNoche.Visible = False
+                    frmMain.lblCorrienteDetecNoche.Visible = False
+                    frmMain.lblAcorrienteDectNoche.Visible = False
+                Else
+                    frmMain.txtCorrienteDetecNoche.Visible = True
+                    frmMain.lblCorrienteDetecNoche.Visible = True
+                    frmMain.lblAcorrienteDectNoche.Visible = True
+                End If
+            Case 31 'Tiempo detección día
+                If Not programado Then
+                    frmMain.txtTmpDeteccionDia.Visible = False
+                    frmMain.lblTmpDeteccionDia.Visible = False
+                    frmMain.lblsDeteccionDia.Visible = False
+                Else
+                    frmMain.txtTmpDeteccionDia.Visible = True
+                    frmMain.lblTmpDeteccionDia.Visible = True
+                    frmMain.lblsDeteccionDia.Visible = True
+                End If
+            Case 32 'Máxima temperatura
+                If Not programado Then
+                    frmMain.txtMaximaTemperatura.Visible = False
+                    frmMain.lblMaximaTemperatura.Visible = False
+                    frmMain.lblCTemperatura.Visible = False
+                Else
+                    frmMain.txtMaximaTemperatura.Visible = True
+                    frmMain.lblMaximaTemperatura.Visible = True
+                    frmMain.lblCTemperatura.Visible = True
+                End If
+            Case 33 'Horas reset radio
+                If Not programado Then
+                    frmMain.txtHorasResetRadio.Visible = False
+                    frmMain.lblHorasResetRadio.Visible = False
+                    frmMain.lblHorasResetRadioh.Visible = False
+                Else
+                    frmMain.txtHorasResetRadio.Visible = True
+                    frmMain.lblHorasResetRadio.Visible = True
+                    frmMain.lblHorasResetRadioh.Visible = True
+                End If
+            Case 34 'Funcionalidad 2º puerto
+                If Not programado Then
+                    frmMain.cboxFuncionalidad2puerto.Visible = False
+                    frmMain.lblFuncionalidad2puerto.Visible = False
+                Else
+                    frmMain.cboxFuncionalidad2puerto.Visible = True
+                    frmMain.lblFuncionalidad2puerto.Visible = True
+                End If
+            Case 35 'Modo GPS
+                If Not programado Then
+                    frmMain.chkModGPS.Visible = False
+                Else
+                    frmMain.chkModGPS.Visible = True
+                End If
+            Case 36 'Tiempo on/off GPS.
+                If Not programado Then
+                    frmMain.txtTiempoOnGPS.Visible = False
+                    frmMain.lblTiempoOnGPS.Visible = False
+                    frmMain.lblminMaxonGPS.Visible = False
+                Else
+                    frmMain.txtTiempoOnGPS.Visible = True
+                    frmMain.lblTiempoOnGPS.Visible = True
+                    frmMain.lblminMaxonGPS.Visible = True
+                End If
+            Case 37 'Tiempo GPS off
+                If Not programado Then
+                    frmMain.txtTiempoGPSoff.Visible = False
+                    frmMain.lblTiempoGPSoff.Visible = False
+                    frmMain.lblminMaxoffGPS.Visible = False
+                Else
+                    frmMain.txtTiempoGPSoff.Visible = True
+                    frmMain.lblTiempoGPSoff.Visible = True
+                    frmMain.lblminMaxoffGPS.Visible = True
+                End If
+            Case 38 'Radio Borneo
+                If Not programado Then
+                    frmMain.txtRadioBorneo.Visible = False
+                    frmMain.lblRadioBorneo.Visible = False
+                Else
+                    frmMain.txtRadioBorneo.Visible = True
+                    frmMain.lblRadioBorneo.Visible = True
+                End If
+            Case 40 'Mínima calidad GPS
+                If Not programado Then
+                    frmMain.txtMinimaCalidadGPS.Visible = False
+                    frmMain.lblMinimaCalidadGPS.Visible = False
+                Else
+                    frmMain.txtMinimaCalidadGPS.Visible = True
+                    frmMain.lblMinimaCalidadGPS.Visible = True
+                End If
+            Case 41 'Mínimo número de satélites
+                If Not programado Then
+                    frmMain.txtMinSatelites.Visible = False
+                    frmMain.lblMinSatelites.Visible = False
+                Else
+                    frmMain.txtMinSatelites.Visible = True
+                    frmMain.lblMinSatelites.Visible = True
+                End If
+            Case 42 'Revoluciones por minuto
+                If Not programado Then
+                    frmMain.txtRPM.Visible = False
+                    frmMain.lblRPM.Visible = False
+                Else
+                    frmMain.txtRPM.Visible = True
+                    frmMain.lblRPM.Visible = True
+                End If
+            Case 43 'Estado eslabón inicial
+                If Not programado Then
+                    frmMain.rbAbierto1.Visible = False
+                    frmMain.rbCerrado1.Visible = False
+                    frmMain.rbAbierto2.Visible = False
+                    frmMain.rbCerrado2.Visible = False
+                    frmMain.rbAbierto3.Visible = False
+                    frmMain.rbCerrado3.Visible = False
+                    frmMain.rbAbierto4.Visible = False
+                    frmMain.rbCerrado4.Visible = False
+                Else
+                    frmMain.rbAbierto1.Visible = True
+                    frmMain.rbCerrado1.Visible = True
+                    frmMain.rbAbierto2.Visible = True
+                    frmMain.rbCerrado2.Visible = True
+                    frmMain.rbAbierto3.Visible = True
+                    frmMain.rbCerrado3.Visible = True
+                    frmMain.rbAbierto4.Visible = True
+                    frmMain.rbCerrado4.Visible = True
+                End If
+            Case 44 'Password
+                If Not programado Then
+                    frmMain.txtPassword.Visible = False
+                    frmMain.lblPassword.Visible = False
+                Else
+                    frmMain.txtPassword.Visible = True
+                    frmMain.lblPassword.Visible = True
+                End If
+            Case 46 'Nivel potencia
+                If Not programado Then
+                    frmMain.cboxNivelPotencia.Visible = False
+                    frmMain.lblNivelPotencia.Visible = False
+                Else
+                    frmMain.cboxNivelPotencia.Visible = True
+                    frmMain.lblNivelPotencia.Visible = True
+                End If
+            Case 47 'Modo asociación
+                If Not programado Then
+                    frmMain.cboxModoAsociacion.Visible = False
+                    frmMain.lblModoAsociacion.Visible = False
+                Else
+                    frmMain.cboxModoAsociacion.Visible = True
+                    frmMain.lblModoAsociacion.Visible = True
+                End If
+            Case 48 'Criterio asociación
+                If Not programado Then
+                    frmMain.cboxCriterioAsociacion.Visible = False
+                    frmMain.lblCriterioAsociacion.Visible = False
+                Else
+                    frmMain.cboxCriterioAsociacion.Visible = True
+                    frmMain.lblCriterioAsociacion.Visible = True
+                End If
+            Case 49 'Modo bajo consumo y Desvío horario
+                If Not programado Then
+                    frmMain.cboxModoBajoConsumo.Visible = False
+                    frmMain.lblModoBajoConsumo.Visible = False
+                Else
+                    frmMain.cboxModoBajoConsumo.Visible = True
+                    frmMain.lblModoBajoConsumo.Visible = True
+                End If
+            Case 50 'Signo desvió
+                If Not programado Then
+                    frmMain.cboxSignoDesvio.Visible = False
+                    frmMain.lblDesvioHorario.Visible = False
+                    frmMain.lblDesvioHorariopuntos.Visible = False
+                Else
+                    frmMain.cboxSignoDesvio.Visible = True
+                    frmMain.lblDesvioHorario.Visible = True
+                    frmMain.lblDesvioHorariopuntos.Visible = True
+                End If
+            Case 51 'Desvío Horas
+                If Not programado Then
+                    frmMain.txtDesvioHoras.Visible = False
+                    frmMain.lblDesvioHorario.Visible = False
+                    frmMain.lblDesvioHorariopuntos.Visible = False
+                Else
+                    frmMain.txtDesvioHoras.Visible = True
+                    frmMain.lblDesvioHorario.Visible = True
+                    frmMain.lblDesvioHorariopuntos.Visible = True
+                End If
+            Case 52 'Desvío minutos
+                If Not programado Then
+                    frmMain.txtDesvioMin.Visible = False
+                    frmMain.lblDesvioHorario.Visible = False
+                    frmMain.lblDesvioHorariopuntos.Visible = False
+                Else
+                    frmMain.txtDesvioMin.Visible = True
+                    frmMain.lblDesvioHorario.Visible = True
+                    frmMain.lblDesvioHorariopuntos.Visible = True
+                End If
+            Case 53 'Mes adelanto de hora
+                If Not programado Then
+                    frmMain.cmbMesAdelantoHora.Visible = False
+                    frmMain.lblMesAdelantoHora.Visible = False
+                Else
+                    frmMain.cmbMesAdelantoHora.Visible = True
+                    frmMain.lblMesAdelantoHora.Visible = True
+                End If
+            Case 54 'Mes atraso de hora
+                If Not programado Then
+                    frmMain.cmbMesAtrasoHora.Visible = False
+                    frmMain.lblMesAtrasoHora.Visible = False
+                Else
+                    frmMain.cmbMesAtrasoHora.Visible = True
+                    frmMain.lblMesAtrasoHora.Visible = True
+                End If
+            Case 55 'Ajuste corriente Baliza
+                If Not programado Then
+                    frmMain.txtAjusteCorrienteBaliza.Visible = False
+                    frmMain.lblAjusteCorrienteBaliza.Visible = False
+                Else
+                    frmMain.txtAjusteCorrienteBaliza.Visible = True
+                    frmMain.lblAjusteCorrienteBaliza.Visible = True
+                End If
+            Case 57 'Sincronismo
+                If Not programado Then
+                    frmMain.cboxSincronismo.Visible = False
+                    frmMain.lblSincronismo.Visible = False
+                Else
+                    frmMain.cboxSincronismo.Visible = True
+                    frmMain.lblSincronismo.Visible = True
+                End If
+            Case 58 'Offset sincronismo
+                If Not programado Then
+                    frmMain.txtOffsetSincronismo.Visible = False
+                    frmMain.lblOffsetSincronismo.Visible = False
+                    frmMain.lblSoffsetSincronismo.Visible = False
+                Else
+                    frmMain.txtOffsetSincronismo.Visible = True
+                    frmMain.lblOffsetSincronismo.Visible = True
+                    frmMain.lblSoffsetSincronismo.Visible = True
+                End If
+            Case 59 'Minutos interrogación
+                If Not programado Then
+                    frmMain.txtMinInterrogacion.Visible = False
+                    frmMain.lblMinInterrogacion.Visible = False
+                    frmMain.lblMinInterrogacionMin.Visible = False
+                Else
+                    frmMain.txtMinInterrogacion.Visible = True
+                    frmMain.lblMinInterrogacion.Visible = True
+                    frmMain.lblMinInterrogacionMin.Visible = True
+                End If
+            Case 60 'Baliza emergencia
+                If Not programado Then
+                    frmMain.cboxBalizaEmergencia.Visible = False
+                    frmMain.lblBalizaEmergencia.Visible = False
+                Else
+                    frmMain.cboxBalizaEmergencia.Visible = True
+                    frmMain.lblBalizaEmergencia.Visible = True
+                End If
+            Case 61 'Minutos Interrogación NC
+                If Not programado Then
+                    frmMain.txtMinutosInterrogacionMFSINCLOC.Visible = False
+                    frmMain.lblMinutosInterrogacionMFSINCLOC.Visible = False
+                    frmMain.lblminInterrogacionMFSINCLOC.Visible = False
+                Else
+                    frmMain.txtMinutosInterrogacionMFSINCLOC.Visible = True
+                    frmMain.lblMinutosInterrogacionMFSINCLOC.Visible = True
+                    frmMain.lblminInterrogacionMFSINCLOC.Visible = True
+                End If
+            Case 62 'Minutos Reset NC
+                If Not programado Then
+                    frmMain.txtMinutosResetMFSINCLOC.Visible = False
+                    frmMain.lblMinutosResetMFSINCLOC.Visible = False
+                    frmMain.lblminResetMFSINLOC.Visible = False
+                Else
+                    frmMain.txtMinutosResetMFSINCLOC.Visible = True
+                    frmMain.lblMinutosResetMFSINCLOC.Visible = True
+                    frmMain.lblminResetMFSINLOC.Visible = True
+                End If
+            Case 63 'Fondo escala
+                If Not programado Then
+                    frmMain.cboxFondoEscala.Visible = False
+                    frmMain.lblFondoEscala.Visible = False
+                Else
+                    frmMain.cboxFondoEscala.Visible = True
+                    frmMain.lblFondoEscala.Visible = True
+                End If
+            Case 64 'Funcionalidad Externa
+                If Not programado Then
+                    frmMain.cboxFuncionalidadExterna.Visible = False
+                    frmMain.lblFuncionalidadExterna.Visible = False
+                Else
+                    frmMain.cboxFuncionalidadExterna.Visible = True
+                    frmMain.lblFuncionalidadExterna.Visible = True
+                End If
+            Case 65 'Tiempo activación Ext1
+                If Not programado Then
+                    frmMain.txtTmpActivacionExt1.Visible = False
+                    frmMain.lblsegActivacionExt1.Visible = False
+                    frmMain.lblTmpActivacionExt1.Visible = False
+                    frmMain.txtTmpActivacionExt1.Text = ""
+                Else
+                    frmMain.txtTmpActivacionExt1.Visible = True
+                    frmMain.lblsegActivacionExt1.Visible = True
+                    frmMain.lblTmpActivacionExt1.Visible = True
+                End If
+            Case 67 'Tiempo activación Ext2
+                If Not programado Then
+                    frmMain.txtTmpActivacionExt2.Visible = False
+                    frmMain.lblsegActivacionExt2.Visible = False
+                    frmMain.lblTmpActivacionExt2.Visible = False
+                    frmMain.txtTmpActivacionExt2.Text = ""
+                Else
+                    frmMain.txtTmpActivacionExt2.Visible = True
+                    frmMain.lblsegActivacionExt2.Visible = True
+                    frmMain.lblTmpActivacionExt2.Visible = True
+                End If
+            Case 69 'Tiempo activación Ext3
+                If Not programado Then
+                    frmMain.txtTmpActivacionExt3.Visible = False
+                    frmMain.lblsegActivacionExt3.Visible = False
+                    frmMain.lblTmpActivacionExt3.Visible = False
+                    frmMain.txtTmpActivacionExt3.Text = ""
+                Else
+                    frmMain.txtTmpActivacionExt3.Visible = True
+                    frmMain.lblsegActivacionExt3.Visible = True
+                    frmMain.lblTmpActivacionExt3.Visible = True
+                End If
+            Case 71 'Tiempo activación Ext4
+                If Not programado Then
+                    frmMain.txtTmpActivacionExt4.Visible = False
+                    frmMain.lblsegActivacionExt4.Visible = False
+                    frmMain.lblTmpActivacionExt4.Visible = False
+                    frmMain.txtTmpActivacionExt4.Text = ""
+                Else
+                    frmMain.txtTmpActivacionExt4.Visible = True
+                    frmMain.lblsegActivacionExt4.Visible = True
+                    frmMain.lblTmpActivacionExt4.Visible = True
+                End If
+            Case 73 'Máxima variación distancia
+                If Not programado Then
+                    frmMain.txtMaximaVariacionDistancia.Visible = False
+                    frmMain.lblmMaximaVariacionDistancia.Visible = False
+                    frmMain.lblMaximaVariacionDistancia.Visible = False
+                Else
+                    frmMain.txtMaximaVariacionDistancia.Visible = True
+                    frmMain.lblmMaximaVariacionDistancia.Visible = True
+                    frmMain.lblMaximaVariacionDistancia.Visible = True
+                End If
+            Case 75 'Pasword para MTU200
+                If Not programado Then
+                    frmMain.txtPasswordMTU200.Visible = False
+                    frmMain.lblPasswordMTU200.Visible = False
+                Else
+                    frmMain.txtPasswordMTU200.Visible = True
+                    frmMain.lblPasswordMTU200.Visible = True
+                End If
+            '-MODO OPERIOR
+            Case 90 'Reset sin registros
+                If Not programado Then
+                    frmMain.txtResetSinRegMTU200.Visible = False
+                    frmMain.lblResetSinRegMTU200.Visible = False
+                    frmMain.lblResetSinRegMTU200min.Visible = False
+                Else
+                    frmMain.txtResetSinRegMTU200.Visible = True
+                    frmMain.lblResetSinRegMTU200.Visible = True
+                    frmMain.lblResetSinRegMTU200min.Visible = True
+                End If
+            Case 91 'Timeout
+                If Not programado Then
+                    frmMain.txtTimeoutMTU200.Visible = False
+                    frmMain.lblTimeoutMTU200.Visible = False
+                    frmMain.lblTimeoutMTU200min.Visible = False
+                Else
+                    frmMain.txtTimeoutMTU200.Visible = True
+                    frmMain.lblTimeoutMTU200.Visible = True
+                    frmMain.lblTimeoutMTU200min.Visible = True
+                End If
+            Case 92 'Máx mensajes tiempo radio
+                If Not programado Then
+                    frmMain.txtMaxMensajesMTU200.Visible = False
+                    frmMain.lblMaxMensajesMTU200.Visible = False
+                Else
+                    frmMain.txtMaxMensajesMTU200.Visible = True
+                    frmMain.lblMaxMensajesMTU200.Visible = True
+                End If
+            Case 93 'Reset
+                If Not programado Then
+                    frmMain.txtResetMTU200.Visible = False
+                    frmMain.lblResetMTU200.Visible = False
+                    frmMain.lblResetMTU200ms.Visible = False
+                Else
+                    frmMain.txtResetMTU200.Visible = True
+                    frmMain.lblResetMTU200.Visible = True
+                    frmMain.lblResetMTU200ms.Visible = True
+                End If
+            Case 95 'Estado inicial de las salidas
+                If Not programado Then
+                    frmMain.rbnAbiertoMTU200Salida1.Visible = False
+                    frmMain.rbnCerradoMTU200Salida1.Visible = False
+                    frmMain.rbnAbiertoMTU200Salida2.Visible = False
+                    frmMain.rbnCerradoMTU200Salida2.Visible = False
+                    frmMain.rbnAbiertoMTU200Salida3.Visible = False
+                    frmMain.rbnCerradoMTU200Salida3.Visible = False
+                Else
+                    frmMain.rbnAbiertoMTU200Salida1.Visible = True
+                    frmMain.rbnCerradoMTU200Salida1.Visible = True
+                    frmMain.rbnAbiertoMTU200Salida2.Visible = True
+                    frmMain.rbnCerradoMTU200Salida2.Visible = True
+                    frmMain.rbnAbiertoMTU200Salida3.Visible = True
+                    frmMain.rbnCerradoMTU200Salida3.Visible = True
+                End If
+            Case 96 'Activación tª salida 1
+                If Not programado Then
+                    frmMain.txtMTU200TmpSalida1.Text = ""
+                    frmMain.txtMTU200TmpSalida1.Visible = False
+                    frmMain.lblMTU200TmpSalida1.Visible = False
+                    frmMain.lblMTU200TmpSalida1seg.Visible = False
+                Else
+                    frmMain.txtMTU200TmpSalida1.Visible = True
+                    frmMain.lblMTU200TmpSalida1.Visible = True
+                    frmMain.lblMTU200TmpSalida1seg.Visible = True
+                End If
+            Case 98 'Activación tª salida 2
+                If Not programado Then
+                    frmMain.txtMTU200TmpSalida2.Text = ""
+                    frmMain.txtMTU200TmpSalida2.Visible = False
+                    frmMain.lblMTU200TmpSalida2.Visible = False
+                    frmMain.lblMTU200TmpSalida2seg.Visible = False
+                Else
+                    frmMain.txtMTU200TmpSalida2.Visible = True
+                    frmMain.lblMTU200TmpSalida2.Visible = True
+                    frmMain.lblMTU200TmpSalida2seg.Visible = True
+                End If
+            Case 100 'Activación tª salida 3
+                If Not programado Then
+                    frmMain.txtMTU200TmpSalida3.Visible = False
+                    frmMain.lblMTU200TmpSalida3.Visible = False
+                    frmMain.lblMTU200TmpSalida3seg.Visible = False
+                    frmMain.txtMTU200TmpSalida3.Text = ""
+                Else
+                    frmMain.txtMTU200TmpSalida3.Visible = True
+                    frmMain.lblMTU200TmpSalida3.Visible = True
+                    frmMain.lblMTU200TmpSalida3seg.Visible = True
+                End If
+            Case 102 'Tiempo radio"modem" activo por desincronización
+                If Not programado Then
+                    frmMain.lblTmpRadioModemActivoDesincronización.Visible = False
+                    frmMain.lblTmpRadioModemActivoDesincronizaciónMin.Visible = False
+                    frmMain.txtTmpRadioModemActivoDesincronización.Visible = False
+                    frmMain.txtTmpRadioModemActivoDesincronización.Text = ""
+                Else
+                    frmMain.lblTmpRadioModemActivoDesincronización.Visible = True
+                    frmMain.lblTmpRadioModemActivoDesincronizaciónMin.Visible = True
+                    frmMain.txtTmpRadioModemActivoDesincronización.Visible = True
+                End If
+            Case 103 'Porcentaje radio-modem activo desincronización
+                If Not programado Then
+                    frmMain.txtPorcentajeRadioModenActivoDesincr.Visible = False
+                    frmMain.lblPorcentajeRadioModenActivoDesincrMin.Visible = False
+                    frmMain.txtPorcentajeRadioModenActivoDesincr.Text = ""
+                Else
+                    frmMain.txtPorcentajeRadioModenActivoDesincr.Visible = True
+                    frmMain.lblPorcentajeRadioModenActivoDesincrMin.Visible = True
+                End If
+            Case 104 'Potencia radiocraft
+                If Not programado Then
+                    frmMain.cboxPotenciaRadiocraft.Visible = False
+                    frmMain.lblPotenciaRadiocraft.Visible = False
+                Else
+                    frmMain.cboxPotenciaRadiocraft.Visible = True
+                    frmMain.lblPotenciaRadiocraft.Visible = True
+                End If
+            Case 105 'Segundos radiocraft ON
+                If Not programado Then
+                    frmMain.txtSegundosRadiocraftON.Visible = False
+                    frmMain.lblSegundosRadiocraftON.Visible = False
+                    frmMain.lblSegundosRadiocraftONseg.Visible = False
+                Else
+                    frmMain.txtSegundosRadiocraftON.Visible = True
+                    frmMain.lblSegundosRadiocraftON.Visible = True
+                    frmMain.lblSegundosRadiocraftONseg.Visible = True
+                End If
+            Case 106 'Segundos radiocraft OFF
+                If Not programado Then
+                    frmMain.txtSegundosRadiocraftOFF.Visible = False
+                    frmMain.lblSegundosRadiocraftOFF.Visible = False
+                    frmMain.lblSegundosRadiocraftOFFseg.Visible = False
+                Else
+                    frmMain.txtSegundosRadiocraftOFF.Visible = True
+                    frmMain.lblSegundosRadiocraftOFF.Visible = True
+                    frmMain.lblSegundosRadiocraftOFFseg.Visible = True
+                End If
+            Case 107 'Tiempo Iridium On
+                If Not programado Then
+                    frmMain.txtTiempoIridiumOn.Visible = False
+                    frmMain.lblTiempoIridiumOn.Visible = False
+                    frmMain.lblTiempoIridiumOnMin.Visible = False
+                Else
+                    frmMain.txtTiempoIridiumOn.Visible = True
+                    frmMain.lblTiempoIridiumOn.Visible = True
+                    frmMain.lblTiempoIridiumOnMin.Visible = True
+                End If
+            Case 108 'Tiempo Iridium Off
+                If Not programado Then
+                    frmMain.txtTiempoIridiumOff.Visible = False
+                    frmMain.lblTiempoIridiumOff.Visible = False
+                    frmMain.lblTiempoIridiumOffMin.Visible = False
+                Else
+                    frmMain.txtTiempoIridiumOff.Visible = True
+                    frmMain.lblTiempoIridiumOff.Visible = True
+                    frmMain.lblTiempoIridiumOffMin.Visible = True
+                End If
+            Case 109 'Tipo dispositivo
+                If Not programado Then
+                    frmMain.cmbTipoDispositivoRadiocraft.Visible = False
+                    frmMain.lblTipoDispositivoRadiocraft.Visible = False
+                Else
+                    frmMain.cmbTipoDispositivoRadiocraft.Visible = True
+                    frmMain.lblTipoDispositivoRadiocraft.Visible = True
+                End If
+            Case 110 'Tipo externa
+                If Not programado Then
+                    frmMain.cmbTipoExterna1.Visible = False
+                    frmMain.cmbTipoExterna2.Visible = False
+                    frmMain.cmbTipoExterna3.Visible = False
+                    frmMain.cmbTipoExterna4.Visible = False
+                Else
+                    frmMain.cmbTipoExterna1.Visible = True
+                    frmMain.cmbTipoExterna2.Visible = True
+                    frmMain.cmbTipoExterna3.Visible = True
+                    frmMain.cmbTipoExterna4.Visible = True
+                End If
+            Case 111 'Frecuencia de Radiocraft
+                If Not programado Then
+                    frmMain.cmbFrecuenciaRadiocraft.Visible = False
+                    frmMain.lblFrecuenciaRadiocraft.Visible = False
+                Else
+                    frmMain.cmbFrecuenciaRadiocraft.Visible = True
+                    frmMain.lblFrecuenciaRadiocraft.Visible = True
+                End If
+            Case 112 'Tipo SBD
+                If Not programado Then
+                    frmMain.lblTipoSBD.Visible = False
+                    frmMain.cmbTipoSBD.Visible = False
+                Else
+                    frmMain.cmbTipoSBD.Visible = True
+                    frmMain.lblTipoSBD.Visible = True
+                End If
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Escribe en el formulario el valor del parámetro MTU300 que empieza en la dirección dada.
+    ''' tDatos está indexado por dirección: tDatos(k) es el byte de la dirección k (para el .sbd,
+    ''' el bloque de datos desde el byte 42 del fichero). Es la decodificación de LeerFicheroIridium,
+    ''' compartida con MTU300_ProcesarConfirmacionLectura. Una dirección que no es la primera de un
+    ''' parámetro no cambia nada. No captura excepciones: un índice fuera del vector o de un combo
+    ''' llega al llamador, que decide si para (lector de .sbd) o sigue con el resto (lectura).
+    ''' </summary>
+    Public Sub MTU300_MostrarValorParametro(ByVal direccion As Integer, ByVal tDatos() As Byte)
+        Dim tentero As Integer
+        Dim tent2 As Integer
+        Dim tTemp As String = ""
+        Select Case direccion
+            Case 249 'Información del dispositivo: bytes 249 a 255 (el .sbd los lleva en 35 a 41)
+                ' These codes must match the table in EscribirFicheroIridium. An unlisted code leaves
+                ' the text as it was.
+                If tDatos(249) = 0 Then
+                    frmMain.txtTipoDispositivo.Text = "MTU300"
+                ElseIf tDatos(249) = 1 Then
+                    frmMain.txtTipoDispositivo.Text = "MFUHF"
+                ElseIf tDatos(249) = 2 Then
+                    frmMain.txtTipoDispositivo.Text = "MMB02"
+                ElseIf tDatos(249) = 3 Then
+                    frmMain.txtTipoDispositivo.Text = "MTU300-MF12"
+                ElseIf tDatos(249) = 4 Then
+                    frmMain.txtTipoDispositivo.Text = "MFVHF"
+                ElseIf tDatos(249) = 5 Then
+                    frmMain.txtTipoDispositivo.Text = "MTU200F"
+                ElseIf tDatos(249) = 6 Then
+                    frmMain.txtTipoDispositivo.Text = "MTU100"
+                ElseIf tDatos(249) = 7 Then
+                    frmMain.txtTipoDispositivo.Text = "MTU310"
+                ElseIf tDatos(249) = 8 Then
+                    frmMain.txtTipoDispositivo.Text = "MFSAT"
+                End If
+                frmMain.txtInfoDispositivo.Text = tDatos(250)
+                frmMain.txtInfoFirmware.Text = tDatos(251)
+                tentero = tDatos(252)
+                tent2 = tDatos(253)
+                ' This is big-endian, high byte first, so 3 and 232 give 3 * 256 + 232 = 1000.
+                frmMain.txtInfoNumSerie.Text = CStr(tentero * 256 + tent2)
+                ' Str puts a leading space before non-negative numbers, so 3 and 21 become " 3 -  21".
+                ' EscribirFicheroIridium splits on " - ", and CByte accepts the remaining spaces.
+                frmMain.txtInfoFechaFabricacion.Text = Str(tDatos(254)) & " - " & Str(tDatos(255))
+            Case 0 'ID de red
                 frmMain.txtIDred.Text = tDatos(0)
-            End If
-            'Última ID L conocida
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.txtUltimaIDL.Visible = False
-                frmMain.lblUltimaIDConocida.Visible = False
-            Else
-                frmMain.txtUltimaIDL.Visible = True
-                frmMain.lblUltimaIDConocida.Visible = True
+            Case 1 'Última ID L conocida
                 frmMain.txtUltimaIDL.Text = tDatos(1)
-            End If
-            'Última ID H conocida
-            If CharAt(tTempString, 5) = "0" Then
-                frmMain.txtUltimaIDH.Visible = False
-                frmMain.lblUltimaIDConocida.Visible = False
-            Else
-                frmMain.txtUltimaIDH.Visible = True
-                frmMain.lblUltimaIDConocida.Visible = True
+            Case 2 'Última ID H conocida
                 frmMain.txtUltimaIDH.Text = tDatos(2)
-            End If
-            'Máximo minutos sin notificación
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.txtMinutMaxSinNot.Visible = False
-                frmMain.lblMinMaxSinNot.Visible = False
-                frmMain.lblMinMaxSinNotMinu.Visible = False
-            Else
-                frmMain.txtMinutMaxSinNot.Visible = True
-                frmMain.lblMinMaxSinNot.Visible = True
-                frmMain.lblMinMaxSinNotMinu.Visible = True
+            Case 3 'Máximo minutos sin notificación
                 ' The value is 16-bit, built from data byte 3 (high) and data byte 4 (low). Only
                 ' the flag of byte 3 is tested.
                 tentero = CStr(tDatos(3))
                 tent2 = CStr(tDatos(4))
                 frmMain.txtMinutMaxSinNot.Text = CStr(tentero * 256 + tent2)
-            End If
-            'Longitud 1 superframe
-            If CharAt(tTempString, 2) = "0" Then
-                frmMain.txtLongSuperframe.Visible = False
-                frmMain.lblLongSuperframe.Visible = False
-            Else
-                frmMain.txtLongSuperframe.Visible = True
-                frmMain.lblLongSuperframe.Visible = True
+            Case 5 'Longitud 1 superframe
                 frmMain.txtLongSuperframe.Text = tDatos(5)
-            End If
-            'Longitud ID Baliza
-            If CharAt(tTempString, 1) = "0" Then
-                frmMain.txtIDBaliza.Visible = False
-                frmMain.lblIdBaliza.Visible = False
-            Else
-                frmMain.txtIDBaliza.Visible = True
-                frmMain.lblIdBaliza.Visible = True
+            Case 6 'Longitud ID Baliza
                 Dim longitud As Integer = CStr(tDatos(6))
                 ' Byte 6 is the ID length and the characters start at byte 7. The writer reserves
                 ' bytes 6 to 20, which holds up to 14 characters.
                 frmMain.txtIDBaliza.Text = System.Text.Encoding.ASCII.GetString(ExtraerSubVector(tDatos, 7, longitud))
-            End If
-            'Número baliza
-            tTempString = IntegerToBinaryString(tConf(2))
-            ' The field is shown when either of the flags for bytes 21 and 22 is set.
-            If CharAt(tTempString, 2) = "0" And CharAt(tTempString, 1) = "0" Then
-                frmMain.txtNumBaliza.Visible = False
-                frmMain.lblNumBaliza.Visible = False
-            Else
-                frmMain.txtNumBaliza.Visible = True
-                frmMain.lblNumBaliza.Visible = True
+            Case 21 'Número baliza
                 ' The number is stored big-endian, so 0 and 25 give beacon 25.
                 frmMain.txtNumBaliza.Text = CStr(tDatos(21) * 256 + tDatos(22))
-            End If
-            '-MODO CONFIGURACION
-            'Tensión baliza baja.
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.txtTensionBateriaBaja.Visible = False
-                frmMain.lblTensionBateriaBaja.Visible = False
-                frmMain.lblVTensionBateriaBaja.Visible = False
-            Else
-                frmMain.txtTensionBateriaBaja.Visible = True
-                frmMain.lblVTensionBateriaBaja.Visible = True
-                frmMain.lblTensionBateriaBaja.Visible = True
+            Case 23 'Tensión baliza baja.
                 tentero = tDatos(23)
                 tent2 = tDatos(24)
                 ' The value is in hundredths. Bytes 4 and 226 give 1250, which shows as "12.50".
@@ -1293,18 +1954,7 @@ Module Mod_MTU300_Main
                 cast = cast.Substring(cast.Length - 4)
                 cast = cast.Substring(0, cast.Length - 2) & "." & cast.Substring(cast.Length - 2)
                 frmMain.txtTensionBateriaBaja.Text = cast
-            End If
-            'AByte3 BBits7
-            tTempString = IntegerToBinaryString(tConf(3))
-            'Máx corriente baliza
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.txtMaxCorrienteBaliza.Visible = False
-                frmMain.lblMaxCorrienteBaliza.Visible = False
-                frmMain.lblMtu300MaxACorrienteBaliza.Visible = False
-            Else
-                frmMain.txtMaxCorrienteBaliza.Visible = True
-                frmMain.lblMaxCorrienteBaliza.Visible = True
-                frmMain.lblMtu300MaxACorrienteBaliza.Visible = True
+            Case 25 'Máx corriente baliza
                 tentero = tDatos(25)
                 tent2 = tDatos(26)
                 Dim cast As String = CStr(tentero * 256 + tent2)
@@ -1313,16 +1963,7 @@ Module Mod_MTU300_Main
                 cast = cast.Substring(cast.Length - 4)
                 cast = cast.Substring(0, cast.Length - 2) & "." & cast.Substring(cast.Length - 2)
                 frmMain.txtMaxCorrienteBaliza.Text = cast
-            End If
-            'Corriente noche
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.txtCorrienteNoche.Visible = False
-                frmMain.lblCorrienteNoche.Visible = False
-                frmMain.lblACorrienteNoche.Visible = False
-            Else
-                frmMain.txtCorrienteNoche.Visible = True
-                frmMain.lblCorrienteNoche.Visible = True
-                frmMain.lblACorrienteNoche.Visible = True
+            Case 27 'Corriente noche
                 tentero = tDatos(27)
                 tent2 = tDatos(28)
                 Dim cast As String = CStr(tentero * 256 + tent2)
@@ -1331,16 +1972,7 @@ Module Mod_MTU300_Main
                 cast = cast.Substring(cast.Length - 4)
                 cast = cast.Substring(0, cast.Length - 2) & "." & cast.Substring(cast.Length - 2)
                 frmMain.txtCorrienteNoche.Text = cast
-            End If
-            'Corriente detección noche
-            If CharAt(tTempString, 2) = "0" Then
-                frmMain.txtCorrienteDetecNoche.Visible = False
-                frmMain.lblCorrienteDetecNoche.Visible = False
-                frmMain.lblAcorrienteDectNoche.Visible = False
-            Else
-                frmMain.txtCorrienteDetecNoche.Visible = True
-                frmMain.lblCorrienteDetecNoche.Visible = True
-                frmMain.lblAcorrienteDectNoche.Visible = True
+            Case 29 'Corriente detección noche
                 tentero = tDatos(29)
                 tent2 = tDatos(30)
                 Dim cast As String = CStr(tentero * 256 + tent2)
@@ -1349,107 +1981,32 @@ Module Mod_MTU300_Main
                 cast = cast.Substring(cast.Length - 4)
                 cast = cast.Substring(0, cast.Length - 2) & "." & cast.Substring(cast.Length - 2)
                 frmMain.txtCorrienteDetecNoche.Text = cast
-            End If
-            'Tiempo detección día
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.txtTmpDeteccionDia.Visible = False
-                frmMain.lblTmpDeteccionDia.Visible = False
-                frmMain.lblsDeteccionDia.Visible = False
-            Else
-                frmMain.txtTmpDeteccionDia.Visible = True
-                frmMain.lblTmpDeteccionDia.Visible = True
-                frmMain.lblsDeteccionDia.Visible = True
+            Case 31 'Tiempo detección día
                 frmMain.txtTmpDeteccionDia.Text = tDatos(31)
-            End If
-            'AByte4 BBits7
-            tTempString = IntegerToBinaryString(tConf(4))
-            'Máxima temperatura
-            If CharAt(tTempString, 7) = "0" Then
-                frmMain.txtMaximaTemperatura.Visible = False
-                frmMain.lblMaximaTemperatura.Visible = False
-                frmMain.lblCTemperatura.Visible = False
-            Else
-                frmMain.txtMaximaTemperatura.Visible = True
-                frmMain.lblMaximaTemperatura.Visible = True
-                frmMain.lblCTemperatura.Visible = True
+            Case 32 'Máxima temperatura
                 frmMain.txtMaximaTemperatura.Text = CStr(tDatos(32))
-            End If
-            'Horas reset radio
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.txtHorasResetRadio.Visible = False
-                frmMain.lblHorasResetRadio.Visible = False
-                frmMain.lblHorasResetRadioh.Visible = False
-            Else
-                frmMain.txtHorasResetRadio.Visible = True
-                frmMain.lblHorasResetRadio.Visible = True
-                frmMain.lblHorasResetRadioh.Visible = True
+            Case 33 'Horas reset radio
                 frmMain.txtHorasResetRadio.Text = CStr(tDatos(33))
-            End If
-            'Funcionalidad 2º puerto
-            If CharAt(tTempString, 5) = "0" Then
-                frmMain.cboxFuncionalidad2puerto.Visible = False
-                frmMain.lblFuncionalidad2puerto.Visible = False
-            Else
-                frmMain.cboxFuncionalidad2puerto.Visible = True
-                frmMain.lblFuncionalidad2puerto.Visible = True
+            Case 34 'Funcionalidad 2º puerto
                 ' SelectedIndex comes straight from the byte, and the same byte then enables the
                 ' dependent controls. An index beyond the combo's items throws.
                 frmMain.cboxFuncionalidad2puerto.SelectedIndex = tDatos(34)
                 frmMain.HabilitarControlesSegunMTU_Conf2Puerto(tDatos(34))
-            End If
-            'Modo GPS
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.chkModGPS.Visible = False
-            Else
-                frmMain.chkModGPS.Visible = True
+            Case 35 'Modo GPS
                 If tDatos(35) = 1 Then
                     frmMain.chkModGPS.Checked = True
                 Else
                     frmMain.chkModGPS.Checked = False
                 End If
-            End If
-            'Tiempo on/off GPS.
-            If CharAt(tTempString, 3) = "0" Then
-                frmMain.txtTiempoOnGPS.Visible = False
-                frmMain.lblTiempoOnGPS.Visible = False
-                frmMain.lblminMaxonGPS.Visible = False
-            Else
-                frmMain.txtTiempoOnGPS.Visible = True
-                frmMain.lblTiempoOnGPS.Visible = True
-                frmMain.lblminMaxonGPS.Visible = True
+            Case 36 'Tiempo on/off GPS.
                 frmMain.txtTiempoOnGPS.Text = tDatos(36)
-            End If
-            'Tiempo GPS off
-            If CharAt(tTempString, 2) = "0" Then
-                frmMain.txtTiempoGPSoff.Visible = False
-                frmMain.lblTiempoGPSoff.Visible = False
-                frmMain.lblminMaxoffGPS.Visible = False
-            Else
-                frmMain.txtTiempoGPSoff.Visible = True
-                frmMain.lblTiempoGPSoff.Visible = True
-                frmMain.lblminMaxoffGPS.Visible = True
+            Case 37 'Tiempo GPS off
                 frmMain.txtTiempoGPSoff.Text = tDatos(37)
-            End If
-            'Radio Borneo
-            If CharAt(tTempString, 1) = "0" Then
-                frmMain.txtRadioBorneo.Visible = False
-                frmMain.lblRadioBorneo.Visible = False
-            Else
-                frmMain.txtRadioBorneo.Visible = True
-                frmMain.lblRadioBorneo.Visible = True
+            Case 38 'Radio Borneo
                 tentero = tDatos(38)
                 tent2 = tDatos(39)
                 frmMain.txtRadioBorneo.Text = CStr(tentero * 256 + tent2)
-            End If
-            'AByte5 BBits7
-            tTempString = IntegerToBinaryString(tConf(5))
-            'Mínima calidad GPS
-            If CharAt(tTempString, 7) = "0" Then
-                frmMain.txtMinimaCalidadGPS.Visible = False
-                frmMain.lblMinimaCalidadGPS.Visible = False
-            Else
-                frmMain.txtMinimaCalidadGPS.Visible = True
-                frmMain.lblMinimaCalidadGPS.Visible = True
+            Case 40 'Mínima calidad GPS
                 tTemp = ""
                 ' The value has one decimal place, so 45 shows as "4.5". A single digit is padded
                 ' first, so 7 shows as "0.7".
@@ -1460,23 +2017,9 @@ Module Mod_MTU300_Main
                 End If
                 tTemp = tTemp.Substring(0, tTemp.Length - 1) & "." & tTemp.Substring(tTemp.Length - 1)
                 frmMain.txtMinimaCalidadGPS.Text = tTemp
-            End If
-            'Mínimo número de satélites
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.txtMinSatelites.Visible = False
-                frmMain.lblMinSatelites.Visible = False
-            Else
-                frmMain.txtMinSatelites.Visible = True
-                frmMain.lblMinSatelites.Visible = True
+            Case 41 'Mínimo número de satélites
                 frmMain.txtMinSatelites.Text = tDatos(41)
-            End If
-            'Revoluciones por minuto
-            If CharAt(tTempString, 5) = "0" Then
-                frmMain.txtRPM.Visible = False
-                frmMain.lblRPM.Visible = False
-            Else
-                frmMain.txtRPM.Visible = True
-                frmMain.lblRPM.Visible = True
+            Case 42 'Revoluciones por minuto
                 ' The value has one decimal place and is padded when it has fewer than three
                 ' digits, so 125 shows as "12.5" and 5 shows as "000.5".
                 tTemp = CStr(tDatos(42))
@@ -1485,26 +2028,7 @@ Module Mod_MTU300_Main
                 End If
                 tTemp = tTemp.Substring(0, tTemp.Length - 1) & "." & tTemp.Substring(tTemp.Length - 1)
                 frmMain.txtRPM.Text = tTemp
-            End If
-            'Estado eslabón inicial
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.rbAbierto1.Visible = False
-                frmMain.rbCerrado1.Visible = False
-                frmMain.rbAbierto2.Visible = False
-                frmMain.rbCerrado2.Visible = False
-                frmMain.rbAbierto3.Visible = False
-                frmMain.rbCerrado3.Visible = False
-                frmMain.rbAbierto4.Visible = False
-                frmMain.rbCerrado4.Visible = False
-            Else
-                frmMain.rbAbierto1.Visible = True
-                frmMain.rbCerrado1.Visible = True
-                frmMain.rbAbierto2.Visible = True
-                frmMain.rbCerrado2.Visible = True
-                frmMain.rbAbierto3.Visible = True
-                frmMain.rbCerrado3.Visible = True
-                frmMain.rbAbierto4.Visible = True
-                frmMain.rbCerrado4.Visible = True
+            Case 43 'Estado eslabón inicial
                 Dim t_Estado As Integer = tDatos(43)
                 ' The text is padded to eight characters, so position 7 is always bit 0 (link 1),
                 ' position 6 is bit 1, and so on. Value 5 becomes "00000101", which means links 1
@@ -1541,350 +2065,83 @@ Module Mod_MTU300_Main
                     frmMain.rbCerrado4.Checked = True
                 End If
 
-            End If
-            'Parámetros de configuración:
-            'AByte6 BBits3
-            'Password
-            If CharAt(tTempString, 3) = "0" Then
-                frmMain.txtPassword.Visible = False
-                frmMain.lblPassword.Visible = False
-            Else
-                frmMain.txtPassword.Visible = True
-                frmMain.lblPassword.Visible = True
+            Case 44 'Password
                 tentero = tDatos(44)
                 tent2 = tDatos(45)
                 frmMain.txtPassword.Text = CStr(tentero * 256 + tent2)
-            End If
-            'Nivel potencia
-            If CharAt(tTempString, 1) = "0" Then
-                frmMain.cboxNivelPotencia.Visible = False
-                frmMain.lblNivelPotencia.Visible = False
-            Else
-                frmMain.cboxNivelPotencia.Visible = True
-                frmMain.lblNivelPotencia.Visible = True
+            Case 46 'Nivel potencia
                 frmMain.cboxNivelPotencia.SelectedIndex = tDatos(46)
-            End If
-            'Modo asociación
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.cboxModoAsociacion.Visible = False
-                frmMain.lblModoAsociacion.Visible = False
-            Else
-                frmMain.cboxModoAsociacion.Visible = True
-                frmMain.lblModoAsociacion.Visible = True
+            Case 47 'Modo asociación
                 frmMain.cboxModoAsociacion.SelectedIndex = tDatos(47)
-            End If
-            'Criterio asociación
-            'AByte7 BBits7
-            tTempString = IntegerToBinaryString(tConf(6))
-            If CharAt(tTempString, 7) = "0" Then
-                frmMain.cboxCriterioAsociacion.Visible = False
-                frmMain.lblCriterioAsociacion.Visible = False
-            Else
-                frmMain.cboxCriterioAsociacion.Visible = True
-                frmMain.lblCriterioAsociacion.Visible = True
+            Case 48 'Criterio asociación
                 frmMain.cboxCriterioAsociacion.SelectedIndex = tDatos(48)
-            End If
-            'Modo bajo consumo y Desvío horario
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.cboxModoBajoConsumo.Visible = False
-                frmMain.lblModoBajoConsumo.Visible = False
-            Else
-                frmMain.cboxModoBajoConsumo.Visible = True
-                frmMain.lblModoBajoConsumo.Visible = True
+            Case 49 'Modo bajo consumo y Desvío horario
                 frmMain.cboxModoBajoConsumo.SelectedIndex = tDatos(49)
-            End If
-            'Signo desvió
-            If CharAt(tTempString, 5) = "0" Then
-                frmMain.cboxSignoDesvio.Visible = False
-                frmMain.lblDesvioHorario.Visible = False
-                frmMain.lblDesvioHorariopuntos.Visible = False
-            Else
-                frmMain.cboxSignoDesvio.Visible = True
-                frmMain.lblDesvioHorario.Visible = True
-                frmMain.lblDesvioHorariopuntos.Visible = True
+            Case 50 'Signo desvió
                 frmMain.cboxSignoDesvio.SelectedIndex = tDatos(50)
-            End If
-            'Desvío Horas
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.txtDesvioHoras.Visible = False
-                frmMain.lblDesvioHorario.Visible = False
-                frmMain.lblDesvioHorariopuntos.Visible = False
-            Else
-                frmMain.txtDesvioHoras.Visible = True
-                frmMain.lblDesvioHorario.Visible = True
-                frmMain.lblDesvioHorariopuntos.Visible = True
+            Case 51 'Desvío Horas
                 frmMain.txtDesvioHoras.Text = tDatos(51)
-            End If
-            'Desvío minutos
-            If CharAt(tTempString, 3) = "0" Then
-                frmMain.txtDesvioMin.Visible = False
-                frmMain.lblDesvioHorario.Visible = False
-                frmMain.lblDesvioHorariopuntos.Visible = False
-            Else
-                frmMain.txtDesvioMin.Visible = True
-                frmMain.lblDesvioHorario.Visible = True
-                frmMain.lblDesvioHorariopuntos.Visible = True
+            Case 52 'Desvío minutos
                 frmMain.txtDesvioMin.Text = tDatos(52)
-            End If
-            'Mes adelanto de hora
-            If CharAt(tTempString, 2) = "0" Then
-                frmMain.cmbMesAdelantoHora.Visible = False
-                frmMain.lblMesAdelantoHora.Visible = False
-            Else
-                frmMain.cmbMesAdelantoHora.Visible = True
-                frmMain.lblMesAdelantoHora.Visible = True
+            Case 53 'Mes adelanto de hora
                 frmMain.cmbMesAdelantoHora.SelectedIndex = tDatos(53)
-            End If
-            'Mes atraso de hora
-            If CharAt(tTempString, 1) = "0" Then
-                frmMain.cmbMesAtrasoHora.Visible = False
-                frmMain.lblMesAtrasoHora.Visible = False
-            Else
-                frmMain.cmbMesAtrasoHora.Visible = True
-                frmMain.lblMesAtrasoHora.Visible = True
+            Case 54 'Mes atraso de hora
                 frmMain.cmbMesAtrasoHora.SelectedIndex = tDatos(54)
-            End If
-            'Ajuste corriente Baliza
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.txtAjusteCorrienteBaliza.Visible = False
-                frmMain.lblAjusteCorrienteBaliza.Visible = False
-            Else
-                frmMain.txtAjusteCorrienteBaliza.Visible = True
-                frmMain.lblAjusteCorrienteBaliza.Visible = True
+            Case 55 'Ajuste corriente Baliza
                 tentero = tDatos(55)
                 tent2 = tDatos(56)
                 frmMain.txtAjusteCorrienteBaliza.Text = CStr(tentero * 256 + tent2)
-            End If
-            'AByte 8 BBits7
-            tTempString = IntegerToBinaryString(tConf(7))
-            'Sincronismo
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.cboxSincronismo.Visible = False
-                frmMain.lblSincronismo.Visible = False
-            Else
-                frmMain.cboxSincronismo.Visible = True
-                frmMain.lblSincronismo.Visible = True
+            Case 57 'Sincronismo
                 frmMain.cboxSincronismo.SelectedIndex = tDatos(57)
-            End If
-            'Offset sincronismo
-            If CharAt(tTempString, 5) = "0" Then
-                frmMain.txtOffsetSincronismo.Visible = False
-                frmMain.lblOffsetSincronismo.Visible = False
-                frmMain.lblSoffsetSincronismo.Visible = False
-            Else
-                frmMain.txtOffsetSincronismo.Visible = True
-                frmMain.lblOffsetSincronismo.Visible = True
-                frmMain.lblSoffsetSincronismo.Visible = True
+            Case 58 'Offset sincronismo
                 frmMain.txtOffsetSincronismo.Text = tDatos(58)
-            End If
-            'Minutos interrogación
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.txtMinInterrogacion.Visible = False
-                frmMain.lblMinInterrogacion.Visible = False
-                frmMain.lblMinInterrogacionMin.Visible = False
-            Else
-                frmMain.txtMinInterrogacion.Visible = True
-                frmMain.lblMinInterrogacion.Visible = True
-                frmMain.lblMinInterrogacionMin.Visible = True
+            Case 59 'Minutos interrogación
                 frmMain.txtMinInterrogacion.Text = tDatos(59)
-            End If
-            'Baliza emergencia
-            If CharAt(tTempString, 3) = "0" Then
-                frmMain.cboxBalizaEmergencia.Visible = False
-                frmMain.lblBalizaEmergencia.Visible = False
-            Else
-                frmMain.cboxBalizaEmergencia.Visible = True
-                frmMain.lblBalizaEmergencia.Visible = True
+            Case 60 'Baliza emergencia
                 frmMain.cboxBalizaEmergencia.SelectedIndex = tDatos(60)
-            End If
-            'Minutos Interrogación NC
-            If CharAt(tTempString, 2) = "0" Then
-                frmMain.txtMinutosInterrogacionMFSINCLOC.Visible = False
-                frmMain.lblMinutosInterrogacionMFSINCLOC.Visible = False
-                frmMain.lblminInterrogacionMFSINCLOC.Visible = False
-            Else
-                frmMain.txtMinutosInterrogacionMFSINCLOC.Visible = True
-                frmMain.lblMinutosInterrogacionMFSINCLOC.Visible = True
-                frmMain.lblminInterrogacionMFSINCLOC.Visible = True
+            Case 61 'Minutos Interrogación NC
                 frmMain.txtMinutosInterrogacionMFSINCLOC.Text = tDatos(61)
-            End If
-            'Minutos Reset NC
-            If CharAt(tTempString, 1) = "0" Then
-                frmMain.txtMinutosResetMFSINCLOC.Visible = False
-                frmMain.lblMinutosResetMFSINCLOC.Visible = False
-                frmMain.lblminResetMFSINLOC.Visible = False
-            Else
-                frmMain.txtMinutosResetMFSINCLOC.Visible = True
-                frmMain.lblMinutosResetMFSINCLOC.Visible = True
-                frmMain.lblminResetMFSINLOC.Visible = True
+            Case 62 'Minutos Reset NC
                 frmMain.txtMinutosResetMFSINCLOC.Text = tDatos(62)
-            End If
-            'Fondo escala
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.cboxFondoEscala.Visible = False
-                frmMain.lblFondoEscala.Visible = False
-            Else
-                frmMain.cboxFondoEscala.Visible = True
-                frmMain.lblFondoEscala.Visible = True
+            Case 63 'Fondo escala
                 frmMain.cboxFondoEscala.SelectedIndex = tDatos(63)
-            End If
-            'AByte9 BBits7
-            tTempString = IntegerToBinaryString(tConf(8))
-            'Funcionalidad Externa
-            If CharAt(tTempString, 7) = "0" Then
-                frmMain.cboxFuncionalidadExterna.Visible = False
-                frmMain.lblFuncionalidadExterna.Visible = False
-            Else
-                frmMain.cboxFuncionalidadExterna.Visible = True
-                frmMain.lblFuncionalidadExterna.Visible = True
+            Case 64 'Funcionalidad Externa
                 frmMain.cboxFuncionalidadExterna.SelectedIndex = tDatos(64)
-            End If
-            'Tiempo activación Ext1
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.txtTmpActivacionExt1.Visible = False
-                frmMain.lblsegActivacionExt1.Visible = False
-                frmMain.lblTmpActivacionExt1.Visible = False
-                frmMain.txtTmpActivacionExt1.Text = ""
-            Else
-                frmMain.txtTmpActivacionExt1.Visible = True
-                frmMain.lblsegActivacionExt1.Visible = True
-                frmMain.lblTmpActivacionExt1.Visible = True
+            Case 65 'Tiempo activación Ext1
                 tentero = tDatos(65)
                 tent2 = tDatos(66)
                 frmMain.txtTmpActivacionExt1.Text = ConvertirEnteroDecimal(tentero * 256 + tent2, 3, 1)
-            End If
-            'Tiempo activación Ext2
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.txtTmpActivacionExt2.Visible = False
-                frmMain.lblsegActivacionExt2.Visible = False
-                frmMain.lblTmpActivacionExt2.Visible = False
-                frmMain.txtTmpActivacionExt2.Text = ""
-            Else
-                frmMain.txtTmpActivacionExt2.Visible = True
-                frmMain.lblsegActivacionExt2.Visible = True
-                frmMain.lblTmpActivacionExt2.Visible = True
+            Case 67 'Tiempo activación Ext2
                 tentero = tDatos(67)
                 tent2 = tDatos(68)
                 frmMain.txtTmpActivacionExt2.Text = ConvertirEnteroDecimal(tentero * 256 + tent2, 3, 1)
-            End If
-            'Tiempo activación Ext3
-            If CharAt(tTempString, 2) = "0" Then
-                frmMain.txtTmpActivacionExt3.Visible = False
-                frmMain.lblsegActivacionExt3.Visible = False
-                frmMain.lblTmpActivacionExt3.Visible = False
-                frmMain.txtTmpActivacionExt3.Text = ""
-            Else
-                frmMain.txtTmpActivacionExt3.Visible = True
-                frmMain.lblsegActivacionExt3.Visible = True
-                frmMain.lblTmpActivacionExt3.Visible = True
+            Case 69 'Tiempo activación Ext3
                 tentero = tDatos(69)
                 tent2 = tDatos(70)
                 frmMain.txtTmpActivacionExt3.Text = ConvertirEnteroDecimal(tentero * 256 + tent2, 3, 1)
-            End If
-            'Tiempo activación Ext4
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.txtTmpActivacionExt4.Visible = False
-                frmMain.lblsegActivacionExt4.Visible = False
-                frmMain.lblTmpActivacionExt4.Visible = False
-                frmMain.txtTmpActivacionExt4.Text = ""
-            Else
-                frmMain.txtTmpActivacionExt4.Visible = True
-                frmMain.lblsegActivacionExt4.Visible = True
-                frmMain.lblTmpActivacionExt4.Visible = True
+            Case 71 'Tiempo activación Ext4
                 tentero = tDatos(71)
                 tent2 = tDatos(72)
                 frmMain.txtTmpActivacionExt4.Text = ConvertirEnteroDecimal(tentero * 256 + tent2, 3, 1)
-            End If
-            'AByte10 BBits7
-            tTempString = IntegerToBinaryString(tConf(9))
-            'Máxima variación distancia
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.txtMaximaVariacionDistancia.Visible = False
-                frmMain.lblmMaximaVariacionDistancia.Visible = False
-                frmMain.lblMaximaVariacionDistancia.Visible = False
-            Else
-                frmMain.txtMaximaVariacionDistancia.Visible = True
-                frmMain.lblmMaximaVariacionDistancia.Visible = True
-                frmMain.lblMaximaVariacionDistancia.Visible = True
+            Case 73 'Máxima variación distancia
                 tentero = tDatos(73)
                 tent2 = tDatos(74)
                 frmMain.txtMaximaVariacionDistancia.Text = CStr(tentero * 256 + tent2)
-            End If
-            'Pasword para MTU200
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.txtPasswordMTU200.Visible = False
-                frmMain.lblPasswordMTU200.Visible = False
-            Else
-                frmMain.txtPasswordMTU200.Visible = True
-                frmMain.lblPasswordMTU200.Visible = True
+            Case 75 'Pasword para MTU200
                 ' Bytes 75 to 89 hold the length at 75 and the characters from 76, so 14
                 ' characters fill the block.
                 Dim longitud As Integer = tDatos(75)
                 frmMain.txtPasswordMTU200.Text = System.Text.Encoding.ASCII.GetString(ExtraerSubVector(tDatos, 76, longitud))
-            End If
-
-            '-MODO OPERIOR
-            'Reset sin registros
-            tTempString = IntegerToBinaryString(tConf(11))
-            ' Flag byte 10 covers data bytes 80 to 87, which are only password characters. The
-            ' next flag byte read is 11, for bytes 88 to 95, with byte 90 at position 5.
-            If CharAt(tTempString, 5) = "0" Then
-                frmMain.txtResetSinRegMTU200.Visible = False
-                frmMain.lblResetSinRegMTU200.Visible = False
-                frmMain.lblResetSinRegMTU200min.Visible = False
-            Else
-                frmMain.txtResetSinRegMTU200.Visible = True
-                frmMain.lblResetSinRegMTU200.Visible = True
-                frmMain.lblResetSinRegMTU200min.Visible = True
+            Case 90 'Reset sin registros
                 frmMain.txtResetSinRegMTU200.Text = tDatos(90)
-            End If
-            'Timeout
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.txtTimeoutMTU200.Visible = False
-                frmMain.lblTimeoutMTU200.Visible = False
-                frmMain.lblTimeoutMTU200min.Visible = False
-            Else
-                frmMain.txtTimeoutMTU200.Visible = True
-                frmMain.lblTimeoutMTU200.Visible = True
-                frmMain.lblTimeoutMTU200min.Visible = True
+            Case 91 'Timeout
                 frmMain.txtTimeoutMTU200.Text = tDatos(91)
-            End If
-            'Máx mensajes tiempo radio
-            If CharAt(tTempString, 3) = "0" Then
-                frmMain.txtMaxMensajesMTU200.Visible = False
-                frmMain.lblMaxMensajesMTU200.Visible = False
-            Else
-                frmMain.txtMaxMensajesMTU200.Visible = True
-                frmMain.lblMaxMensajesMTU200.Visible = True
+            Case 92 'Máx mensajes tiempo radio
                 frmMain.txtMaxMensajesMTU200.Text = tDatos(92)
-            End If
-            'Reset 
-            If CharAt(tTempString, 2) = "0" Then
-                frmMain.txtResetMTU200.Visible = False
-                frmMain.lblResetMTU200.Visible = False
-                frmMain.lblResetMTU200ms.Visible = False
-            Else
-                frmMain.txtResetMTU200.Visible = True
-                frmMain.lblResetMTU200.Visible = True
-                frmMain.lblResetMTU200ms.Visible = True
+            Case 93 'Reset
                 ' The Integer result is converted to text implicitly when it is assigned to Text.
                 frmMain.txtResetMTU200.Text = tDatos(93) * 256 + tDatos(94)
-            End If
-            'Estado inicial de las salidas
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.rbnAbiertoMTU200Salida1.Visible = False
-                frmMain.rbnCerradoMTU200Salida1.Visible = False
-                frmMain.rbnAbiertoMTU200Salida2.Visible = False
-                frmMain.rbnCerradoMTU200Salida2.Visible = False
-                frmMain.rbnAbiertoMTU200Salida3.Visible = False
-                frmMain.rbnCerradoMTU200Salida3.Visible = False
-            Else
-                frmMain.rbnAbiertoMTU200Salida1.Visible = True
-                frmMain.rbnCerradoMTU200Salida1.Visible = True
-                frmMain.rbnAbiertoMTU200Salida2.Visible = True
-                frmMain.rbnCerradoMTU200Salida2.Visible = True
-                frmMain.rbnAbiertoMTU200Salida3.Visible = True
-                frmMain.rbnCerradoMTU200Salida3.Visible = True
+            Case 95 'Estado inicial de las salidas
                 Dim t_Estado As Integer = tDatos(95)
                 Dim tCadena As String = IntegerToBinaryString(t_Estado)
                 If CharAt(tCadena, 7) = "0" Then
@@ -1908,79 +2165,17 @@ Module Mod_MTU300_Main
                     frmMain.rbnAbiertoMTU200Salida3.Checked = False
                     frmMain.rbnCerradoMTU200Salida3.Checked = True
                 End If
-            End If
-
-            'AByte 13 BBits 7
-            tTempString = IntegerToBinaryString(tConf(12))
-            'Activación tª salida 1
-            If CharAt(tTempString, 7) = "0" Then
-                frmMain.txtMTU200TmpSalida1.Text = ""
-                frmMain.txtMTU200TmpSalida1.Visible = False
-                frmMain.lblMTU200TmpSalida1.Visible = False
-                frmMain.lblMTU200TmpSalida1seg.Visible = False
-            Else
+            Case 96 'Activación tª salida 1
                 frmMain.txtMTU200TmpSalida1.Text = ConvertirEnteroDecimal(tDatos(96) * 256 + tDatos(97), 3, 1)
-                frmMain.txtMTU200TmpSalida1.Visible = True
-                frmMain.lblMTU200TmpSalida1.Visible = True
-                frmMain.lblMTU200TmpSalida1seg.Visible = True
-            End If
-            'Activación tª salida 2
-            If CharAt(tTempString, 5) = "0" Then
-                frmMain.txtMTU200TmpSalida2.Text = ""
-                frmMain.txtMTU200TmpSalida2.Visible = False
-                frmMain.lblMTU200TmpSalida2.Visible = False
-                frmMain.lblMTU200TmpSalida2seg.Visible = False
-            Else
-                frmMain.txtMTU200TmpSalida2.Visible = True
-                frmMain.lblMTU200TmpSalida2.Visible = True
-                frmMain.lblMTU200TmpSalida2seg.Visible = True
+            Case 98 'Activación tª salida 2
                 frmMain.txtMTU200TmpSalida2.Text = ConvertirEnteroDecimal(tDatos(98) * 256 + tDatos(99), 3, 1)
-            End If
-            'Activación tª salida 3
-            If CharAt(tTempString, 3) = "0" Then
-                frmMain.txtMTU200TmpSalida3.Visible = False
-                frmMain.lblMTU200TmpSalida3.Visible = False
-                frmMain.lblMTU200TmpSalida3seg.Visible = False
-                frmMain.txtMTU200TmpSalida3.Text = ""
-            Else
-                frmMain.txtMTU200TmpSalida3.Visible = True
-                frmMain.lblMTU200TmpSalida3.Visible = True
-                frmMain.lblMTU200TmpSalida3seg.Visible = True
+            Case 100 'Activación tª salida 3
                 frmMain.txtMTU200TmpSalida3.Text = ConvertirEnteroDecimal(tDatos(100) * 256 + tDatos(101), 3, 1)
-            End If
-
-            'Tiempo radio"modem" activo por desincronización
-            If CharAt(tTempString, 1) = "0" Then
-                frmMain.lblTmpRadioModemActivoDesincronización.Visible = False
-                frmMain.lblTmpRadioModemActivoDesincronizaciónMin.Visible = False
-                frmMain.txtTmpRadioModemActivoDesincronización.Visible = False
-                frmMain.txtTmpRadioModemActivoDesincronización.Text = ""
-            Else
-                frmMain.lblTmpRadioModemActivoDesincronización.Visible = True
-                frmMain.lblTmpRadioModemActivoDesincronizaciónMin.Visible = True
-                frmMain.txtTmpRadioModemActivoDesincronización.Visible = True
+            Case 102 'Tiempo radio"modem" activo por desincronización
                 frmMain.txtTmpRadioModemActivoDesincronización.Text = tDatos(102)
-            End If
-            'Porcentaje radio-modem activo desincronización
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.txtPorcentajeRadioModenActivoDesincr.Visible = False
-                frmMain.lblPorcentajeRadioModenActivoDesincrMin.Visible = False
-                frmMain.txtPorcentajeRadioModenActivoDesincr.Text = ""
-            Else
-                frmMain.txtPorcentajeRadioModenActivoDesincr.Visible = True
-                frmMain.lblPorcentajeRadioModenActivoDesincrMin.Visible = True
+            Case 103 'Porcentaje radio-modem activo desincronización
                 frmMain.txtPorcentajeRadioModenActivoDesincr.Text = tDatos(103)
-            End If
-
-            'AByte 14 BBITS7
-            tTempString = IntegerToBinaryString(tConf(13))
-            'Potencia radiocraft
-            If CharAt(tTempString, 7) = "0" Then
-                frmMain.cboxPotenciaRadiocraft.Visible = False
-                frmMain.lblPotenciaRadiocraft.Visible = False
-            Else
-                frmMain.cboxPotenciaRadiocraft.Visible = True
-                frmMain.lblPotenciaRadiocraft.Visible = True
+            Case 104 'Potencia radiocraft
                 ' The power is stored as combo index + 1, so 0 means no selection and leaves the
                 ' combo blank. The writer adds the 1 back.
                 If tDatos(104) > 0 Then
@@ -1989,71 +2184,17 @@ Module Mod_MTU300_Main
                     frmMain.cboxPotenciaRadiocraft.Text = ""
                 End If
                 '"0"=5W /"1"=30W
-            End If
-            'Segundos radiocraft ON
-            If CharAt(tTempString, 6) = "0" Then
-                frmMain.txtSegundosRadiocraftON.Visible = False
-                frmMain.lblSegundosRadiocraftON.Visible = False
-                frmMain.lblSegundosRadiocraftONseg.Visible = False
-            Else
-                frmMain.txtSegundosRadiocraftON.Visible = True
-                frmMain.lblSegundosRadiocraftON.Visible = True
-                frmMain.lblSegundosRadiocraftONseg.Visible = True
+            Case 105 'Segundos radiocraft ON
                 frmMain.txtSegundosRadiocraftON.Text = tDatos(105)
-            End If
-            'Segundos radiocraft OFF
-            If CharAt(tTempString, 5) = "0" Then
-                frmMain.txtSegundosRadiocraftOFF.Visible = False
-                frmMain.lblSegundosRadiocraftOFF.Visible = False
-                frmMain.lblSegundosRadiocraftOFFseg.Visible = False
-            Else
-                frmMain.txtSegundosRadiocraftOFF.Visible = True
-                frmMain.lblSegundosRadiocraftOFF.Visible = True
-                frmMain.lblSegundosRadiocraftOFFseg.Visible = True
+            Case 106 'Segundos radiocraft OFF
                 frmMain.txtSegundosRadiocraftOFF.Text = tDatos(106)
-            End If
-            'Tiempo Iridium On
-            If CharAt(tTempString, 4) = "0" Then
-                frmMain.txtTiempoIridiumOn.Visible = False
-                frmMain.lblTiempoIridiumOn.Visible = False
-                frmMain.lblTiempoIridiumOnMin.Visible = False
-            Else
-                frmMain.txtTiempoIridiumOn.Visible = True
-                frmMain.lblTiempoIridiumOn.Visible = True
-                frmMain.lblTiempoIridiumOnMin.Visible = True
+            Case 107 'Tiempo Iridium On
                 frmMain.txtTiempoIridiumOn.Text = tDatos(107)
-            End If
-            'Tiempo Iridium Off
-            If CharAt(tTempString, 3) = "0" Then
-                frmMain.txtTiempoIridiumOff.Visible = False
-                frmMain.lblTiempoIridiumOff.Visible = False
-                frmMain.lblTiempoIridiumOffMin.Visible = False
-            Else
-                frmMain.txtTiempoIridiumOff.Visible = True
-                frmMain.lblTiempoIridiumOff.Visible = True
-                frmMain.lblTiempoIridiumOffMin.Visible = True
+            Case 108 'Tiempo Iridium Off
                 frmMain.txtTiempoIridiumOff.Text = tDatos(108)
-            End If
-            'Tipo dispositivo
-            If CharAt(tTempString, 2) = "0" Then
-                frmMain.cmbTipoDispositivoRadiocraft.Visible = False
-                frmMain.lblTipoDispositivoRadiocraft.Visible = False
-            Else
-                frmMain.cmbTipoDispositivoRadiocraft.Visible = True
-                frmMain.lblTipoDispositivoRadiocraft.Visible = True
+            Case 109 'Tipo dispositivo
                 frmMain.cmbTipoDispositivoRadiocraft.SelectedIndex = tDatos(109)
-            End If
-            'Tipo externa
-            If CharAt(tTempString, 1) = "0" Then
-                frmMain.cmbTipoExterna1.Visible = False
-                frmMain.cmbTipoExterna2.Visible = False
-                frmMain.cmbTipoExterna3.Visible = False
-                frmMain.cmbTipoExterna4.Visible = False
-            Else
-                frmMain.cmbTipoExterna1.Visible = True
-                frmMain.cmbTipoExterna2.Visible = True
-                frmMain.cmbTipoExterna3.Visible = True
-                frmMain.cmbTipoExterna4.Visible = True
+            Case 110 'Tipo externa
                 Dim tdato As Integer = tDatos(110)
                 Dim tstring As String = IntegerToBinaryString(tdato)
                 ' Each external type is one bit of byte 110, with bit 0 for combo 1. The "0" or
@@ -2063,31 +2204,11 @@ Module Mod_MTU300_Main
                 frmMain.cmbTipoExterna2.SelectedIndex = CharAt(tstring, 6)
                 frmMain.cmbTipoExterna3.SelectedIndex = CharAt(tstring, 5)
                 frmMain.cmbTipoExterna4.SelectedIndex = CharAt(tstring, 4)
-            End If
-            'Frecuencia de Radiocraft
-            If CharAt(tTempString, 0) = "0" Then
-                frmMain.cmbFrecuenciaRadiocraft.Visible = False
-                frmMain.lblFrecuenciaRadiocraft.Visible = False
-            Else
-                frmMain.cmbFrecuenciaRadiocraft.Visible = True
-                frmMain.lblFrecuenciaRadiocraft.Visible = True
+            Case 111 'Frecuencia de Radiocraft
                 frmMain.cmbFrecuenciaRadiocraft.SelectedIndex = tDatos(111)
-            End If
-
-            'AByte 15 BBits7
-            tTempString = IntegerToBinaryString(tConf(14))
-            'Tipo SBD
-            If CharAt(tTempString, 7) = "0" Then
-                frmMain.lblTipoSBD.Visible = False
-                frmMain.cmbTipoSBD.Visible = False
-            Else
-                frmMain.cmbTipoSBD.Visible = True
-                frmMain.lblTipoSBD.Visible = True
+            Case 112 'Tipo SBD
                 frmMain.cmbTipoSBD.SelectedIndex = tDatos(112)
-            End If
-        Catch ex As Exception
-            MsgBox("2229 Error: " & ex.Message, MsgBoxStyle.Critical)
-        End Try
+        End Select
     End Sub
 
     ''' <summary>
