@@ -17,4 +17,11 @@ Public Class ArranqueTests
         PuertoConectado = conectado
     End Sub
 
+    <Fact>
+    Public Sub AcercaDeMuestraLaVersion()
+        Dim textos = Programa.Ejecutar(Sub() Programa.Form.AcercadeToolStripMenuItem.PerformClick())
+        Assert.Single(textos)
+        Assert.Contains("Versión " & mvarVersion, textos(0))
+    End Sub
+
 End Class

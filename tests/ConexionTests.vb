@@ -121,4 +121,54 @@ Public Class ConexionTests
         Assert.Equal(ConChecksum(sinSuma), convertida(0))
     End Sub
 
+    <Fact>
+    Public Sub ElLogSeGuardaEnFicheroSeExportaYSeLimpia()
+        Dim f As frmMain = Programa.Form
+        Dim registro As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".log")
+        Dim documento As String = IO.Path.ChangeExtension(registro, ".doc")
+        Programa.ModoSuperusuario()
+        Try
+            Programa.Ejecutar(Sub()
+                                  f.chkActivarLog.Checked = True
+                                  f.chkModoHyperterminal.Checked = False
+                                  f.chkModoVerbose.Checked = False
+                                  f.chkIncluirFechayHoraLog.Checked = True
+                                  f.chkAlmacenarEnFichero.Checked = True
+                              End Sub, registro)
+            Programa.Ejecutar(Sub()
+                                  f.Logear("", "mensaje uno", Color.Black)
+                                  f.Logear("detalle sin texto", "", Color.Black)
+                                  f.chkAlmacenarEnFichero.Checked = False
+                                  f.Logear("", "mensaje dos", Color.Black)
+                              End Sub)
+            Dim guardado As String = IO.File.ReadAllText(registro)
+            Assert.Matches("^\d\d/\d\d/\d{4} \d\d:\d\d:\d\d mensaje uno", guardado)
+            Assert.DoesNotContain("detalle sin texto", guardado)
+            Assert.DoesNotContain("mensaje dos", guardado)
+
+            Programa.Ejecutar(Sub() Programa.Pulsar(f.btnExportarLogADoc), documento)
+            Assert.Contains("mensaje dos", IO.File.ReadAllText(documento))
+
+            Programa.Ejecutar(Sub()
+                                  f.chkIncluirFechayHoraLog.Checked = False
+                                  Programa.Pulsar(f.btnLimpiarLog)
+                              End Sub)
+            Assert.Equal("", Programa.Leer(Function() f.rtxtLog.Text))
+        Finally
+            IO.File.Delete(registro)
+            IO.File.Delete(documento)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElBotonDeCierreDeLaBarraDeProgresoLaOcultaYAbortaElProceso()
+        Programa.Ejecutar(Sub()
+                              MostrarBarraProgreso(True)
+                              Programa.Pulsar(Programa.Form.btnCerrarBarraProgreso)
+                          End Sub)
+        Assert.False(Programa.Leer(Function() Programa.Form.pnlBarraProgreso.Visible))
+        Assert.True(CBool(Programa.Leer(Function() mvarAbortarProcesoActualBP)))
+        Assert.True(Programa.Leer(Function() Programa.Form.tabCoordinador.Enabled))
+    End Sub
+
 End Class
