@@ -16,6 +16,15 @@ Public NotInheritable Class Programa
 
     Private Shared mForm As frmMain
 
+    Shared Sub New()
+        ' Each run starts from the default settings (all tabs shown, no favourite IPs).
+        Dim ajustes As Global.Transceiver.My.MySettings = Global.Transceiver.My.MySettings.Default
+        For Each p As System.Configuration.SettingsProperty In ajustes.Properties
+            ajustes(p.Name) = If(p.PropertyType Is GetType(Boolean), CObj(True), CObj(""))
+        Next
+        ajustes.Save()
+    End Sub
+
     ''' <summary>The program shared by the tests, started once.</summary>
     Public Shared ReadOnly Property Form As frmMain
         Get
