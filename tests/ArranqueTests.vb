@@ -12,8 +12,22 @@ Public Class ArranqueTests
         Assert.Equal(12, nombres.Length)
         Assert.Equal("Coordinador", nombres.First)
         Assert.Equal("Estado MMB01", nombres.Last)
+
+        ' Connected when closed: closing disconnects.
+        Dim escucha As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        escucha.Start()
+        Dim puerto As Integer = CType(escucha.LocalEndpoint, Net.IPEndPoint).Port
+        Programa.EjecutarEn(f, Sub()
+                                   f.cboxListaIPsFavoritas.Text = "127.0.0.1"
+                                   f.nudConexionPuerto.Value = puerto
+                                   Programa.Pulsar(f.btnConectar)
+                               End Sub)
+        Dim cliente As Net.Sockets.TcpClient = escucha.AcceptTcpClient()
+        cliente.ReceiveTimeout = 10000
         f.Invoke(Sub() f.Close())
         Assert.True(Programa.Hilos(f).Join(30000))
+        Assert.Equal(0, cliente.GetStream.Read(New Byte(9) {}, 0, 10))
+        escucha.Stop()
         PuertoConectado = conectado
     End Sub
 
