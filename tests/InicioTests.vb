@@ -51,6 +51,7 @@ Public Class InicioTests
             Assert.Equal("Configuración general", CStr(f.Invoke(Function() f.cmbVistaGeneral.Items(0))))
         Finally
             f.Invoke(Sub() f.Close())
+            Programa.Hilos(f).Join(30000)
             File.Delete(prueba)
         End Try
     End Sub
@@ -72,6 +73,7 @@ Public Class InicioTests
             Assert.Contains("127.0.0.2", CType(otro.Invoke(Function() otro.cboxListaIPsFavoritas.Items.Cast(Of String).ToArray), String()))
         Finally
             otro.Invoke(Sub() otro.Close())
+            Programa.Hilos(otro).Join(30000)
             PuertoConectado = conectado
         End Try
 
