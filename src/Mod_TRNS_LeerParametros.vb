@@ -1255,6 +1255,9 @@ Module Mod_TRNS_LeerParametros
         Dim vectorSolicitudes(0 To 0) As String
 
         Try
+            'Todos los parametros visibles antes de procesar la trama de parametros visibles
+            HacerVisiblesParametros_TRNS(True)
+
             nSolicitudes = 0
 
             'Tramas de lectura de eeprom
@@ -1855,10 +1858,10 @@ Module Mod_TRNS_LeerParametros
                 'tipo GPRS
                 If CharAt(monitor, 3) = "0" Then
                     frmMain.cmbtrnsTipoGPRS.Visible = False
-                    frmMain.lbltrnsModoConexionGPRS.Visible = False
+                    frmMain.lbltrnsTipoGPRS.Visible = False
                 Else
                     frmMain.cmbtrnsTipoGPRS.Visible = True
-                    frmMain.lbltrnsModoConexionGPRS.Visible = True
+                    frmMain.lbltrnsTipoGPRS.Visible = True
                 End If
                 'Puerto GPRS
                 If CharAt(monitor, 2) = "0" Then
@@ -1871,8 +1874,6 @@ Module Mod_TRNS_LeerParametros
 
                 'modo GPRS
                 If CharAt(monitor, 0) = "0" Then
-                    ' lbltrnsModoConexionGPRS is set by both character 3 and character 0 of field
-                    ' 28. Its final state follows character 0, because that check runs last.
                     frmMain.cmbtrnsModoGPRS.Visible = False
                     frmMain.lbltrnsModoConexionGPRS.Visible = False
                 Else
