@@ -120,8 +120,8 @@ Module Mod_ActualizarFirmware
                     ' On the first line nothing goes out, because the buffer is empty and
                     ' TrasmitirBufferFirmware ignores an empty buffer.
                     If Dir_Anterior <> tmp_linea_direccion Then 'Las direcciones de memoria no son correlativas y hay que transmitir los datos y empezar a concatenar en el buffer
-                        ' Dir_Anterior is still the start address of the line the buffered bytes
-                        ' came from.
+                        ' Dir_Anterior is the address of the first buffered byte: the start of the
+                        ' line they came from, or the byte after a 48-byte frame already sent.
                         TrasmitirBufferFirmware(Dir_Anterior, buffer_salida, Num_bytes_buffer)
                         buffer_salida = ""
                         Num_bytes_buffer = 0
@@ -139,7 +139,11 @@ Module Mod_ActualizarFirmware
                         If Num_bytes_buffer < 6 * 8 Then
                             buffer_salida = buffer_salida & "," & dato_entero
                         Else
+                            buffer_salida = buffer_salida & "," & dato_entero
                             TrasmitirBufferFirmware(tmp_linea_direccion, buffer_salida, Num_bytes_buffer)
+                            ' El resto de la línea sigue en la dirección siguiente a la trama enviada.
+                            tmp_linea_direccion = tmp_linea_direccion + Num_bytes_buffer
+                            Dir_Anterior = tmp_linea_direccion
                             buffer_salida = ""
                             Num_bytes_buffer = 0
                         End If
