@@ -554,13 +554,14 @@ Module Mod_MTU300_Main
                     Dim auxVectorTrama() As String = LastTramaConfAutoprogramacion.Split(",")
                     'Si sale bien, seguimos, si no, reintentamos.
                     If CInt(auxVectorTrama(4)) = 0 Then
-                        ' Field 4 equal to 0 means accepted. Only this branch clears the stored
-                        ' reply.
+                        ' Field 4 equal to 0 means accepted. Both branches clear the stored
+                        ' reply, so an error is shown once per reply and the wait goes on.
                         MsgBox("Cambio a modo autoprogramación (Actualización firmware): OK (0)", MsgBoxStyle.Information, "Operación realizada con éxito")
                         LastTramaConfAutoprogramacion = ""
                         Return True
                     Else
                         MsgBox("Respuesta modo autoprogramación: Error de checksum(1)" & vbNewLine & "Reintentando...", MsgBoxStyle.Critical, "Error de actualización")
+                        LastTramaConfAutoprogramacion = ""
                         Return False
                     End If
                 Case "12" 'ESTADO BALIZA MEMORIA
