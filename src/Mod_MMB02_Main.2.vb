@@ -74,7 +74,7 @@ Partial Module Mod_MMB02_Main
                             If CharAt(valor, 4) = "0" Then .cmbmmbModoAsociacion.Visible = False : .lblmmbModoAsociacion.Visible = False Else .cmbmmbModoAsociacion.Visible = True : .lblmmbModoAsociacion.Visible = True
                             If CharAt(valor, 3) = "0" Then .cmbmmbCriterioAsociacion.Visible = False : .lblmmbCriterioAsociacion.Visible = False Else .cmbmmbCriterioAsociacion.Visible = True : .lblmmbCriterioAsociacion.Visible = True
                             If CharAt(valor, 2) = "0" Then .cmbmmbModoBajoConsumo.Visible = False : .lblmmbModoBajoConsumo.Visible = False Else .cmbmmbModoBajoConsumo.Visible = True : .lblmmbModoBajoConsumo.Visible = True
-                            If CharAt(valor, 1) = "0" Then .nudmmbLongitudSuperframe.Visible = False : .lblmmbLongitudSuperframe.Visible = False Else .nudmmbLongitudSuperframe.Visible = False : .lblmmbLongitudSuperframe.Visible = False
+                            If CharAt(valor, 1) = "0" Then .nudmmbLongitudSuperframe.Visible = False : .lblmmbLongitudSuperframe.Visible = False Else .nudmmbLongitudSuperframe.Visible = True : .lblmmbLongitudSuperframe.Visible = True
                             ' The value box, its caption and its "Horas" unit label share one bit,
                             ' so they always appear or disappear together.
                             If CharAt(valor, 0) = "0" Then .nudmmbResetRadio.Visible = False : .lblmmbResetRadioHoras.Visible = False : .lblmmbResetRadio.Visible = False Else .nudmmbResetRadio.Visible = True : .lblmmbResetRadioHoras.Visible = True : .lblmmbResetRadio.Visible = True
@@ -296,9 +296,9 @@ Partial Module Mod_MMB02_Main
                             valor = Convert.ToString(CInt(tramaP(9)), 2).PadLeft(8, "0")
                             If CharAt(valor, 6) = "0" Then .txtmmbTmpSal7.Visible = False : .lblmmbTmpSal7.Visible = False : .lblmmbTmpSal7Seg.Visible = False Else .txtmmbTmpSal7.Visible = True : .lblmmbTmpSal7.Visible = True : .lblmmbTmpSal7Seg.Visible = True
                             If CharAt(valor, 5) = "0" Then .cmbmmbConfSalida8.Visible = False : .lblmmbConfSalida8.Visible = False Else .cmbmmbConfSalida8.Visible = True : .lblmmbConfSalida8.Visible = True
-                            If CharAt(valor, 4) = "0" Then .txtmmbTmpSal8.Visible = False : .lblmmbConfSalida8.Visible = False Else .txtmmbTmpSal8.Visible = True : .lblmmbConfSalida8.Visible = True
-                            If CharAt(valor, 2) = "0" Then .cmbmmbConfSalida9.Visible = False : .lblmmbConfSalida9.Visible = False Else .cmbmmbConfSalida9.Visible = True : .lblmmbConfSalida9.Visible = True
-                            If CharAt(valor, 1) = "0" Then .txtmmbTmpSal9.Visible = False : .lblmmbConfSalida9.Visible = False Else .txtmmbTmpSal9.Visible = True : .lblmmbConfSalida9.Visible = True
+                            If CharAt(valor, 4) = "0" Then .txtmmbTmpSal8.Visible = False : .lblmmbTmpSal8.Visible = False : .lblmmbTmpSal8Seg.Visible = False Else .txtmmbTmpSal8.Visible = True : .lblmmbTmpSal8.Visible = True : .lblmmbTmpSal8Seg.Visible = True
+                            If CharAt(valor, 2) = "0" Then .cmbmmbConfSalida9.Visible = False : .Label365.Visible = False Else .cmbmmbConfSalida9.Visible = True : .Label365.Visible = True
+                            If CharAt(valor, 1) = "0" Then .txtmmbTmpSal9.Visible = False : .lblmmbTmpSal9.Visible = False : .lblmmbTmpSal9Seg.Visible = False Else .txtmmbTmpSal9.Visible = True : .lblmmbTmpSal9.Visible = True : .lblmmbTmpSal9Seg.Visible = True
                         End If
 
                         If tramaP(10).Length > 0 Then 'hay cambios
