@@ -251,11 +251,6 @@ Partial Module Mod_MMB02_Main
                     ' The Decimal from the spinner becomes text; for example, a value of 3 gives
                     ' "3".
                     mIdConfig = frmMain.nudmmbNumDispositivoRed.Value
-                    ' Clearing the tab also wipes the ID and device number, so they are saved
-                    ' first and written back afterwards.
-                    Borrar_Formulario(frmMain.tabMMB02)
-                    frmMain.txtmmbIDFaro.Text = mID
-                    frmMain.nudmmbNumDispositivoRed.Value = mIdConfig
                 End If
             End If
 
