@@ -41,6 +41,9 @@ Partial Module ModComun
                 frmMain.lblmmbConfSalida9.SelectedIndex = 0
             ElseIf TabEntrada.Name = frmMain.tabEstadoMMB02.Name Then
                 frmMain.pboxmmbEstadoComunicaciones.Image = frmMain.picDesactivado.Image
+                ' Las tablas de los mensajes AIS se escriben por índice: recuperan sus filas.
+                frmMain.dgvmmbEstadoMensaje6.Rows.Add(18)
+                frmMain.dgvmmbEstadoMensaje8.Rows.Add(39)
             End If
 
         Catch ex As Exception
