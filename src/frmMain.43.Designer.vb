@@ -1,0 +1,66 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents colMMBNum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBNombre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBFechaHora As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBEstadoComunicacion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBLatLong As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBNumSat As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBQGPS As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBDistancia As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBAlarma1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma2 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma3 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma4 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma5 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma6 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma7 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma8 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma9 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma10 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma11 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma12 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma13 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma14 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma15 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma16 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma17 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma18 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma19 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma20 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma21 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma22 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma23 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma24 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma25 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma26 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma27 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma28 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBAlarma29 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida2 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida3 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida4 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida5 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida6 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida7 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida8 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalida9 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBSalidaPotencia As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBEstadoNoche As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents colMMBTension As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBAnal1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBAnal2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBAnal3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBAnal4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBAnal5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBAnal6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBSensorPotencia As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBCorrienteBaliza As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBCPanSolInst As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBCPanSolAcum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBTemp As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colMMBRPM As System.Windows.Forms.DataGridViewTextBoxColumn
+
+End Class
