@@ -62,6 +62,7 @@ Partial Class frmMain
         Me.tabMMB02_LAN.Controls.Add(Me.lblmmbLanFrecuenciaMensajesm)
         Me.tabMMB02_LAN.Controls.Add(Me.lblmmbLanFrecuenciaMensajes)
         Me.tabMMB02_LAN.Controls.Add(Me.GroupBox67)
+        Me.tabMMB02_LAN.Enabled = False
         Me.tabMMB02_LAN.Location = New System.Drawing.Point(4, 22)
         Me.tabMMB02_LAN.Name = "tabMMB02_LAN"
         Me.tabMMB02_LAN.Padding = New System.Windows.Forms.Padding(3)
