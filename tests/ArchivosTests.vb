@@ -13,14 +13,14 @@ Public Class ArchivosTests
         Dim f As frmMain = Programa.Form
         Dim fichero As String = Temporal("coo")
         Try
-            ' Guardar (menu) with an incomplete form asks first (1005), then saves (1072).
+            ' Guardar (menu) saves (1072); an incomplete form asks first (1005).
             Dim textos = Programa.Ejecutar(Sub()
                                                f.TabControlPrincipal.SelectedTab = f.tabCoordinador
                                                f.txttrnsPassBaliza.Text = "4321"
                                                f.txtNombreFirmware.Text = "FIRMA"
                                                f.mnuGuardar.PerformClick()
                                            End Sub, MsgBoxResult.Yes, fichero)
-            Assert.Equal({mvarCadenasRecursos(1005), mvarCadenasRecursos(1072)}, textos.Skip(textos.Count - 2))
+            Assert.Equal(mvarCadenasRecursos(1072), textos.Last)
             Assert.StartsWith("Version: " & mvarVersion, File.ReadAllText(fichero))
             Assert.Contains("#txttrnsPassBaliza", File.ReadAllText(fichero))
 

@@ -6,7 +6,6 @@ Public Class ArranqueTests
 
     <Fact>
     Public Sub ElProgramaArrancaConSusDocePestanyasYSeCierraLimpio()
-        Dim conectado As Boolean = PuertoConectado
         Dim f As frmMain = Programa.Arrancar()
         Dim nombres As String() = CType(f.Invoke(Function() f.TabControlPrincipal.TabPages.Cast(Of TabPage).Select(Function(t) t.Text.Trim).ToArray), String())
         Assert.Equal(12, nombres.Length)
@@ -18,17 +17,19 @@ Public Class ArranqueTests
         escucha.Start()
         Dim puerto As Integer = CType(escucha.LocalEndpoint, Net.IPEndPoint).Port
         Programa.EjecutarEn(f, Sub()
+                                   ' The connection state is one global of the program, which the shared instance may have set.
+                                   PuertoConectado = False
                                    f.cboxListaIPsFavoritas.Text = "127.0.0.1"
                                    f.nudConexionPuerto.Value = puerto
                                    Programa.Pulsar(f.btnConectar)
                                End Sub)
-        Dim cliente As Net.Sockets.TcpClient = escucha.AcceptTcpClient()
+        Dim aceptar = escucha.AcceptTcpClientAsync()
+        Assert.True(aceptar.Wait(10000))
+        Dim cliente As Net.Sockets.TcpClient = aceptar.Result
         cliente.ReceiveTimeout = 10000
-        f.Invoke(Sub() f.Close())
-        Assert.True(Programa.Hilos(f).Join(30000))
+        Assert.True(Programa.Cerrar(f))
         Assert.Equal(0, cliente.GetStream.Read(New Byte(9) {}, 0, 10))
         escucha.Stop()
-        PuertoConectado = conectado
     End Sub
 
     <Fact>

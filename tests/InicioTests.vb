@@ -50,8 +50,7 @@ Public Class InicioTests
             Programa.EjecutarEn(f, Sub() items.Single(Function(i) i.Text = "Español").PerformClick())
             Assert.Equal("Configuración general", CStr(f.Invoke(Function() f.cmbVistaGeneral.Items(0))))
         Finally
-            f.Invoke(Sub() f.Close())
-            Programa.Hilos(f).Join(30000)
+            Programa.Cerrar(f)
             File.Delete(prueba)
         End Try
     End Sub
@@ -59,33 +58,35 @@ Public Class InicioTests
     <Fact>
     Public Sub ElMenuVerYLasIPsFavoritasSeConservanAlReiniciar()
         Dim f As frmMain = Programa.Form
-        Dim conectado As Boolean = PuertoConectado
-        Programa.Ejecutar(Sub()
-                              f.mnuVerEstadoER.PerformClick()
-                              f.cboxListaIPsFavoritas.Text = "127.0.0.2"
-                              Programa.Pulsar(f.btnAnyadirIPFavorita)
-                          End Sub)
-        Global.Transceiver.My.MySettings.Default.Reload()
-        Dim otro As frmMain = Programa.Arrancar()
+        Dim ajustes As Global.Transceiver.My.MySettings = Global.Transceiver.My.MySettings.Default
         Try
-            Assert.DoesNotContain("tabEstadoER", Pestanyas(otro))
-            Assert.False(CBool(otro.Invoke(Function() otro.mnuVerEstadoER.Checked)))
-            Assert.Contains("127.0.0.2", CType(otro.Invoke(Function() otro.cboxListaIPsFavoritas.Items.Cast(Of String).ToArray), String()))
+            Programa.Ejecutar(Sub()
+                                  f.mnuVerEstadoER.PerformClick()
+                                  f.cboxListaIPsFavoritas.Text = "127.0.0.2"
+                                  Programa.Pulsar(f.btnAnyadirIPFavorita)
+                              End Sub)
+            ajustes.Reload()
+            Assert.False(ajustes.VerEstadoER)
+            Assert.Contains("127.0.0.2", ajustes.IPsFavoritas)
+            Dim otro As frmMain = Programa.Arrancar()
+            Try
+                Assert.DoesNotContain("tabEstadoER", Pestanyas(otro))
+                Assert.False(CBool(otro.Invoke(Function() otro.mnuVerEstadoER.Checked)))
+                Assert.Contains("127.0.0.2", CType(otro.Invoke(Function() otro.cboxListaIPsFavoritas.Items.Cast(Of String).ToArray), String()))
+            Finally
+                Programa.Cerrar(otro)
+            End Try
         Finally
-            otro.Invoke(Sub() otro.Close())
-            Programa.Hilos(otro).Join(30000)
-            PuertoConectado = conectado
+            Programa.Ejecutar(Sub()
+                                  If Not f.mnuVerEstadoER.Checked Then f.mnuVerEstadoER.PerformClick()
+                                  f.cboxListaIPsFavoritas.Text = "127.0.0.2"
+                                  Programa.Pulsar(f.btnEliminarIPFavorita)
+                              End Sub)
         End Try
-
-        Programa.Ejecutar(Sub()
-                              f.mnuVerEstadoER.PerformClick()
-                              f.cboxListaIPsFavoritas.Text = "127.0.0.2"
-                              Programa.Pulsar(f.btnEliminarIPFavorita)
-                          End Sub)
         Assert.Contains("tabEstadoER", Pestanyas(f))
-        Global.Transceiver.My.MySettings.Default.Reload()
-        Assert.DoesNotContain("127.0.0.2", Global.Transceiver.My.MySettings.Default.IPsFavoritas)
-        Assert.True(Global.Transceiver.My.MySettings.Default.VerEstadoER)
+        ajustes.Reload()
+        Assert.DoesNotContain("127.0.0.2", ajustes.IPsFavoritas)
+        Assert.True(ajustes.VerEstadoER)
     End Sub
 
     <Fact>

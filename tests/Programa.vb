@@ -63,8 +63,21 @@ Public NotInheritable Class Programa
     Public Shared ReadOnly Hilos As New Dictionary(Of Form, Thread)
 
     ''' <summary>
-    ''' Runs the action on the program's thread. Each dialog it opens is answered in turn with
-    ''' the next of the answers when it fits (a MsgBoxResult for a message box; a String, or
+    ''' Closes an instance started with Arrancar and waits for its thread to end (it saves the
+    ''' settings on exit). Closing disconnects, and the connection state is the program's one
+    ''' global: the shared instance's is put back.
+    ''' </summary>
+    Public Shared Function Cerrar(ByVal f As frmMain) As Boolean
+        Dim conectado As Boolean = PuertoConectado
+        f.Invoke(Sub() f.Close())
+        Dim terminado As Boolean = Hilos(f).Join(30000)
+        PuertoConectado = conectado
+        Return terminado
+    End Function
+
+    ''' <summary>
+    ''' Runs the action on the program's thread. Each dialog it opens takes the first of the
+    ''' answers left that fits it (a MsgBoxResult for a message box; a String, or
     ''' Programa.Cancelar, for an InputBox or a file dialog); a message box with no fitting
     ''' answer gets its first button, and any other dialog is cancelled.
     ''' Returns the text of every message box and InputBox shown.
@@ -75,7 +88,7 @@ Public NotInheritable Class Programa
 
     Public Shared Function EjecutarEn(ByVal f As Form, ByVal accion As Action, ByVal ParamArray respuestas() As Object) As List(Of String)
         Dim textos As New List(Of String)
-        Dim cola As New Queue(Of Object)(respuestas)
+        Dim cola As New List(Of Object)(respuestas)
         Dim fallo As Exception = Nothing
         Dim hecho As New ManualResetEvent(False)
         f.BeginInvoke(New Action(Sub()
@@ -92,7 +105,7 @@ Public NotInheritable Class Programa
                                          hecho.Set()
                                      End Try
                                  End Sub))
-        If Not hecho.WaitOne(TimeSpan.FromSeconds(240)) Then Throw New TimeoutException("the job did not end; dialogs: " & String.Join(" | ", textos))
+        If Not hecho.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("the job did not end; dialogs: " & String.Join(" | ", textos))
         If fallo IsNot Nothing Then Throw New Exception("the job failed", fallo)
         Return textos
     End Function
@@ -105,25 +118,24 @@ Public NotInheritable Class Programa
     ''' <summary>The answer that cancels a file dialog or an InputBox.</summary>
     Public Shared ReadOnly Cancelar As New Object
 
-    Private Shared Sub ResponderDialogos(ByVal principal As Form, ByVal textos As List(Of String), ByVal cola As Queue(Of Object))
+    Private Shared Sub ResponderDialogos(ByVal principal As Form, ByVal textos As List(Of String), ByVal cola As List(Of Object))
         Try
             For Each dlg As Form In Application.OpenForms.Cast(Of Form).ToList
                 If dlg Is principal OrElse TypeOf dlg Is frmMain OrElse Not dlg.Visible Then Continue For
-                Dim siguiente As Object = If(cola.Count > 0, cola.Peek(), Nothing)
                 Dim tipo As Type = dlg.GetType
                 If tipo.Name = "MessageBoxForm" Then
                     textos.Add(CStr(Campo(dlg, "msgbox_text")))
-                    If TypeOf siguiente Is MsgBoxResult Then
-                        dlg.DialogResult = CType(CInt(cola.Dequeue()), DialogResult)
+                    Dim siguiente As Object = cola.FirstOrDefault(Function(r) TypeOf r Is MsgBoxResult)
+                    If siguiente IsNot Nothing Then
+                        cola.Remove(siguiente)
+                        dlg.DialogResult = CType(CInt(siguiente), DialogResult)
                     Else
                         DirectCast(Campo(dlg, "buttons"), Button()).First(Function(b) b IsNot Nothing).PerformClick()
                     End If
                 Else
-                    Dim respuesta As String = Nothing
-                    If TypeOf siguiente Is String OrElse siguiente Is Cancelar Then
-                        cola.Dequeue()
-                        respuesta = TryCast(siguiente, String)
-                    End If
+                    Dim siguiente As Object = cola.FirstOrDefault(Function(r) TypeOf r Is String OrElse r Is Cancelar)
+                    cola.Remove(siguiente)
+                    Dim respuesta As String = TryCast(siguiente, String)
                     If tipo.Name = "DialogForm" Then
                         Dim dialogo As Object = Campo(dlg, "owner")
                         If respuesta Is Nothing Then
@@ -171,6 +183,9 @@ Public NotInheritable Class Programa
     ''' front first, since a hidden button cannot be pressed. Call it on the program's thread.
     ''' </summary>
     Public Shared Sub Pulsar(ByVal boton As Button)
+        ' A job may leave the progress panel shown (and the tabs disabled): the user closes it first.
+        Dim f As frmMain = TryCast(boton.FindForm(), frmMain)
+        If f IsNot Nothing AndAlso boton IsNot f.btnCerrarBarraProgreso AndAlso f.pnlBarraProgreso.Visible Then f.btnCerrarBarraProgreso.PerformClick()
         Dim c As Control = boton
         Do While c IsNot Nothing
             If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then DirectCast(c.Parent, TabControl).SelectedTab = DirectCast(c, TabPage)
@@ -183,7 +198,8 @@ Public NotInheritable Class Programa
     ''' <summary>Shows the superuser controls (radio tabs, debug panel): code 666/666 in the MMB02 telecommand.</summary>
     Public Shared Sub ModoSuperusuario()
         Ejecutar(Sub()
-                     If Form.pnlDebug.Visible Then Exit Sub
+                     ' Its own visibility, whichever tab is in front.
+                     If CBool(Campo(Form.pnlDebug, "is_visible")) Then Exit Sub
                      Form.txtTelmmbNombre.Text = "666"
                      Form.txtTelmmbNumeroBaliza.Text = "666"
                      Pulsar(Form.btnTelemandoEnviar_MMB02)
@@ -194,6 +210,9 @@ Public NotInheritable Class Programa
     Public Shared Sub Conectar()
         Dim puerto As Integer = Dispositivo.Puerto
         Ejecutar(Sub()
+                     ' A connection whose device went away (another test's stand-in) is closed first, as a user does.
+                     Dim lector As Thread = TryCast(Campo(Form, "tcpThd"), Thread)
+                     If PuertoConectado AndAlso (lector Is Nothing OrElse Not lector.IsAlive OrElse CInt(Form.nudConexionPuerto.Value) <> puerto) Then Pulsar(Form.btnConectar)
                      If PuertoConectado Then Exit Sub
                      Form.rbnConexionTCP.Checked = True
                      Form.cboxListaIPsFavoritas.Text = "127.0.0.1"
