@@ -427,10 +427,9 @@ Partial Public Class frmMain
             For i = 0 To dgvEstado.Rows.Count - 1
                 ' There is no Exit For, so if several rows match, the last one is used. The cell
                 ' value is compared with the spinner value converted to a string.
-                If dgvEstado.Item("colNum", i).Value = CStr(nudmmbAeliminar.Value) Then MMB_encontrado = i
+                If dgvEstado.Item("colNum", i).Value = CStr(nudMTUAeliminar.Value) Then MMB_encontrado = i
             Next
-            ' The MTU number comes from its own spinner, not from the matched row, so the two
-            ' spinners must refer to the same beacon.
+            ' The MTU number comes from the same spinner that picked the row.
             MTUSeleccionado = nudMTUAeliminar.Value
 
             ' Removal from the network happens first. If it returns False, the grid and the combo
