@@ -57,7 +57,7 @@ Public Class MMB02Tests
     ''' Runs the action with the program connected to a stand-in of its own (MTU300 BALIZA1 1 and
     ''' MMB02 MMB1 2), for the jobs that change the registry for good; then goes back to the shared one.
     ''' </summary>
-    Private Shared Sub ConOtroDispositivo(ByVal accion As Action(Of List(Of String)))
+    Friend Shared Sub ConOtroDispositivo(ByVal accion As Action(Of List(Of String)))
         Dim consola As New List(Of String)
         Dim escuchando As New ManualResetEvent(False)
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe")

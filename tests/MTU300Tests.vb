@@ -181,20 +181,267 @@ Public Class MTU300Tests
         Assert.Equal({mvarCadenasRecursos(1050), SinRespuesta(1), mvarCadenasRecursos(1051), SinRespuesta(1)}, textos)
     End Sub
 
-    <Fact>
-    Public Sub LasCasillasDeConexionDirectaDesactivanElNombreYElNumero()
+    Private Shared Function Temporal(ByVal extension As String) As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & "." & extension)
+    End Function
+
+    ''' <summary>"Leer" on Config ER for BALIZA1 number 1; returns the dialogs shown.</summary>
+    Friend Shared Function LeerBALIZA1() As List(Of String)
         Dim f As frmMain = Programa.Form
-        Dim estados = Programa.Leer(Function()
-                                        Dim lista As New List(Of Boolean)
-                                        f.chkRS232Directo.Checked = True
-                                        f.chkMtu300EstadoConexion232.Checked = True
-                                        lista.AddRange({f.txtIDBaliza.Enabled, f.txtNumBaliza.Enabled, f.txtEstadoNombre.Enabled, f.txtEstadoNumero.Enabled})
-                                        f.chkRS232Directo.Checked = False
-                                        f.chkMtu300EstadoConexion232.Checked = False
-                                        lista.AddRange({f.txtIDBaliza.Enabled, f.txtNumBaliza.Enabled, f.txtEstadoNombre.Enabled, f.txtEstadoNumero.Enabled})
-                                        Return lista
-                                    End Function)
-        Assert.Equal({False, False, False, False, True, True, True, True}, estados)
+        Return Programa.Ejecutar(Sub()
+                                     f.chkRS232Directo.Checked = False
+                                     f.txtIDBaliza.Text = "BALIZA1"
+                                     f.txtNumBaliza.Text = "1"
+                                     Programa.Pulsar(f.btnLeerMemoria)
+                                 End Sub)
+    End Function
+
+    Private Shared Function Bloques(ByVal destino As String) As String()
+        Return {"$MTUPC,82," & destino & ",0", "$MTUPC,02," & destino & ",0,35", "$MTUPC,02," & destino & ",35,40",
+                "$MTUPC,02," & destino & ",75,38", "$MTUPC,02," & destino & ",249,7"}.Select(AddressOf ConChecksum).ToArray
+    End Function
+
+    <Fact>
+    Public Sub LeerRellenaConfigERYUnValorEscritoSeLeeIgual()
+        Preparar()
+        Dim f As frmMain = Programa.Form
+        Dim desde As Integer = Dispositivo.Lineas
+        Assert.Empty(LeerBALIZA1())
+        Assert.Equal(Bloques("BALIZA1,1"), Pedidas(desde, "$MTUPC"))
+        Dim valores As Func(Of String()) = Function() {f.txtIDred.Text, f.txtMinutMaxSinNot.Text, f.txtIDBaliza.Text, f.txtNumBaliza.Text,
+                                                       f.txtTensionBateriaBaja.Text, f.txtMaximaTemperatura.Text, f.txtPassword.Text,
+                                                       f.txtTipoDispositivo.Text, f.txtInfoNumSerie.Text}
+        Assert.Equal({"1", "60", "BALIZA1", "1", "11.50", "60", "1234", "MTU300", "1001"}, Programa.Leer(valores))
+
+        Try
+            desde = Dispositivo.Lineas
+            Dim textos = Programa.Ejecutar(Sub()
+                                               f.txtMaximaTemperatura.Text = "55"
+                                               Programa.Pulsar(f.btnConfigurarMT300)
+                                           End Sub, MsgBoxResult.Yes)
+            Assert.Equal({mvarCadenasRecursos(1006)}, textos)
+            Assert.Equal(3, Pedidas(desde, "$MTUPC,03,BALIZA1,1,").Count)
+            ' By cable the frames carry no name or number, and the boxes they leave out are disabled.
+            desde = Dispositivo.Lineas
+            Assert.Empty(Programa.Ejecutar(Sub()
+                                               f.txtMaximaTemperatura.Text = ""
+                                               f.chkRS232Directo.Checked = True
+                                               Programa.Pulsar(f.btnLeerMemoria)
+                                           End Sub))
+            Assert.Equal(Bloques(","), Pedidas(desde, "$MTUPC"))
+            Assert.Equal("55", Programa.Leer(Function() f.txtMaximaTemperatura.Text))
+            Assert.Equal({False, False}, Programa.Leer(Function() {f.txtIDBaliza.Enabled, f.txtNumBaliza.Enabled}))
+        Finally
+            Programa.Ejecutar(Sub()
+                                  f.chkRS232Directo.Checked = False
+                                  f.txtMaximaTemperatura.Text = "60"
+                                  Programa.Pulsar(f.btnConfigurarMT300)
+                              End Sub, MsgBoxResult.Yes)
+        End Try
+        Assert.Equal({True, True}, Programa.Leer(Function() {f.txtIDBaliza.Enabled, f.txtNumBaliza.Enabled}))
+    End Sub
+
+    <Fact>
+    Public Sub UnValorNoValidoSeAvisaYNoSeEnviaNiSeGuarda()
+        Preparar()
+        Dim f As frmMain = Programa.Form
+        Assert.Empty(LeerBALIZA1())
+        Dim fichero As String = Temporal("sbd")
+        Dim desde As Integer = Dispositivo.Lineas
+        Try
+            Dim textos = Programa.Ejecutar(Sub()
+                                               f.txtRadioBorneo.Text = "1x"
+                                               Programa.Pulsar(f.btnConfigurarMT300)
+                                               Programa.Pulsar(f.btnEscribirFicheroIridium)
+                                           End Sub, MsgBoxResult.Yes, fichero)
+            Assert.Equal({mvarCadenasRecursos(1006), mvarCadenasRecursos(1014) & " (9999).", mvarCadenasRecursos(1014) & " (9999)."}, textos)
+            Assert.Empty(Pedidas(desde, "$MTUPC"))
+            Assert.False(File.Exists(fichero))
+        Finally
+            Programa.Ejecutar(Sub() f.txtRadioBorneo.Text = "50")
+            File.Delete(fichero)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VerEstadoRellenaEstadoERYUnaFilaDelResumen()
+        Preparar()
+        Dim f As frmMain = Programa.Form
+        Dim desde As Integer = Dispositivo.Lineas
+        Assert.Empty(Programa.Ejecutar(Sub()
+                                           f.chkEstadoActualizacionAutomatica.Checked = False
+                                           f.chkMtu300EstadoConexion232.Checked = False
+                                           f.txtEstadoNombre.Text = "BALIZA1"
+                                           f.txtEstadoNumero.Text = "1"
+                                           Programa.Pulsar(f.btnVerEstadoBaliza_MTU300)
+                                       End Sub))
+        Assert.Equal({ConChecksum("$MTUPC,01,BALIZA1,1")}, Pedidas(desde, "$MTUPC"))
+        Assert.Equal({mvarCadenasRecursos(1054), "12.6 V", "41º20.1250N", "002º10.1250E"},
+                     Programa.Leer(Function() {f.txtEstadoResultado.Text, f.txtEstadoTension.Text, f.txtEstadoLatitud.Text, f.txtEstadoLongitud.Text}))
+        Dim fila = Programa.Leer(Function()
+                                     Dim r As DataGridViewRow = f.dgvEstado.Rows.Cast(Of DataGridViewRow).Single(Function(x) CStr(x.Cells("colNum").Value) = "1")
+                                     Return {CStr(r.Cells("colNombre").Value), CStr(r.Cells("colResultado").Value), CStr(r.Cells("colTbat").Value)}
+                                 End Function)
+        Assert.Equal({"BALIZA1", mvarCadenasRecursos(1054), "12.6 V"}, fila)
+
+        ' By cable: no name or number in the frame, and their boxes stay disabled.
+        desde = Dispositivo.Lineas
+        Assert.Empty(Programa.Ejecutar(Sub()
+                                           f.chkMtu300EstadoConexion232.Checked = True
+                                           Programa.Pulsar(f.btnVerEstadoBaliza_MTU300)
+                                       End Sub))
+        Assert.Equal({ConChecksum("$MTUPC,01,,")}, Pedidas(desde, "$MTUPC"))
+        Assert.Equal({False, False, True}, Programa.Leer(Function() {f.txtEstadoNombre.Enabled, f.txtEstadoNumero.Enabled, f.chkMtu300EstadoConexion232.Checked}))
+        Assert.Equal({True, True}, Programa.Leer(Function()
+                                                     f.chkMtu300EstadoConexion232.Checked = False
+                                                     Return {f.txtEstadoNombre.Enabled, f.txtEstadoNumero.Enabled}
+                                                 End Function))
+    End Sub
+
+    <Fact>
+    Public Sub LaMemoriaYLaCalibracionDeRadioSeLeenYSeEscriben()
+        Programa.ModoSuperusuario()
+        Preparar()
+        Dim f As frmMain = Programa.Form
+        Dim leer As Action = Sub()
+                                 Programa.Pulsar(f.btnLeerMemoriaRadio)
+                                 Programa.Pulsar(f.btnLeerCalibracionRadio)
+                             End Sub
+        Dim celdas As Func(Of String()) = Function() {CStr(f.dgvMemoriaRadio.Item(1, 0).Value), CStr(f.dgvMemoriaRadio.Item(16, 7).Value),
+                                                      CStr(f.dgvCalibracionRadio.Item(1, 0).Value), CStr(f.dgvCalibracionRadio.Item(4, 6).Value)}
+        Dim desde As Integer = Dispositivo.Lineas
+        Assert.Empty(Programa.Ejecutar(Sub()
+                                           f.chkConexionDirectaMemoriaRadio.Checked = False
+                                           f.chkConexionDirectaCalibracionRadio.Checked = False
+                                           f.txtTelemandoNombre.Text = "BALIZA1"
+                                           f.txtTelemandoNumero.Text = "1"
+                                           leer()
+                                       End Sub))
+        Assert.Equal({"7936,32", "7968,32", "8000,32", "8032,32", "8064,32", "8096,32", "8128,32", "8160,4"}.Select(Function(b) ConChecksum("$MTUPC,02,BALIZA1,1," & b)),
+                     Pedidas(desde, "$MTUPC"))
+        ' The stand-in holds (address - 7936) Mod 256 at each address.
+        Assert.Equal({"0", "127", "128", "227"}, Programa.Leer(celdas))
+        Try
+            Assert.Empty(Programa.Ejecutar(Sub()
+                                               f.dgvMemoriaRadio.Item(1, 0).Value = "201"
+                                               f.dgvCalibracionRadio.Item(4, 6).Value = "202"
+                                               Programa.Pulsar(f.btnEscribirMemoriaRadio)
+                                               Programa.Pulsar(f.btnEscribirCalibracionRadio)
+                                               f.dgvMemoriaRadio.Item(1, 0).Value = ""
+                                               f.dgvCalibracionRadio.Item(4, 6).Value = ""
+                                               leer()
+                                           End Sub))
+            Assert.Equal({"201", "127", "128", "202"}, Programa.Leer(celdas))
+        Finally
+            Programa.Ejecutar(Sub()
+                                  f.dgvMemoriaRadio.Item(1, 0).Value = "0"
+                                  f.dgvCalibracionRadio.Item(4, 6).Value = "227"
+                                  Programa.Pulsar(f.btnEscribirMemoriaRadio)
+                                  Programa.Pulsar(f.btnEscribirCalibracionRadio)
+                                  f.txtTelemandoNombre.Text = ""
+                                  f.txtTelemandoNumero.Text = ""
+                              End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElFicheroSbdEscritoYLeidoRestauraLaPestanyaEInicializarLoMuestraTodo()
+        Preparar()
+        Dim f As frmMain = Programa.Form
+        Assert.Empty(LeerBALIZA1())
+        Dim fichero As String = Temporal("sbd")
+        Try
+            ' A parameter the beacon does not have (hidden) is saved as not programmed.
+            Dim textos = Programa.Ejecutar(Sub()
+                                               f.txtRPM.Visible = False
+                                               Programa.Pulsar(f.btnEscribirFicheroIridium)
+                                           End Sub, fichero)
+            Assert.Equal({mvarCadenasRecursos(1072)}, textos)
+            textos = Programa.Ejecutar(Sub()
+                                           f.txtRPM.Visible = True
+                                           f.txtMaximaTemperatura.Text = "1"
+                                           f.txtIDBaliza.Text = "OTRA"
+                                           f.rbCerrado1.Checked = True
+                                           Programa.Pulsar(f.btnLeerFicheroIridium)
+                                       End Sub, fichero)
+            Assert.Empty(textos)
+            Assert.Equal({"60", "BALIZA1", "True", "11.50", "1001"},
+                         Programa.Leer(Function() {f.txtMaximaTemperatura.Text, f.txtIDBaliza.Text, CStr(f.rbAbierto1.Checked), f.txtTensionBateriaBaja.Text, f.txtInfoNumSerie.Text}))
+            Assert.False(Programa.Leer(Function() MMB02Tests.SeVe(f.txtRPM)))
+            Assert.True(Programa.Leer(Function() MMB02Tests.SeVe(f.txtMinSatelites)))
+
+            ' Inicializar clears the tab and shows every parameter again.
+            Programa.Ejecutar(Sub() Programa.Pulsar(f.btnMostrarParametros))
+            Dim ocultos = Programa.Leer(Function() Programa.Controles(f.tabER).Where(Function(c) TypeOf c.Parent Is GroupBox AndAlso Not MMB02Tests.SeVe(c)).Select(Function(c) c.Name).ToList)
+            Assert.Empty(ocultos)
+            Assert.Equal("", Programa.Leer(Function() f.txtMaximaTemperatura.Text))
+        Finally
+            File.Delete(fichero)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElFicheroGuardadoYAbiertoRestauraLaPestanya()
+        Preparar()
+        Dim f As frmMain = Programa.Form
+        Assert.Empty(LeerBALIZA1())
+        Dim fichero As String = Temporal("er3")
+        Try
+            Assert.Equal({mvarCadenasRecursos(1072)}, Programa.Ejecutar(Sub() Programa.Pulsar(f.btnSaveFileMT300), fichero))
+            Programa.Ejecutar(Sub()
+                                  f.txtMaximaTemperatura.Text = "1"
+                                  f.cboxSignoDesvio.SelectedIndex = 1
+                                  f.chkModGPS.Checked = Not f.chkModGPS.Checked
+                                  Programa.Pulsar(f.btnLoadFileMT300)
+                              End Sub, fichero)
+            Assert.Equal({"60", "+", "True", "BALIZA1"},
+                         Programa.Leer(Function() {f.txtMaximaTemperatura.Text, CStr(f.cboxSignoDesvio.SelectedItem), CStr(f.chkModGPS.Checked), f.txtIDBaliza.Text}))
+        Finally
+            File.Delete(fichero)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CambiarLaRedYEliminarActualizanElResumen()
+        Dim f As frmMain = Programa.Form
+        Preparar()
+        MMB02Tests.ConOtroDispositivo(
+            Sub(consola)
+                Dim verEstado = Sub(nombre As String, numero As String)
+                                    Assert.Empty(Programa.Ejecutar(Sub()
+                                                                       f.chkEstadoActualizacionAutomatica.Checked = False
+                                                                       f.chkMtu300EstadoConexion232.Checked = False
+                                                                       f.txtEstadoNombre.Text = nombre
+                                                                       f.txtEstadoNumero.Text = numero
+                                                                       Programa.Pulsar(f.btnVerEstadoBaliza_MTU300)
+                                                                   End Sub))
+                                End Sub
+                Dim numeros As Func(Of List(Of String)) = Function() f.dgvEstado.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colNum").Value)).ToList
+                Programa.Ejecutar(Sub() f.dgvEstado.Rows.Clear())
+                verEstado("BALIZA1", "1")
+                Assert.Equal({"1"}, Programa.Leer(numeros))
+
+                ' New name BALIZA9, number 9, channel 1: the row of number 1 goes.
+                Dim textos = Programa.Ejecutar(Sub()
+                                                   f.dgvEstado.CurrentCell = f.dgvEstado.Item("colNum", 0)
+                                                   Programa.Pulsar(f.btnCambiarRedBaliza)
+                                               End Sub, "BALIZA9", "9", "1")
+                Assert.Equal({mvarCadenasRecursos(1009), mvarCadenasRecursos(1012), mvarCadenasRecursos(1015), mvarCadenasRecursos(1043) & "1"}, textos)
+                Assert.Empty(Programa.Leer(numeros))
+                Assert.Contains(consola, Function(l) l.Contains("<< " & ConChecksum("$MTUPC,80,BALIZA1,1,BALIZA9,9,1")))
+
+                ' Delete number 9: its row and its entry of the list go, and the coordinator forgets it.
+                verEstado("BALIZA9", "9")
+                Assert.Equal({"9"}, Programa.Leer(numeros))
+                textos = Programa.Ejecutar(Sub()
+                                               f.nudMTUAeliminar.Value = 9
+                                               Programa.Pulsar(f.btnGridEliminarDelRegistro)
+                                           End Sub)
+                Assert.Equal({mvarCadenasRecursos(1052)}, textos)
+                Assert.Empty(Programa.Leer(numeros))
+                Assert.DoesNotContain("BALIZA9  -  9", Programa.Leer(Function() f.cmbEstadoRegistroBalizas.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToList))
+                Assert.Contains(consola, Function(l) l.Contains(">> $MT300,16,1*"))
+            End Sub)
     End Sub
 
 End Class
