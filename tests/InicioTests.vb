@@ -39,13 +39,11 @@ Public Class InicioTests
         Try
             Dim items = CType(f.Invoke(Function() f.mnuIdiomas.DropDownItems.Cast(Of ToolStripMenuItem).ToArray), ToolStripMenuItem())
             Assert.Equal({"Español", "Prueba"}, items.Select(Function(i) i.Text).OrderBy(Function(t) t).ToArray)
-            Assert.True(items(0).Checked)
-            Assert.False(items(1).Checked)
+            Assert.Equal({True, False}, items.Select(Function(i) i.Checked).ToArray)
 
             Programa.EjecutarEn(f, Sub() items.Single(Function(i) i.Text = "Prueba").PerformClick())
             Assert.Equal("Vista completa", CStr(f.Invoke(Function() f.cmbVistaGeneral.Items(0))))
-            Assert.True(items.Single(Function(i) i.Text = "Prueba").Checked)
-            Assert.False(items.Single(Function(i) i.Text = "Español").Checked)
+            Assert.Equal({"Prueba"}, items.Where(Function(i) i.Checked).Select(Function(i) i.Text).ToArray)
 
             Programa.EjecutarEn(f, Sub() items.Single(Function(i) i.Text = "Español").PerformClick())
             Assert.Equal("Configuración general", CStr(f.Invoke(Function() f.cmbVistaGeneral.Items(0))))

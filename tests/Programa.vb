@@ -47,10 +47,11 @@ Public NotInheritable Class Programa
         hilo.SetApartmentState(ApartmentState.STA)
         hilo.IsBackground = True
         hilo.Start()
+        ' Ready once Load has done its last work (the rows of the AIS message 8 grid).
         Dim limite As Date = Now.AddSeconds(60)
         Do While Now < limite
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf f Is frmMain AndAlso Not antes.Contains(f) AndAlso f.IsHandleCreated AndAlso CBool(f.Invoke(Function() f.Visible)) Then
+                If TypeOf f Is frmMain AndAlso Not antes.Contains(f) AndAlso f.IsHandleCreated AndAlso CBool(f.Invoke(Function() f.Visible AndAlso DirectCast(f, frmMain).dgvmmbEstadoMensaje8.RowCount >= 39)) Then
                     Hilos(f) = hilo
                     Return DirectCast(f, frmMain)
                 End If
