@@ -9,6 +9,19 @@ Imports Transceiver
 ''' "BALIZA1" number 1 (also the beacon on the cable).
 ''' </summary>
 Public Class MTU300Tests
+    Implements IDisposable
+
+    ''' <summary>
+    ''' After each test the program paints the tab it last brought to front: Mono aborts a paint
+    ''' still running when the run ends, and the runner then loses its summary.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Pintar()
+    End Sub
+
+    Friend Shared Sub Pintar()
+        Programa.Ejecutar(Sub() Application.DoEvents())
+    End Sub
 
     Friend Shared Function ConChecksum(ByVal trama As String) As String
         Return trama & CheckSum(trama)
