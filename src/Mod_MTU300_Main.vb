@@ -339,8 +339,9 @@ Module Mod_MTU300_Main
             iCont2 = 0
             IndicadorSuccess = False
             NumFallos = 0
-            ' Cleared before the first send so that a busy notice left from an earlier run cannot
-            ' stop this one.
+            ' Cleared before the first send (the flag with its notice) so that a busy notice left from
+            ' an earlier run cannot stop this one.
+            BalizaOcupada = False
             LastTramaBalizaOcupada = ""
             FalloxTimeOut = False
             'Ahora cogemos el tiempo de espera que tendrá el transceiver y
