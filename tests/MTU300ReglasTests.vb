@@ -49,6 +49,12 @@ Public Class MTU300ReglasTests
             textos.AddRange(Programa.Ejecutar(pedir))
             Assert.Equal(mvarCadenasRecursos(1054), Programa.Leer(Function() f.txtEstadoResultado.Text))
             Assert.Equal("001", Programa.Leer(Function() f.txtEstadoNumero.Text))
+            ' A busy notice that came while no job was waiting does not stop the next one, which
+            ' here gets no reply.
+            Assert.Equal({MTU300Tests.SinRespuesta(1)}, Programa.Ejecutar(Sub()
+                                                                               f.AnalizarDatosDeEntradaCOMoTCP(MTU300Tests.ConChecksum("$MT300,06,BALIZA1,1,2,TCP") & vbCr)
+                                                                               pedir()
+                                                                           End Sub, MsgBoxResult.Ok, MsgBoxResult.No))
         End Using
         Assert.Equal({"BALIZA1-1 " & mvarCadenasRecursos(1064) & " ' Destellador ' " & mvarCadenasRecursos(1065) & " ' " & mvarCadenasRecursos(464) & " '",
                       mvarCadenasRecursos(1048),
