@@ -2,6 +2,7 @@ Imports System.IO
 Imports Transceiver
 
 ''' <summary>Archivo menu (Nuevo, Abrir, Guardar) and the coordinator tab's own file buttons.</summary>
+<Collection("Programa")>
 Public Class ArchivosTests
 
     Private Shared Function Temporal(ByVal extension As String) As String

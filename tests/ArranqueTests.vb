@@ -2,6 +2,7 @@ Imports Transceiver
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+<Collection("Programa")>
 Public Class ArranqueTests
 
     <Fact>

@@ -1,6 +1,7 @@
 Imports Transceiver
 
 ''' <summary>Tab "Configuración": the connection, the receive path and the log.</summary>
+<Collection("Programa")>
 Public Class ConexionTests
 
     Private Shared Function ConChecksum(ByVal trama As String) As String

@@ -4,6 +4,7 @@ Imports System.Threading
 Imports Transceiver
 
 ''' <summary>The rules the coordinator's jobs rest on: reading its replies, the form check, the telecommand and the registry.</summary>
+<Collection("Programa")>
 Public Class CoordinadorReglasTests
 
     ''' <summary>A read reply as the receive path keeps it: the block's values, then zeros up to its count.</summary>

@@ -7,6 +7,7 @@ Imports Transceiver
 ''' Tabs "Coordinador", "Estado ER"/"Resumen ER" and "Telemandos": each coordinator job through its
 ''' button, against the device stand-in over TCP.
 ''' </summary>
+<Collection("Programa")>
 Public Class CoordinadorTests
 
     ''' <summary>The frames (without "*HH") received by the shared stand-in since the given line; waits for at least the given number.</summary>

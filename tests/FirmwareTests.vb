@@ -2,6 +2,7 @@ Imports System.IO
 Imports Transceiver
 
 ''' <summary>Tab "Fabricante": open a .mot file, transmit its data to the beacon and program it.</summary>
+<Collection("Programa")>
 Public Class FirmwareTests
 
     Private Const GrabadoOK As String = "Cambio a modo autoprogramación (Actualización firmware): OK (0)"

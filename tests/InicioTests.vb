@@ -2,6 +2,7 @@ Imports System.IO
 Imports Transceiver
 
 ''' <summary>Start-up: language, general view, View menu and favourite addresses kept across a restart.</summary>
+<Collection("Programa")>
 Public Class InicioTests
 
     Private Shared Function Pestanyas(ByVal f As frmMain) As String()

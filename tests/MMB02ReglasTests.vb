@@ -4,6 +4,7 @@ Imports Transceiver
 ''' The rules the MMB02 jobs rest on: the visible-parameter pages, the form check before a write
 ''' or a save, and the parsing of a status reply into "Estado MMB02" and "Resumen MMB02".
 ''' </summary>
+<Collection("Programa")>
 Public Class MMB02ReglasTests
 
     Private Shared ReadOnly Property F As frmMain

@@ -7,6 +7,7 @@ Imports Transceiver
 ''' Tabs "Config MMB02", "Estado MMB02", "Resumen MMB02" and "Telemandos": each MMB02 job through
 ''' its button, against the device stand-in's MMB02 "MMB1" number 2.
 ''' </summary>
+<Collection("Programa")>
 Public Class MMB02Tests
 
     Friend Shared ReadOnly Property F As frmMain

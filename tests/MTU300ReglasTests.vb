@@ -1,6 +1,7 @@
 Imports Transceiver
 
 ''' <summary>The rules the MTU300 jobs rest on (Mod_MTU300_Main), grouped.</summary>
+<Collection("Programa")>
 Public Class MTU300ReglasTests
     Implements IDisposable
 

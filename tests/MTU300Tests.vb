@@ -8,6 +8,7 @@ Imports Transceiver
 ''' Tabs "Config ER", "Estado ER", "Resumen ER" and "Telemandos" with the stand-in's MTU300
 ''' "BALIZA1" number 1 (also the beacon on the cable).
 ''' </summary>
+<Collection("Programa")>
 Public Class MTU300Tests
     Implements IDisposable
 

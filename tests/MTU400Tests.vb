@@ -3,6 +3,7 @@ Imports System.Text.RegularExpressions
 Imports Transceiver
 
 ''' <summary>Tab "Config MTU400": read and write by cable, the form check, save and open of the .mt4 file.</summary>
+<Collection("Programa")>
 Public Class MTU400Tests
 
     ' Values of the MTU400's three blocks as its read replies "$MT400,02,,,<block>,<echo>,values"

@@ -63,6 +63,11 @@ Public NotInheritable Class Programa
 
     Public Shared ReadOnly Hilos As New Dictionary(Of Form, Thread)
 
+    Public Shared Sub CerrarTodo()
+        If mForm IsNot Nothing Then Cerrar(mForm)
+        mForm = Nothing
+    End Sub
+
     ''' <summary>
     ''' Closes an instance started with Arrancar and waits for its thread to end (it saves the
     ''' settings on exit). Closing disconnects, and the connection state is the program's one
@@ -260,7 +265,12 @@ Public NotInheritable Class Dispositivo
                                                End Sub
         proceso.BeginOutputReadLine()
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not proceso.HasExited Then proceso.Kill()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not proceso.HasExited Then proceso.Kill()
         If Not escuchando.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("the device stand-in did not start")
+    End Sub
+
+    Public Shared Sub Detener()
+        If proceso IsNot Nothing AndAlso Not proceso.HasExited Then proceso.Kill()
     End Sub
 
     ''' <summary>The console lines printed since the given count.</summary>
@@ -277,5 +287,24 @@ Public NotInheritable Class Dispositivo
             End SyncLock
         End Get
     End Property
+
+End Class
+
+''' <summary>
+''' Every test class runs in this one collection, so that the program is closed, and the device
+''' stand-in stopped, once after the last test and before the test domain is unloaded.
+''' </summary>
+<CollectionDefinition("Programa")>
+Public Class ColeccionPrograma
+    Implements ICollectionFixture(Of CierreDelPrograma)
+End Class
+
+Public Class CierreDelPrograma
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Programa.CerrarTodo()
+        Dispositivo.Detener()
+    End Sub
 
 End Class
