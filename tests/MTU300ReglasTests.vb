@@ -4,9 +4,9 @@ Imports Transceiver
 Public Class MTU300ReglasTests
     Implements IDisposable
 
-    ''' <summary>After each test the program paints what it shows (see MTU300Tests.Dispose).</summary>
+    ''' <summary>After each test the program is left idle (see MTU300Tests.Dispose).</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        MTU300Tests.Pintar()
+        MTU300Tests.Reposar()
     End Sub
 
     Private Const EstadoResto As String = ",150326,103000,0,4120.2500,N,00210.2500,E,8,1.2,3,0000000000000,1000,12.6,0.35,1.20,0.45,21,12,70"

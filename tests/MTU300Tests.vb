@@ -12,15 +12,19 @@ Public Class MTU300Tests
     Implements IDisposable
 
     ''' <summary>
-    ''' After each test the program paints the tab it last brought to front: Mono aborts a paint
-    ''' still running when the run ends, and the runner then loses its summary.
+    ''' After each test the program is left idle: no box keeps the focus (a blinking caret repaints
+    ''' it, and the form check focuses the box it rejects) and what it shows is painted. Mono aborts
+    ''' a paint still running when the run ends, and the runner then loses its summary.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Pintar()
+        Reposar()
     End Sub
 
-    Friend Shared Sub Pintar()
-        Programa.Ejecutar(Sub() Application.DoEvents())
+    Friend Shared Sub Reposar()
+        Programa.Ejecutar(Sub()
+                              Programa.Form.ActiveControl = Nothing
+                              Application.DoEvents()
+                          End Sub)
     End Sub
 
     Friend Shared Function ConChecksum(ByVal trama As String) As String
