@@ -28,15 +28,7 @@ Public Class CoordinadorTests
 
     ''' <summary>Connects the program to the device listening on the given port of this machine (tab "Configuración").</summary>
     Friend Shared Sub ConectarA(ByVal puerto As Integer)
-        Programa.Ejecutar(Sub()
-                              Dim f As frmMain = Programa.Form
-                              If PuertoConectado Then Programa.Pulsar(f.btnConectar)
-                              f.rbnConexionTCP.Checked = True
-                              f.cboxListaIPsFavoritas.Text = "127.0.0.1"
-                              f.nudConexionPuerto.Value = puerto
-                              Programa.Pulsar(f.btnConectar)
-                          End Sub)
-        Assert.True(PuertoConectado)
+        Programa.Conectar(puerto)
     End Sub
 
     ''' <summary>

@@ -79,14 +79,7 @@ Public Class MMB02Tests
                     linea = consola.First(Function(l) l.StartsWith("listening on"))
                 End SyncLock
                 Dim puerto As Integer = CInt(linea.Substring(linea.LastIndexOf(":"c) + 1))
-                Programa.Ejecutar(Sub()
-                                      If PuertoConectado Then Programa.Pulsar(F.btnConectar)
-                                      F.rbnConexionTCP.Checked = True
-                                      F.cboxListaIPsFavoritas.Text = "127.0.0.1"
-                                      F.nudConexionPuerto.Value = puerto
-                                      Programa.Pulsar(F.btnConectar)
-                                  End Sub)
-                Assert.True(PuertoConectado)
+                Programa.Conectar(puerto)
                 accion(consola)
             Finally
                 Programa.Ejecutar(Sub() If PuertoConectado Then Programa.Pulsar(F.btnConectar))

@@ -74,15 +74,7 @@ Public Class MTU300Tests
             Dim hilo As New Thread(AddressOf Atender) With {.IsBackground = True}
             hilo.Start()
             Dim puerto As Integer = CType(escucha.LocalEndpoint, IPEndPoint).Port
-            Dim f As frmMain = Programa.Form
-            Programa.Ejecutar(Sub()
-                                  If PuertoConectado Then Programa.Pulsar(f.btnConectar)
-                                  f.rbnConexionTCP.Checked = True
-                                  f.cboxListaIPsFavoritas.Text = "127.0.0.1"
-                                  f.nudConexionPuerto.Value = puerto
-                                  Programa.Pulsar(f.btnConectar)
-                              End Sub)
-            Assert.True(PuertoConectado)
+            Programa.Conectar(puerto)
         End Sub
 
         Private Sub Atender()

@@ -212,9 +212,12 @@ Public NotInheritable Class Programa
                  End Sub)
     End Sub
 
-    ''' <summary>Connects the program to the device stand-in over TCP (tab "Configuración").</summary>
-    Public Shared Sub Conectar()
-        Dim puerto As Integer = Dispositivo.Puerto
+    ''' <summary>
+    ''' Connects the program over TCP (tab "Configuración") to the device listening on the given
+    ''' port of this machine; by default, the shared device stand-in.
+    ''' </summary>
+    Public Shared Sub Conectar(Optional ByVal puerto As Integer = 0)
+        If puerto = 0 Then puerto = Dispositivo.Puerto
         Ejecutar(Sub()
                      ' A connection whose device went away (another test's stand-in) is closed first, as a user does.
                      Dim lector As Thread = TryCast(Campo(Form, "tcpThd"), Thread)
