@@ -80,22 +80,7 @@ Public Class CoordinadorTests
         Private puerto As Integer
 
         Public Sub New(ByVal ParamArray balizas() As String)
-            Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe")
-            Dim info As New ProcessStartInfo("mono", """" & exe & """ 0 " & String.Join(" ", balizas)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-            Dim escuchando As New ManualResetEvent(False)
-            proceso = Process.Start(info)
-            AddHandler proceso.OutputDataReceived, Sub(s, e)
-                                                       If e.Data Is Nothing Then Exit Sub
-                                                       SyncLock consola
-                                                           consola.Add(e.Data)
-                                                       End SyncLock
-                                                       If e.Data.StartsWith("listening on 127.0.0.1:") Then
-                                                           puerto = CInt(e.Data.Substring(e.Data.LastIndexOf(":"c) + 1))
-                                                           escuchando.Set()
-                                                       End If
-                                                   End Sub
-            proceso.BeginOutputReadLine()
-            If Not escuchando.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("the second stand-in did not start")
+            proceso = Dispositivo.Lanzar("0 " & String.Join(" ", balizas), consola, puerto)
             ConectarA(puerto)
         End Sub
 

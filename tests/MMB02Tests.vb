@@ -60,25 +60,9 @@ Public Class MMB02Tests
     ''' </summary>
     Friend Shared Sub ConOtroDispositivo(ByVal accion As Action(Of List(Of String)))
         Dim consola As New List(Of String)
-        Dim escuchando As New ManualResetEvent(False)
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe")
-        Dim info As New ProcessStartInfo("mono", """" & exe & """ 0") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using proceso As Process = Process.Start(info)
-            AddHandler proceso.OutputDataReceived, Sub(s, e)
-                                                       If e.Data Is Nothing Then Exit Sub
-                                                       SyncLock consola
-                                                           consola.Add(e.Data)
-                                                       End SyncLock
-                                                       If e.Data.StartsWith("listening on") Then escuchando.Set()
-                                                   End Sub
-            proceso.BeginOutputReadLine()
+        Dim puerto As Integer
+        Using proceso As Process = Dispositivo.Lanzar("0", consola, puerto)
             Try
-                Assert.True(escuchando.WaitOne(TimeSpan.FromSeconds(30)))
-                Dim linea As String
-                SyncLock consola
-                    linea = consola.First(Function(l) l.StartsWith("listening on"))
-                End SyncLock
-                Dim puerto As Integer = CInt(linea.Substring(linea.LastIndexOf(":"c) + 1))
                 Programa.Conectar(puerto)
                 accion(consola)
             Finally

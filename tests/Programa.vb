@@ -251,26 +251,37 @@ Public NotInheritable Class Dispositivo
     End Property
 
     Private Shared Sub Iniciar()
-        Dim libre As New TcpListener(IPAddress.Loopback, 0)
-        libre.Start()
-        mPuerto = CType(libre.LocalEndpoint, IPEndPoint).Port
-        libre.Stop()
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe")
-        Dim info As New ProcessStartInfo("mono", """" & exe & """ " & mPuerto) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
-        proceso = Process.Start(info)
-        Dim escuchando As New ManualResetEvent(False)
-        AddHandler proceso.OutputDataReceived, Sub(s, e)
-                                                   If e.Data Is Nothing Then Exit Sub
-                                                   SyncLock Consola
-                                                       Consola.Add(e.Data)
-                                                   End SyncLock
-                                                   If e.Data.Contains("listening") Then escuchando.Set()
-                                               End Sub
-        proceso.BeginOutputReadLine()
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not proceso.HasExited Then proceso.Kill()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not proceso.HasExited Then proceso.Kill()
-        If Not escuchando.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("the device stand-in did not start")
+        proceso = Lanzar("0", Consola, mPuerto)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Detener()
     End Sub
+
+    ''' <summary>
+    ''' Starts a stand-in process with the given arguments ("port [kind:name:number ...]"; port 0
+    ''' picks a free one). Its console lines go to consola; it returns once the stand-in listens,
+    ''' with its port. Tests that change the registry start one of their own.
+    ''' </summary>
+    Public Shared Function Lanzar(ByVal argumentos As String, ByVal consola As List(Of String), ByRef puerto As Integer) As Process
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceStandIn.exe")
+        Dim info As New ProcessStartInfo("mono", """" & exe & """ " & argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        Dim nuevo As Process = Process.Start(info)
+        Dim escuchando As New ManualResetEvent(False)
+        Dim linea As String = Nothing
+        AddHandler nuevo.OutputDataReceived, Sub(s, e)
+                                                 If e.Data Is Nothing Then Exit Sub
+                                                 SyncLock consola
+                                                     consola.Add(e.Data)
+                                                 End SyncLock
+                                                 If e.Data.StartsWith("listening on") Then
+                                                     linea = e.Data
+                                                     escuchando.Set()
+                                                 End If
+                                             End Sub
+        nuevo.BeginOutputReadLine()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not nuevo.HasExited Then nuevo.Kill()
+        If Not escuchando.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("the device stand-in did not start")
+        puerto = CInt(linea.Substring(linea.LastIndexOf(":"c) + 1))
+        Return nuevo
+    End Function
 
     Public Shared Sub Detener()
         If proceso IsNot Nothing AndAlso Not proceso.HasExited Then proceso.Kill()
