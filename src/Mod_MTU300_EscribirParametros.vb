@@ -165,23 +165,27 @@ Module Mod_MTU300_EscribirParametros
 
 
     ''' <summary>
-    ''' Nombre y número de la baliza a los que van las tramas de parámetros (escritura y lectura):
-    ''' vacíos con chkRS232Directo marcado; si no, txtIDBaliza y txtNumBaliza. Sin ninguno de los
-    ''' dos, y sin conexión directa, muestra el mensaje 1017 y devuelve False.
+    ''' Nombre y número de la baliza a los que van las tramas (por defecto, las de parámetros de
+    ''' Config ER): vacíos con la casilla de conexión directa marcada (chkRS232Directo); si no, los
+    ''' de las cajas de nombre y número (txtIDBaliza y txtNumBaliza). Sin ninguno de los dos, y sin
+    ''' conexión directa, muestra el mensaje 1017 y devuelve False.
     ''' </summary>
-    Public Function MTU300_DestinoTramas(ByRef IdRemoto As String, ByRef NumRemoto As String) As Boolean
-        If frmMain.chkRS232Directo.Checked Then
+    Public Function MTU300_DestinoTramas(ByRef IdRemoto As String, ByRef NumRemoto As String, Optional ByVal Directa As CheckBox = Nothing, Optional ByVal Nombre As TextBox = Nothing, Optional ByVal Numero As TextBox = Nothing) As Boolean
+        If Directa Is Nothing Then Directa = frmMain.chkRS232Directo
+        If Nombre Is Nothing Then Nombre = frmMain.txtIDBaliza
+        If Numero Is Nothing Then Numero = frmMain.txtNumBaliza
+        If Directa.Checked Then
             IdRemoto = ""
             NumRemoto = ""
         Else
             ' In remote mode the beacon ID and number serve as the frame's address and are also
             ' encoded into the data of frame 0.
-            If frmMain.txtIDBaliza.Text.Length = 0 And frmMain.txtNumBaliza.Text.Length = 0 Then
+            If Nombre.Text.Length = 0 And Numero.Text.Length = 0 Then
                 MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Exclamation, "Error")
                 Return False
             Else
-                IdRemoto = frmMain.txtIDBaliza.Text
-                NumRemoto = frmMain.txtNumBaliza.Text
+                IdRemoto = Nombre.Text
+                NumRemoto = Numero.Text
             End If
         End If
         Return True

@@ -16,7 +16,7 @@ Partial Public Class frmMain
             If Not PuertoConectado Then
                 MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error") : Exit Sub
             End If
-            If Not MTU300_NombreNumeroTelemando(chkConexionDirectaTelemando.Checked, Nombre, Numero) Then Exit Sub
+            If Not MTU300_DestinoTramas(Nombre, Numero, chkConexionDirectaTelemando, txtTelemandoNombre, txtTelemandoNumero) Then Exit Sub
 
             Dim Cabecera As String = "$MTUPC,05," & Nombre & "," & Numero & ","
             'Dispositivo 0: radio (0 Reset Sistema, 1 Nueva Autodetección, 2 Modo silencioso)
@@ -58,32 +58,13 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Nombre y número de la baliza de la pestaña Telemandos, con las reglas de
-    ''' MTU300_EscribirMemoriaRadio: vacíos en conexión directa; si no, hace falta uno de los dos
-    ''' (mensaje 1017 y False).
-    ''' </summary>
-    Private Function MTU300_NombreNumeroTelemando(ByVal Directa As Boolean, ByRef Nombre As String, ByRef Numero As String) As Boolean
-        If Directa Then
-            Nombre = ""
-            Numero = ""
-        ElseIf txtTelemandoNombre.Text.Length = 0 And txtTelemandoNumero.Text.Length = 0 Then
-            MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Exclamation)
-            Return False
-        Else
-            Nombre = txtTelemandoNombre.Text
-            Numero = txtTelemandoNumero.Text
-        End If
-        Return True
-    End Function
-
 #End Region
 
 #Region "Memoria y calibración del módulo radio MTU300"
 
     Private Sub btnLeerMemoriaRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeerMemoriaRadio.Click
         'Los mismos bloques que escribe MTU300_EscribirMemoriaRadio
-        MTU300_LeerBloquesRadio(chkConexionDirectaMemoriaRadio.Checked, {"7936,32", "7968,32", "8000,32", "8032,32"})
+        MTU300_LeerBloquesRadio(chkConexionDirectaMemoriaRadio, {"7936,32", "7968,32", "8000,32", "8032,32"})
     End Sub
 
     Private Sub btnEscribirMemoriaRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEscribirMemoriaRadio.Click
@@ -94,7 +75,7 @@ Partial Public Class frmMain
 
     Private Sub btnLeerCalibracionRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeerCalibracionRadio.Click
         'Los mismos bloques que escribe MTU300_EscribirCalibracionRadio
-        MTU300_LeerBloquesRadio(chkConexionDirectaCalibracionRadio.Checked, {"8064,32", "8096,32", "8128,32", "8160,4"})
+        MTU300_LeerBloquesRadio(chkConexionDirectaCalibracionRadio, {"8064,32", "8096,32", "8128,32", "8160,4"})
     End Sub
 
     Private Sub btnEscribirCalibracionRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEscribirCalibracionRadio.Click
@@ -107,14 +88,14 @@ Partial Public Class frmMain
     ''' Lee de la MTU300 los bloques "dirección,cantidad" con $MTUPC,02; las respuestas llenan las
     ''' rejillas del módulo radio (MTU300_ProcesarConfirmacionLectura).
     ''' </summary>
-    Private Sub MTU300_LeerBloquesRadio(ByVal Directa As Boolean, ByVal Bloques() As String)
+    Private Sub MTU300_LeerBloquesRadio(ByVal Directa As CheckBox, ByVal Bloques() As String)
         Dim Nombre As String = ""
         Dim Numero As String = ""
         If Not PuertoConectado Then
             MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
-        If Not MTU300_NombreNumeroTelemando(Directa, Nombre, Numero) Then Exit Sub
+        If Not MTU300_DestinoTramas(Nombre, Numero, Directa, txtTelemandoNombre, txtTelemandoNumero) Then Exit Sub
         Dim Tramas(Bloques.Length - 1) As String
         For i As Integer = 0 To Bloques.Length - 1
             Tramas(i) = "$MTUPC,02," & Nombre & "," & Numero & "," & Bloques(i)
