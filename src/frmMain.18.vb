@@ -190,10 +190,12 @@ Partial Public Class frmMain
 
     Private Sub btnTransmitirFirmware_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransmitirFirmware.Click
         Transmitir_Fichero_Firmware()
+        MostrarBarraProgreso(False)
     End Sub
 
     Private Sub btnGrabarFirmware_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGrabarFirmware.Click
         Grabar_Firmware_EnDispositivo()
+        MostrarBarraProgreso(False)
     End Sub
 
 #End Region

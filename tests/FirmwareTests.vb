@@ -46,24 +46,23 @@ Public Class FirmwareTests
                                      f.txtNombreFirmware.Text = "BALIZA1"
                                      f.txtNumeroFirmware.Text = "1"
                                      Programa.Pulsar(f.btnTransmitirFirmware)
-                                     If f.pnlBarraProgreso.Visible Then Programa.Pulsar(f.btnCerrarBarraProgreso)
                                  End Sub)
     End Function
 
-    ''' <summary>Presses "Grabar" (then closes the progress panel) as many times as asked.</summary>
+    ''' <summary>Presses "Grabar" as many times as asked.</summary>
     Private Shared Function Grabar(Optional ByVal veces As Integer = 1) As List(Of String)
         Dim f As frmMain = Programa.Form
         Return Programa.Ejecutar(Sub()
                                      For i As Integer = 1 To veces
                                          Programa.Pulsar(f.btnGrabarFirmware)
-                                         Programa.Pulsar(f.btnCerrarBarraProgreso)
                                      Next
                                  End Sub)
     End Function
 
     ''' <summary>
     ''' Transmits the file and programs it on a new connection: the stand-in must receive these 03
-    ''' frames, then this 81 frame, and the program must show the success message.
+    ''' frames, then this 81 frame, and the program must show the success message and be usable
+    ''' again (panel hidden, tabs enabled): "Grabar" is pressed right after "Transmitir".
     ''' </summary>
     Private Shared Sub TransmitirYGrabar(ByVal ruta As String, ByVal tramas As String(), ByVal trama81 As String)
         ConexionNueva()
@@ -74,6 +73,8 @@ Public Class FirmwareTests
         enviadas = Recibidas(Sub() textos = Grabar())
         Assert.Equal({ConChecksum(trama81)}, enviadas)
         Assert.Equal({GrabadoOK}, textos)
+        Dim f As frmMain = Programa.Form
+        Assert.True(Programa.Leer(Function() Not f.pnlBarraProgreso.Visible AndAlso f.TabControlPrincipal.TabPages.Cast(Of TabPage).All(Function(p) p.Enabled)))
     End Sub
 
     <Fact>

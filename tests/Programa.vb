@@ -189,9 +189,6 @@ Public NotInheritable Class Programa
     ''' front first, since a hidden button cannot be pressed. Call it on the program's thread.
     ''' </summary>
     Public Shared Sub Pulsar(ByVal boton As Button)
-        ' A job may leave the progress panel shown (and the tabs disabled): the user closes it first.
-        Dim f As frmMain = TryCast(boton.FindForm(), frmMain)
-        If f IsNot Nothing AndAlso boton IsNot f.btnCerrarBarraProgreso AndAlso f.pnlBarraProgreso.Visible Then f.btnCerrarBarraProgreso.PerformClick()
         Dim c As Control = boton
         Do While c IsNot Nothing
             If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then DirectCast(c.Parent, TabControl).SelectedTab = DirectCast(c, TabPage)
