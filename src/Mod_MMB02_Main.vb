@@ -314,7 +314,8 @@ Partial Module Mod_MMB02_Main
 
                     ' Message 6 fills 18 rows from fields 5 to 22. Message 8 fills 39 rows from
                     ' fields 5 to 43. A shorter reply throws, ends in the catch, and leaves the
-                    ' buffer as it is.
+                    ' buffer as it is. Message 21 fills a row for each field from 5 on, adding the
+                    ' rows its grid lacks.
                     If Trim(VectorRespuesta(4)) = "6" Then 'Si es el Estado Mensaje6 se procesa la Trama
                         frmMain.dgvmmbEstadoMensaje6.Item("Colmsg6Valor", 0).Value = VectorRespuesta(5)
                         frmMain.dgvmmbEstadoMensaje6.Item("Colmsg6Valor", 1).Value = VectorRespuesta(6)
@@ -379,11 +380,14 @@ Partial Module Mod_MMB02_Main
                     End If
 
                     If Trim(VectorRespuesta(4)) = "21" Then 'Si es el Estado Mensaje21 se procesa la Trama
-
+                        For i As Integer = 5 To VectorRespuesta.Length - 1
+                            If frmMain.dgvmmbEstadoMensaje21.Rows.Count < i - 4 Then frmMain.dgvmmbEstadoMensaje21.Rows.Add()
+                            frmMain.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", i - 5).Value = VectorRespuesta(i)
+                        Next
                     End If
 
-                    ' Any numeric type reaches this point, including 21 and types that have no
-                    ' handling. The reply is then consumed and counted as answered.
+                    ' Any numeric type reaches this point, including types that have no handling.
+                    ' The reply is then consumed and counted as answered.
                     tramaMMB02_RespuestaMensajeAISxEstado = ""
                     Return True
 

@@ -230,26 +230,36 @@ Public Class MMB02Tests
     End Sub
 
     <Fact>
-    Public Sub LosMensajesAIS6Y8RellenanSusTablas()
+    Public Sub LosMensajesAIS6_8Y21RellenanSusTablas()
         Programa.Conectar()
         Dim desde As Integer = Dispositivo.Lineas
         Dim textos = Programa.Ejecutar(Sub()
                                            ElegirMMB1EnEstado()
                                            ' The state request clears the tab first, as a user asks it first.
                                            Programa.Pulsar(F.btnVerEstadoBaliza_MMB02)
+                                           Programa.Pulsar(F.btnmmbEstadoMsgAis21)
+                                           ' Another state request clears the tab again; every grid is filled anew.
+                                           Programa.Pulsar(F.btnVerEstadoBaliza_MMB02)
                                            Programa.Pulsar(F.btnmmbEstadoMsgAis6)
                                            Programa.Pulsar(F.btnmmbEstadoMsgAis8)
+                                           Programa.Pulsar(F.btnmmbEstadoMsgAis21)
                                        End Sub)
         Assert.Empty(textos)
         Dim recibidas = TramasRecibidas(desde)
         Assert.Contains(recibidas, Function(l) l.Contains("$MTUPC,13,MMB1,2,6*"))
         Assert.Contains(recibidas, Function(l) l.Contains("$MTUPC,13,MMB1,2,8*"))
+        Assert.Equal(2, recibidas.Where(Function(l) l.Contains("$MTUPC,13,MMB1,2,21*")).Count)
+        ' Message 21 shows the fields of the stand-in's last reply from field 5 on, in order.
+        Dim respuesta21 As String = Dispositivo.LineasDesde(desde).Last(Function(l) l.Contains(">> $MMB02,13,MMB1,2,21,"))
+        Dim valores21 = respuesta21.Substring(respuesta21.IndexOf("$")).Split("*"c)(0).Split(","c).Skip(5).ToList
         Programa.Ejecutar(Sub()
                               Assert.Equal("992240002", F.dgvmmbEstadoMensaje6.Item("Colmsg6Valor", 0).Value)
                               Assert.Equal("21", F.dgvmmbEstadoMensaje6.Item("Colmsg6Valor", 5).Value)
                               Assert.Equal("992240002", F.dgvmmbEstadoMensaje8.Item("Colmsg8Valor", 0).Value)
                               Assert.Equal("0", F.dgvmmbEstadoMensaje8.Item("Colmsg8Valor", 38).Value)
+                              Assert.Equal(valores21, F.dgvmmbEstadoMensaje21.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Colmsg21Valor").Value)).ToList)
                           End Sub)
+        Assert.Equal("992240002", valores21(0))
     End Sub
 
     <Fact>
