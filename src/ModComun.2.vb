@@ -177,8 +177,11 @@ Partial Module ModComun
                             CtrlEncontrado.checked = Cadena
                         End If
 
+                        ' A number box's text is parsed into its Value within Minimum and Maximum, as
+                        ' .NET does on setting the text; Mono does not always do it.
                         If TypeOf CtrlEncontrado Is NumericUpDown Then
                             CtrlEncontrado.Text = Cadena
+                            If IsNumeric(Cadena) Then CtrlEncontrado.Value = Math.Min(Math.Max(CDec(Cadena), CtrlEncontrado.Minimum), CtrlEncontrado.Maximum)
                         End If
 
                         If TypeOf CtrlEncontrado Is Label Then

@@ -27,8 +27,8 @@ Partial Module ModComun
                 If TypeOf gbox Is MaskedTextBox Then gbox.text = ""
                 If TypeOf gbox Is ComboBox Then gbox.selecteditem = Nothing
                 If TypeOf gbox Is RadioButton Then gbox.checked = False
-                ' Sets the displayed value to 0, not the Minimum.
-                If TypeOf gbox Is NumericUpDown Then gbox.text = 0
+                ' A number box goes to 0 within its Minimum and Maximum, and shows that value.
+                If TypeOf gbox Is NumericUpDown Then gbox.Value = Math.Min(Math.Max(0D, gbox.Minimum), gbox.Maximum)
                 If TypeOf gbox Is DataGridView Then gbox.rows.clear()
 
                 ' Status pictures go back to the grey icon.
@@ -64,7 +64,7 @@ Partial Module ModComun
                 If TypeOf gbox Is RadioButton Then gbox.checked = False
                 If TypeOf gbox Is PictureBox Then gbox.Image = frmMain.pboxIconoGris.Image
 
-                If TypeOf gbox Is NumericUpDown Then gbox.text = 0
+                If TypeOf gbox Is NumericUpDown Then gbox.Value = Math.Min(Math.Max(0D, gbox.Minimum), gbox.Maximum)
                 If TypeOf gbox Is DataGridView Then gbox.rows.clear()
                 ' Tab pages derive from Panel, so the pages of a TabControl are cleared through
                 ' the Panel check below.

@@ -138,31 +138,43 @@ Public Class MMB02Tests
     End Sub
 
     <Fact>
-    Public Sub ElFicheroGuardadoYAbiertoRestableceLaPestanya()
+    Public Sub ElFicheroGuardadoYAbiertoRestableceLaPestanyaYEscribirEnviaSusValores()
         Dim fichero As String = Path.Combine(Path.GetTempPath(), "mmb02_" & Guid.NewGuid.ToString("N") & ".mmb")
         Try
-            Dim guardar = Programa.Ejecutar(Sub()
-                                                RellenarVacios()
-                                                F.txtmmbIDFaro.Text = "FICHERO"
-                                                F.nudmmbResetRadio.Value = 33
-                                                F.chkmmbDispositivosGSM2.Checked = True
-                                                F.cmbmmbPotenciaRadio.SelectedIndex = 1
-                                                Programa.Pulsar(F.btnGuardarFicheroMMB02)
-                                            End Sub, fichero)
-            Assert.Equal({mvarCadenasRecursos(1072)}, guardar)
-            Assert.True(File.Exists(fichero))
+            ' On a stand-in of its own: the beacon keeps what is written from the file.
+            ConOtroDispositivo(Sub(consola)
+                                   Assert.Empty(LeerMMB1())
+                                   Dim guardar = Programa.Ejecutar(Sub()
+                                                                       RellenarVacios()
+                                                                       F.nudmmbResetRadio.Value = 33
+                                                                       F.chkmmbDispositivosGSM2.Checked = True
+                                                                       F.cmbmmbPotenciaRadio.SelectedIndex = 1
+                                                                       Programa.Pulsar(F.btnGuardarFicheroMMB02)
+                                                                   End Sub, fichero)
+                                   Assert.Equal({mvarCadenasRecursos(1072)}, guardar)
+                                   Assert.True(File.Exists(fichero))
 
-            Dim abrir = Programa.Ejecutar(Sub()
-                                              Borrar_Formulario(F.tabMMB02)
-                                              Programa.Pulsar(F.btnAbrirFicheroMMB02)
-                                          End Sub, fichero)
-            Assert.Empty(abrir)
-            Programa.Ejecutar(Sub()
-                                  Assert.Equal("FICHERO", F.txtmmbIDFaro.Text)
-                                  Assert.Equal("33", F.nudmmbResetRadio.Text)
-                                  Assert.True(F.chkmmbDispositivosGSM2.Checked)
-                                  Assert.Equal(1, F.cmbmmbPotenciaRadio.SelectedIndex)
-                              End Sub)
+                                   Dim abrir = Programa.Ejecutar(Sub()
+                                                                     F.mnuNuevo.PerformClick()
+                                                                     Programa.Pulsar(F.btnAbrirFicheroMMB02)
+                                                                 End Sub, MsgBoxResult.Yes, fichero)
+                                   Assert.Equal({mvarCadenasRecursos(1004)}, abrir)
+                                   Programa.Ejecutar(Sub()
+                                                         Assert.Equal("MMB1", F.txtmmbIDFaro.Text)
+                                                         Assert.Equal({"33", "33", "2", "992240002"}, {F.nudmmbResetRadio.Text, CStr(F.nudmmbResetRadio.Value), CStr(F.nudmmbNumDispositivoRed.Value), CStr(F.nudmmbNumeroMMSI.Value)})
+                                                         Assert.True(F.chkmmbDispositivosGSM2.Checked)
+                                                         Assert.Equal(1, F.cmbmmbPotenciaRadio.SelectedIndex)
+                                                     End Sub)
+
+                                   ' Escribir right after opening sends the file's numbers: the beacon gives them back.
+                                   Assert.Equal({mvarCadenasRecursos(1006)}, Programa.Ejecutar(Sub() Programa.Pulsar(F.btnmmbEscribirMemoria)))
+                                   Assert.Empty(LeerMMB1())
+                                   Assert.Equal({33D, 992240002D}, Programa.Leer(Function() {F.nudmmbResetRadio.Value, F.nudmmbNumeroMMSI.Value}))
+
+                                   ' Nuevo takes a number box to 0, its value too.
+                                   Programa.Ejecutar(Sub() F.mnuNuevo.PerformClick(), MsgBoxResult.Yes)
+                                   Assert.Equal({"0", "0"}, Programa.Leer(Function() {F.nudmmbResetRadio.Text, CStr(F.nudmmbResetRadio.Value)}))
+                               End Sub)
         Finally
             File.Delete(fichero)
         End Try

@@ -194,9 +194,9 @@ Public Class MTU400Tests
                                        Programa.Pulsar(f.btnMtu400AbrirFichero)
                                    End Sub, ruta)
         Assert.Empty(textos)
-        Assert.Equal("MSM | 11,75 | 123 | True | MTU400",
+        Assert.Equal("MSM | 11,75 | 123 | 123 | True | MTU400",
                      Programa.Leer(Function() String.Join(" | ", f.cmbmtu400TipoMensaje6.Text, f.txtmtu400TensionAlarmaBateriaBaja.Text,
-                                                          f.nudmtu400DAC6.Text, f.rbmtu400SensorGiro.Checked, f.txtmtu400Dispositivo.Text)))
+                                                          f.nudmtu400DAC6.Text, f.nudmtu400DAC6.Value, f.rbmtu400SensorGiro.Checked, f.txtmtu400Dispositivo.Text)))
         File.Delete(ruta)
     End Sub
 
