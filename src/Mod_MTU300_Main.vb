@@ -2482,7 +2482,7 @@ Module Mod_MTU300_Main
                 tConf(42) = CByte(tTemp)
             End If
             'Elemento>Estado eslabón inicial.
-            If (frmMain.rbAbierto1.Visible = False And frmMain.rbAbierto2.Visible = False) And (frmMain.rbAbierto3.Visible = False And frmMain.rbAbierto4.Visible = False) Then
+            If (VisibleEnSuPagina(frmMain.rbAbierto1) = False And VisibleEnSuPagina(frmMain.rbAbierto2) = False) And (VisibleEnSuPagina(frmMain.rbAbierto3) = False And VisibleEnSuPagina(frmMain.rbAbierto4) = False) Then
                 tCadenillaConfiguracion += "0"
                 tConf(43) = 0
             Else
@@ -2681,7 +2681,7 @@ Module Mod_MTU300_Main
                 tConf(64) = CByte(frmMain.cboxFuncionalidadExterna.SelectedIndex)
             End If
             'Elemento>Tiempo activación externa 1
-            If (frmMain.txtTmpActivacionExt1.Visible = False And frmMain.txtTmpActivacionExt2.Visible = False) And (frmMain.txtTmpActivacionExt3.Visible = False And frmMain.txtTmpActivacionExt4.Visible = False) Then
+            If (VisibleEnSuPagina(frmMain.txtTmpActivacionExt1) = False And VisibleEnSuPagina(frmMain.txtTmpActivacionExt2) = False) And (VisibleEnSuPagina(frmMain.txtTmpActivacionExt3) = False And VisibleEnSuPagina(frmMain.txtTmpActivacionExt4) = False) Then
                 tCadenillaConfiguracion += "00"
                 tConf(65) = 0
                 tConf(66) = 0
@@ -2696,7 +2696,7 @@ Module Mod_MTU300_Main
                 tConf(66) = TempValue Mod 256
             End If
             'Elemento>Tiempo activación externa 2
-            If (frmMain.txtTmpActivacionExt1.Visible = False And frmMain.txtTmpActivacionExt2.Visible = False) And (frmMain.txtTmpActivacionExt3.Visible = False And frmMain.txtTmpActivacionExt4.Visible = False) Then
+            If (VisibleEnSuPagina(frmMain.txtTmpActivacionExt1) = False And VisibleEnSuPagina(frmMain.txtTmpActivacionExt2) = False) And (VisibleEnSuPagina(frmMain.txtTmpActivacionExt3) = False And VisibleEnSuPagina(frmMain.txtTmpActivacionExt4) = False) Then
                 tCadenillaConfiguracion += "00"
                 tConf(67) = 0
                 tConf(68) = 0
@@ -2707,7 +2707,7 @@ Module Mod_MTU300_Main
                 tConf(68) = TempValue Mod 256
             End If
             'Elemento>Tiempo activación externa 3
-            If (frmMain.txtTmpActivacionExt1.Visible = False And frmMain.txtTmpActivacionExt2.Visible = False) And (frmMain.txtTmpActivacionExt3.Visible = False And frmMain.txtTmpActivacionExt4.Visible = False) Then
+            If (VisibleEnSuPagina(frmMain.txtTmpActivacionExt1) = False And VisibleEnSuPagina(frmMain.txtTmpActivacionExt2) = False) And (VisibleEnSuPagina(frmMain.txtTmpActivacionExt3) = False And VisibleEnSuPagina(frmMain.txtTmpActivacionExt4) = False) Then
                 tCadenillaConfiguracion += "00"
                 tConf(69) = 0
                 tConf(70) = 0
@@ -2718,7 +2718,7 @@ Module Mod_MTU300_Main
                 tConf(70) = TempValue Mod 256
             End If
             'Elemento>Tiempo activación externa 4
-            If (frmMain.txtTmpActivacionExt1.Visible = False And frmMain.txtTmpActivacionExt2.Visible = False) And (frmMain.txtTmpActivacionExt3.Visible = False And frmMain.txtTmpActivacionExt4.Visible = False) Then
+            If (VisibleEnSuPagina(frmMain.txtTmpActivacionExt1) = False And VisibleEnSuPagina(frmMain.txtTmpActivacionExt2) = False) And (VisibleEnSuPagina(frmMain.txtTmpActivacionExt3) = False And VisibleEnSuPagina(frmMain.txtTmpActivacionExt4) = False) Then
                 tCadenillaConfiguracion += "00"
                 tConf(71) = 0
                 tConf(72) = 0
@@ -2796,7 +2796,7 @@ Module Mod_MTU300_Main
             End If
 
             'Elemento>Estado inicial de las salidas.
-            If (frmMain.rbnAbiertoMTU200Salida1.Visible = False And frmMain.rbnAbiertoMTU200Salida2.Visible = False) And frmMain.rbnAbiertoMTU200Salida3.Visible = False Then
+            If (VisibleEnSuPagina(frmMain.rbnAbiertoMTU200Salida1) = False And VisibleEnSuPagina(frmMain.rbnAbiertoMTU200Salida2) = False) And VisibleEnSuPagina(frmMain.rbnAbiertoMTU200Salida3) = False Then
                 tCadenillaConfiguracion += "0"
                 tConf(95) = 0
             Else
@@ -2823,7 +2823,7 @@ Module Mod_MTU300_Main
                 tConf(95) = TempValue
             End If
             'Elemento>Activación de tiempo salida 1
-            If frmMain.txtMTU200TmpSalida1.Visible = False Then
+            If VisibleEnSuPagina(frmMain.txtMTU200TmpSalida1) = False Then
                 tCadenillaConfiguracion += "00"
                 tConf(96) = 0
                 tConf(97) = 0
@@ -2834,7 +2834,7 @@ Module Mod_MTU300_Main
                 tConf(97) = TempValue Mod 256
             End If
             'Elemento>Activación de tiempo salida 2
-            If frmMain.txtMTU200TmpSalida2.Visible = False Then
+            If VisibleEnSuPagina(frmMain.txtMTU200TmpSalida2) = False Then
                 tCadenillaConfiguracion += "00"
                 tConf(98) = 0
                 tConf(99) = 0
@@ -2845,7 +2845,7 @@ Module Mod_MTU300_Main
                 tConf(99) = TempValue Mod 256
             End If
             'Elemento>Activación de tiempo salida 3
-            If frmMain.txtMTU200TmpSalida3.Visible = False Then
+            If VisibleEnSuPagina(frmMain.txtMTU200TmpSalida3) = False Then
                 tCadenillaConfiguracion += "00"
                 tConf(100) = 0
                 tConf(101) = 0
@@ -2923,7 +2923,7 @@ Module Mod_MTU300_Main
                 tConf(109) = CByte(frmMain.cmbTipoDispositivoRadiocraft.SelectedIndex)
             End If
             'Elemento>Tipo externa
-            If (frmMain.cmbTipoExterna1.Visible = False And frmMain.cmbTipoExterna2.Visible = False) And (frmMain.cmbTipoExterna3.Visible = False And frmMain.cmbTipoExterna4.Visible = False) Then
+            If (VisibleEnSuPagina(frmMain.cmbTipoExterna1) = False And VisibleEnSuPagina(frmMain.cmbTipoExterna2) = False) And (VisibleEnSuPagina(frmMain.cmbTipoExterna3) = False And VisibleEnSuPagina(frmMain.cmbTipoExterna4) = False) Then
                 tCadenillaConfiguracion += "0"
                 tConf(110) = 0
             Else
@@ -3063,4 +3063,18 @@ Module Mod_MTU300_Main
             MsgBox("3022 Error: " & Err.Description & vbNewLine & mvarCadenasRecursos(1073), MsgBoxStyle.Information)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Visible as the device's visible-parameter pages leave it: a control on a page that is not in
+    ''' front reads Visible = False, so its page is brought to front first, as RecorrerSubControl does
+    ''' for the .er3 file. The tab control stays on that page.
+    ''' </summary>
+    Private Function VisibleEnSuPagina(ByVal Ctrl As Control) As Boolean
+        Dim Pagina As Control = Ctrl.Parent
+        Do Until TypeOf Pagina Is TabPage
+            Pagina = Pagina.Parent
+        Loop
+        CType(Pagina.Parent, TabControl).SelectTab(CType(Pagina, TabPage))
+        Return Ctrl.Visible
+    End Function
 End Module

@@ -360,10 +360,17 @@ Public Class MTU300Tests
         Dim f As frmMain = Programa.Form
         Assert.Empty(LeerBALIZA1())
         Dim fichero As String = Temporal("sbd")
+        Dim otro As String = Temporal("sbd")
+        Dim salidas = Function() {f.txtMTU200TmpSalida1, f.txtMTU200TmpSalida2, f.txtMTU200TmpSalida3}
         Try
-            ' A parameter the beacon does not have (hidden) is saved as not programmed.
+            ' A parameter the beacon does not have (hidden) is saved as not programmed; the output
+            ' times are saved whatever page of the outputs is in front.
             Dim textos = Programa.Ejecutar(Sub()
                                                f.txtRPM.Visible = False
+                                               f.txtMTU200TmpSalida1.Text = "001,5"
+                                               f.txtMTU200TmpSalida2.Text = "002,0"
+                                               f.txtMTU200TmpSalida3.Text = "010,5"
+                                               f.TabSalidaIridium.SelectedTab = f.TabPage34
                                                Programa.Pulsar(f.btnEscribirFicheroIridium)
                                            End Sub, fichero)
             Assert.Equal({mvarCadenasRecursos(1072)}, textos)
@@ -372,6 +379,9 @@ Public Class MTU300Tests
                                            f.txtMaximaTemperatura.Text = "1"
                                            f.txtIDBaliza.Text = "OTRA"
                                            f.rbCerrado1.Checked = True
+                                           For Each caja In salidas()
+                                               caja.Text = ""
+                                           Next
                                            Programa.Pulsar(f.btnLeerFicheroIridium)
                                        End Sub, fichero)
             Assert.Empty(textos)
@@ -379,6 +389,16 @@ Public Class MTU300Tests
                          Programa.Leer(Function() {f.txtMaximaTemperatura.Text, f.txtIDBaliza.Text, CStr(f.rbAbierto1.Checked), f.txtTensionBateriaBaja.Text, f.txtInfoNumSerie.Text}))
             Assert.False(Programa.Leer(Function() MMB02Tests.SeVe(f.txtRPM)))
             Assert.True(Programa.Leer(Function() MMB02Tests.SeVe(f.txtMinSatelites)))
+            Assert.Equal({"001,5", "002,0", "010,5"}, Programa.Leer(Function() salidas().Select(Function(c) c.Text).ToArray))
+
+            ' An output time the beacon does not have stays not programmed.
+            Programa.Ejecutar(Sub()
+                                  f.txtMTU200TmpSalida2.Visible = False
+                                  Programa.Pulsar(f.btnEscribirFicheroIridium)
+                                  f.txtMTU200TmpSalida2.Visible = True
+                                  Programa.Pulsar(f.btnLeerFicheroIridium)
+                              End Sub, otro, otro)
+            Assert.Equal({True, False, True}, Programa.Leer(Function() salidas().Select(Function(c) MMB02Tests.SeVe(c)).ToArray))
 
             ' Inicializar clears the tab and shows every parameter again.
             Programa.Ejecutar(Sub() Programa.Pulsar(f.btnMostrarParametros))
@@ -387,6 +407,7 @@ Public Class MTU300Tests
             Assert.Equal("", Programa.Leer(Function() f.txtMaximaTemperatura.Text))
         Finally
             File.Delete(fichero)
+            File.Delete(otro)
         End Try
     End Sub
 
