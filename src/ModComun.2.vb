@@ -66,7 +66,7 @@ Partial Module ModComun
             If LlamadaMenu Then
                 ' The last three characters of the path pick the tab, so a file loaded from the
                 ' menu must end in coo, er3, mmb or mt4 to select one.
-                NomForm = Right(NomFichero, 3)
+                NomForm = LCase(Right(NomFichero, 3))
                 Select Case NomForm
                     Case "coo"
                         ControlContenedor = frmMain.tabCoordinador
@@ -103,14 +103,14 @@ Partial Module ModComun
             Cadena = ""
             ReDim Campos(0)
 
-            For Linea = 1 To Lineas.Length - 1
+            For Linea = Linea To Lineas.Length - 1
                 If Lineas(Linea) <> "" Then
                     ' Value lines are split on "#": field 1 is a "/" path whose first segment is
                     ' the control name, field 2 is "True" for visible, field 3 is the value; field
                     ' 0 is not read.
                     Campos = Split(Lineas(Linea), "#")
 
-                    If Campos.Length > 2 Then
+                    If Campos.Length > 3 Then
                         CAD = Split(Campos(1), "/")
                         If Campos(2) = "True" Then
                             Valido = True
@@ -197,10 +197,12 @@ Partial Module ModComun
 
             ' After loading an MMB file its sub-tab and output list are reset to their first
             ' entry.
-            If ControlContenedor.Name = frmMain.tabMMB02.Name Then
+            If ControlContenedor IsNot Nothing AndAlso ControlContenedor.Name = frmMain.tabMMB02.Name Then
                 frmMain.TabEntradasExternas.SelectedIndex = 0
                 frmMain.lblmmbConfSalida9.SelectedIndex = 0
             End If
+
+            Return True
 
         Catch ex
             ' Linea is the index into Lineas where loading stopped.
@@ -256,8 +258,9 @@ Partial Module ModComun
 
         Try
             Reader = New StreamReader(File)
-            Version = Reader.ReadLine.Replace("Version: ", "")
+            Version = Reader.ReadLine
             Reader.Close()
+            Version = Version.Replace("Version: ", "")
 
             If Version <> mvarVersion Then
                 Result = MsgBox("(" & Version & ") " &
@@ -315,7 +318,7 @@ Partial Module ModComun
                         ReDim Preserve mvarCadenasRecursos(ultimo)
                         mvarCadenasRecursos(ultimo) = Campos(1)
                     Else
-                        mvarCadenasRecursos(ultimo) = Campos(1)
+                        mvarCadenasRecursos(CInt(Campos(0))) = Campos(1)
                     End If
                 End If
             Next

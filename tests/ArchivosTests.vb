@@ -13,6 +13,7 @@ Public Class ArchivosTests
     Public Sub ElCoordinadorGuardadoSeRecuperaYNuevoLoBorraSinTocarFabricante()
         Dim f As frmMain = Programa.Form
         Dim fichero As String = Temporal("coo")
+        Dim mayusculas As String = Temporal("COO")
         Try
             ' Guardar (menu) saves (1072); an incomplete form asks first (1005).
             Dim textos = Programa.Ejecutar(Sub()
@@ -38,9 +39,18 @@ Public Class ArchivosTests
                               End Sub, fichero)
             Assert.Equal("tabCoordinador", Programa.Leer(Function() f.TabControlPrincipal.SelectedTab.Name))
             Assert.Equal("4321", Programa.Leer(Function() f.txttrnsPassBaliza.Text))
+
+            ' An extension in capitals picks the same tab.
+            File.Copy(fichero, mayusculas)
+            Assert.Empty(Programa.Ejecutar(Sub()
+                                               f.TabControlPrincipal.SelectedTab = f.TabFirmware
+                                               f.mnuAbrir.PerformClick()
+                                           End Sub, mayusculas))
+            Assert.Equal("tabCoordinador", Programa.Leer(Function() f.TabControlPrincipal.SelectedTab.Name))
         Finally
             Programa.Ejecutar(Sub() f.txtNombreFirmware.Text = "")
             File.Delete(fichero)
+            File.Delete(mayusculas)
         End Try
     End Sub
 

@@ -93,7 +93,7 @@ Public Class InicioTests
         Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "lang")
         Dim prueba As String = Path.Combine(carpeta, "Reglas.lng")
         Try
-            File.WriteAllText(prueba, "3" & vbTab & "tres" & vbCrLf & "sin tabulador" & vbCrLf & "7" & vbTab & " siete " & vbCrLf & "8" & vbTab & "a" & vbTab & "b" & vbCrLf, New Text.UTF8Encoding(True))
+            File.WriteAllText(prueba, "3" & vbTab & "tres" & vbCrLf & "sin tabulador" & vbCrLf & "7" & vbTab & " siete " & vbCrLf & "5" & vbTab & "cinco" & vbCrLf & "8" & vbTab & "a" & vbTab & "b" & vbCrLf, New Text.UTF8Encoding(True))
             Dim resultado As Boolean = False
             Dim cadenas() As String = Nothing
             Programa.Ejecutar(Sub()
@@ -104,6 +104,7 @@ Public Class InicioTests
             Assert.Equal(8, cadenas.Length)
             Assert.Equal("tres", cadenas(3))
             Assert.Null(cadenas(4))
+            Assert.Equal("cinco", cadenas(5))
             Assert.Equal(" siete ", cadenas(7))
 
             File.WriteAllText(prueba, "x" & vbTab & "no es un número" & vbCrLf, New Text.UTF8Encoding(True))
