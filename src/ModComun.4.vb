@@ -59,7 +59,7 @@ Partial Module ModComun
             ' Repaints now so the wait cursor shows before the read blocks the UI thread.
             frmMain.Refresh()
             Dim resultado As String = ""
-            resultado = My.Computer.FileSystem.ReadAllText(ruta_fichero, System.Text.Encoding.UTF7)
+            resultado = My.Computer.FileSystem.ReadAllText(ruta_fichero, System.Text.Encoding.Default)
             frmMain.Cursor = Cursors.Default
             Return resultado
         Catch ex As Exception
