@@ -84,7 +84,7 @@ Partial Module ModComun
         Dim visible As Boolean = True
         Dim tipo As String = ""
         Dim extension As String
-        Dim Archivo As System.IO.StreamWriter
+        Dim Archivo As System.IO.StreamWriter = Nothing
         Try
             Dim mipage As TabPage = frmMain.TabControlPrincipal.SelectedTab
 
@@ -125,7 +125,6 @@ Partial Module ModComun
                 If TypeOf gbox Is TabControl Then Call RecorrerSubControl(gbox, mensaje)
                 If TypeOf gbox Is Panel Then Call RecorrerSubControl(gbox, mensaje)
 
-                If TypeOf gbox Is GroupBox Then Call RecorrerSubControl(gbox, mensaje)
                 If TypeOf gbox Is CheckBox Then
                     mensaje &= "#" & tipo & "#" & visible & "#" & gbox.checked.ToString & vbCrLf
                 End If
@@ -163,7 +162,9 @@ Partial Module ModComun
 
 
             MsgBox(mvarCadenasRecursos(1072), MsgBoxStyle.Information)
+            Return True
         Catch ex As Exception
+            If Archivo IsNot Nothing Then Archivo.Close()
             MsgBox("290 Error: " & ex.Message)
         End Try
     End Function
