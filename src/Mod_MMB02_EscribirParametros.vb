@@ -745,11 +745,11 @@ Module Mod_MMB02_EscribirParametros
                 str_bajo = Opcion_recibe Mod 256
                 Vector_envio(6) = Vector_envio(6) & str_alto & "," & str_bajo
 
-                ' Frame 243/40 holds the battery threshold, the daily SMS limits for GSM1 and
+                ' Frame 243/38 holds the battery threshold, the daily SMS limits for GSM1 and
                 ' GSM2, analog inputs 1 and 2, the control-centre SMS masks, the AP minimum,
                 ' maximum temperature, outputs 1 to 4, the GPS on and off times, RadioBorneo, the
                 ' GPS quality and satellite limits, and the clock offset settings, in that order.
-                Vector_envio(7) = "$MTUPC,03," & ID_MMB02 & "," & cod_dispositivo & ",243,40,"
+                Vector_envio(7) = "$MTUPC,03," & ID_MMB02 & "," & cod_dispositivo & ",243,38,"
 
                 'Tension baja batería
                 Opcion_recibe = ConvertirDecimalEntero(.txtmmbTensionBateriaBaja.Text, 2, 2)

@@ -44,7 +44,7 @@ Public Class MMB02Tests
         F.txtMMBEstadoNumero.Text = "2"
     End Sub
 
-    Private Shared Function LeerMMB1() As List(Of String)
+    Friend Shared Function LeerMMB1() As List(Of String)
         Return Programa.Ejecutar(Sub()
                                      F.chkmmbConexionRS232.Checked = False
                                      F.chkmmbIncluirDescripciones.Checked = False
@@ -113,6 +113,11 @@ Public Class MMB02Tests
                                        End Sub)
         Assert.Equal({mvarCadenasRecursos(1006)}, textos)
         Assert.Contains(TramasRecibidas(desde), Function(l) l.Contains("$MTUPC,03,MMB1,2,0,35,"))
+        ' Each write frame declares as many values as it carries.
+        For Each trama In TramasRecibidas(desde).Where(Function(l) l.Contains("$MTUPC,03,"))
+            Dim campos = trama.Substring(trama.IndexOf("$")).Split("*"c)(0).Split(","c)
+            Assert.True(CInt(campos(5)) = campos.Length - 6, trama)
+        Next
         Assert.Empty(LeerMMB1())
         Assert.Equal(12D, Programa.Leer(Function() F.nudmmbResetRadio.Value))
 
