@@ -1574,6 +1574,8 @@ Partial Module Mod_MMB02_LeerParametros
                     If (resultadoNumerico >= 8388608) Then
                         frmMain.cmbmmbSignoAPotFactorB.SelectedItem = "-"
                         resultadoNumerico = resultadoNumerico - 8388608
+                    Else
+                        frmMain.cmbmmbSignoAPotFactorB.SelectedItem = "+"
                     End If
                     frmMain.txtmmbAPotFactorB.Text = Mod_Funciones.ConvertirEnteroDecimal(resultadoNumerico, 3, 2)
 
