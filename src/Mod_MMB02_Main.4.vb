@@ -170,6 +170,12 @@ Partial Module Mod_MMB02_Main
                     Return False
                 End If
 
+                If .txtmmbMinimaAnal5.TextLength = 0 And .txtmmbMinimaAnal5.Visible = True Then
+                    MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Information, mvarCadenasRecursos(1045))
+                    .txtmmbMinimaAnal5.Focus()
+                    Return False
+                End If
+
                 If .txtmmbMinimaAnal6.TextLength = 0 And .txtmmbMinimaAnal6.Visible = True Then
                     MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Information, mvarCadenasRecursos(1045))
                     .txtmmbMinimaAnal6.Focus()
