@@ -52,15 +52,15 @@ Partial Module Mod_MMB02_Main
                     frmMain.lblTextoProgreso.Text = mvarCadenasRecursos(1032) & " " & CType((i + 1), String) & "\" & CType(VectorTramasMMB02.Length, String) & " " & mvarCadenasRecursos(1033) & " " & CType((k + 1), String) & "\" & CType(ContReintentos, String)
 
                     'Recupera el tiempo actual y le añade el timeout 
-                    TiempoDeEspera = (Now.AddMilliseconds(TimeOut)).ToString("dd/MM/yyyy HH:mm:ss.fff")
+                    TiempoDeEspera = (Now.AddMilliseconds(TimeOut)).ToString("yyyy/MM/dd HH:mm:ss.fff")
 
                     While RespuestaObtenida = False
                         ' The loop polls the reply buffers without sleeping. Without DoEvents the
                         ' form would not repaint and pending events would not run during the wait.
                         My.Application.DoEvents()
                         If mvarAbortarProcesoActualBP = True Then 'Salir si el usuario ha ordenado abortar el Proceso Principal
-                            ' This leaves only the retry loop of the current frame. The outer loop
-                            ' goes on to the next frame.
+                            ' This leaves the retry loop of the current frame. The outer loop
+                            ' then stops as well.
                             Exit For
                         End If
 
@@ -76,10 +76,10 @@ Partial Module Mod_MMB02_Main
                             ' This function returns False on a busy-beacon report or an exception.
                             ' That restarts the deadline at now plus TimeOut, so the current
                             ' attempt waits a full timeout again.
-                            TiempoDeEspera = (Now.AddMilliseconds(TimeOut)).ToString("dd/MM/yyyy HH:mm:ss.fff")
+                            TiempoDeEspera = (Now.AddMilliseconds(TimeOut)).ToString("yyyy/MM/dd HH:mm:ss.fff")
                         End If
 
-                        TiempoActual = (Now.ToString("dd/MM/yyyy HH:mm:ss.fff"))
+                        TiempoActual = (Now.ToString("yyyy/MM/dd HH:mm:ss.fff"))
 
                         'Comprobación del Timeout
                         If TiempoActual > TiempoDeEspera And RespuestaObtenida = False Then
@@ -97,6 +97,7 @@ Partial Module Mod_MMB02_Main
                     'Retardo de emisión de cada trama interna
                     RetardoGPRS(1000)
                 Next
+                If mvarAbortarProcesoActualBP = True Then Exit For
             Next
 
             'Oculta la barra de progreso de la ventana principal.
