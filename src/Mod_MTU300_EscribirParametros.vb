@@ -14,11 +14,11 @@ Module Mod_MTU300_EscribirParametros
 
             'Establecer el formato de los valores del formulario
             If Not ComprobarFormularioMTU300() Then Exit Sub
-            ' Only reached when ComprobarFormularioMTU300 returns True. Any exception thrown while
-            ' building or sending the frames is caught and dropped, so the user is not told about
-            ' it.
+            ' Only reached when ComprobarFormularioMTU300 returns True. An exception that reaches
+            ' the Catch is shown to the user; the frame builder resumes past its own errors.
             MTU300_EscribirMemoriaMTU300_ParametrosGenerales()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
