@@ -91,9 +91,8 @@ Module Mod_MTU400
                         My.Application.DoEvents()
                         'Permitir Salir:
                         If mvarAbortarProcesoActualBP = True Then
-                            ' Jumping to Sale ends the retries for this frame only. The outer loop
-                            ' carries on with the next frame, which is still sent before the flag
-                            ' is checked again.
+                            ' Jumping to Sale ends the retries for this frame, and the flag is
+                            ' checked there again to stop sending the remaining frames.
                             GoTo Sale
                         End If
                         If MTU400_ComprobarRespuestaTrama(VectorTramasMTU400(IndexTrama), TipoTrama) Then
@@ -118,6 +117,7 @@ Module Mod_MTU400
                     End While
                 Next
 Sale:
+                If mvarAbortarProcesoActualBP = True Then Exit For
             Next
             MostrarBarraProgreso(False)
 
