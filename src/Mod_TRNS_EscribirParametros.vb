@@ -6,6 +6,8 @@
 ''' </summary>
 Module Mod_TRNS_EscribirParametros
 
+    Private blnFalloParametrosGenerales As Boolean
+
 
     ''' <summary>
     ''' The steps run in a fixed order: form check, parameter frames (command 11), then the command
@@ -21,7 +23,9 @@ Module Mod_TRNS_EscribirParametros
 
             End If
 
+            blnFalloParametrosGenerales = False
             TRNS_EscribirMemoriaTransceiver_ParametrosGenerales()
+            If blnFalloParametrosGenerales Then Exit Sub
 
             TRNS_EnviarTramaConfirmacionActualizacionParametros()
 
@@ -603,6 +607,7 @@ Module Mod_TRNS_EscribirParametros
             TRNS_Enviar_VectorTramasYProcesarRespuesta(strParametros, "11")
         Catch ex As Exception
             MsgBox("649 Error:" & Err.Description, MsgBoxStyle.Critical)
+            blnFalloParametrosGenerales = True
         End Try
     End Sub
 
