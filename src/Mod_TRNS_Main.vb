@@ -177,7 +177,7 @@ Module Mod_TRNS_Main
                     Salir = False
 
                     'Hora del timeOut en función del tiempo de reespuesta que indicado en el formulario.
-                    TiempoSalida = DateAndTime.Now.AddMilliseconds(TimeOut).ToString("dd/MM/yyyy HH:mm:ss.fff")
+                    TiempoSalida = DateAndTime.Now.AddMilliseconds(TimeOut).ToString("yyyy/MM/dd HH:mm:ss.fff")
 
                     'Indicar en pantalla
                     frmMain.lblTextoProgreso.Text = mvarCadenasRecursos(1032) & (NumeroDeEnvio + 1) & "\" & VectorTramas.Length & mvarCadenasRecursos(1033) & " " & (NumeroIntento + 1) & "\" & IntentosLimite
@@ -198,14 +198,14 @@ Module Mod_TRNS_Main
                             'Respuesta OK -> salgo del bucle de confirmación.
                             Salir = True
                             ' This jump skips the RetardoGPRS(1000) below, so the one-second pause
-                            ' runs only after an attempt that timed out, never after a confirmed
-                            ' frame. The abort-flag jump above behaves the same way and also lands
-                            ' on salida.
+                            ' runs here before it. The abort-flag jump above also lands on salida,
+                            ' without the pause.
+                            RetardoGPRS(1000)
                             GoTo salida
                         Else
 
                             'Se supera el plazo de recepción de respuesta sin haberse obtenido respuesta.
-                            HoraActual = Now.ToString("dd/MM/yyyy HH:mm:ss.fff")
+                            HoraActual = Now.ToString("yyyy/MM/dd HH:mm:ss.fff")
 
                             'Comparo la hora actual con el tiempo límite.
                             If HoraActual > TiempoSalida And Salir = False Then
@@ -238,10 +238,11 @@ Module Mod_TRNS_Main
 
                 Next
 
-' Reached after a confirmed reply, a set abort flag, an empty frame or the last attempt. Each case
-' moves on to the next frame, not out of the outer loop, and mvarAbortarProcesoActualBP is not
-' reset here.
+' Reached after a confirmed reply, a set abort flag, an empty frame or the last attempt. A set abort
+' flag leaves the outer loop; every other case moves on to the next frame. mvarAbortarProcesoActualBP
+' is not reset here.
 salida:
+            If mvarAbortarProcesoActualBP = True Then Exit For
 
             Next
 
