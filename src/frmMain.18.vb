@@ -480,6 +480,7 @@ Partial Public Class frmMain
             TRNS_ActualizarRegistroTransceiver_NUEVO()
             MostrarBarraProgreso(False)
         Catch ex As Exception
+            MostrarBarraProgreso(False)
             MsgBox("1730 Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
@@ -531,6 +532,10 @@ Partial Public Class frmMain
                         ' the hide after the If.
                         MostrarBarraProgreso(False) : MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Critical, "Error") : Exit Sub
                     End If
+                    ' A comma in the new name would shift the fields of the frame below.
+                    If numeroMMB.Contains(",") Then
+                        MostrarBarraProgreso(False) : MsgBox(mvarCadenasRecursos(1014), MsgBoxStyle.Critical, mvarCadenasRecursos(1010)) : Exit Sub
+                    End If
 
                     nombreCMT = InputBox(mvarCadenasRecursos(1012), mvarCadenasRecursos(1013))
                     If nombreCMT = "" Then
@@ -558,7 +563,7 @@ Partial Public Class frmMain
                     ' name A, MTU 5, MMB 7, CMT name 3 and CMT number 20 give
                     ' "$MTUPC,80,A,5,7,3,20". The same "80" is passed as the response code to
                     ' process.
-                    tramasTx(0) = "$MTUPC,80," & nombreMMB & "," & numeroMTU & "," & numeroMMB & "," & nombreCMT & "," & numeroCMT
+                    tramasTx(0) = "$MTUPC,80," & nombreMMB & "," & numeroMTU & "," & numeroMMB & "," & nombreCMT.Trim & "," & numeroCMT.Trim
                     ' Cleared before sending so that no earlier reply remains stored when this
                     ' request is processed.
                     LastTramaRespuestaCambioRedBaliza = ""

@@ -213,16 +213,19 @@ Public Class CoordinadorTests
     Public Sub CambiaLaRedDeUnaBaliza()
         Using otro As New OtroDispositivo("MTU300:BALIZA1:1", "MTU300:BALIZA3:3")
             Dim f As frmMain = Programa.Form
-            Dim textos = Programa.Ejecutar(Sub()
-                                               ' The row the registry of the coordinator shows for the beacon.
-                                               f.dgvEstado.Rows.Clear()
-                                               Dim fila As Integer = f.dgvEstado.Rows.Add()
-                                               f.dgvEstado.Item("colNombre", fila).Value = "BALIZA3"
-                                               f.dgvEstado.Item("colNum", fila).Value = "3"
-                                               f.dgvEstado.CurrentCell = f.dgvEstado.Item("colNum", fila)
-                                               Programa.Pulsar(f.btnCambiarRedBaliza)
-                                           End Sub, "NUEVA", "4", "9")
+            ' A comma in the new name would shift the fields of the frame: refused, nothing sent.
+            Dim coma = Programa.Ejecutar(Sub()
+                                             ' The row the registry of the coordinator shows for the beacon.
+                                             f.dgvEstado.Rows.Clear()
+                                             Dim fila As Integer = f.dgvEstado.Rows.Add()
+                                             f.dgvEstado.Item("colNombre", fila).Value = "BALIZA3"
+                                             f.dgvEstado.Item("colNum", fila).Value = "3"
+                                             f.dgvEstado.CurrentCell = f.dgvEstado.Item("colNum", fila)
+                                             Programa.Pulsar(f.btnCambiarRedBaliza)
+                                         End Sub, "NUEVA,4")
+            Assert.Equal({mvarCadenasRecursos(1009), mvarCadenasRecursos(1014)}, coma.Select(Function(t) t.Trim))
 
+            Dim textos = Programa.Ejecutar(Sub() Programa.Pulsar(f.btnCambiarRedBaliza), "NUEVA", " 4 ", "9")
             Assert.Equal({mvarCadenasRecursos(1009), mvarCadenasRecursos(1012), mvarCadenasRecursos(1015), mvarCadenasRecursos(1043) & "3"},
                          textos.Select(Function(t) t.Trim))
             Assert.Equal({"$MTUPC,80,BALIZA3,3,NUEVA,4,9"}, Esperar(Function() otro.Lineas, 1))
