@@ -228,8 +228,9 @@ Partial Public Class frmMain
             End If
 
             ' With Option Strict Off, a SelectedItem of Nothing compares equal to "", so having no
-            ' destination chosen ends in message 1018, as does having no command button checked.
-            If cmbmmbTelemandoDestino.SelectedItem <> "" And (rbnmmbTelemandoRadio_ResetSis.Checked Or rbnmmbTelemandoRadio_NewAutodetec.Checked Or rbnmmbTelemandoRadio_ModoSilent.Checked Or rbnmmbTelemando_ON.Checked Or rbnmmbTelemando_OFF.Checked) Then
+            ' destination chosen ends in message 1018, as does having no command button of the
+            ' group for the destination checked.
+            If cmbmmbTelemandoDestino.SelectedItem <> "" And ((cmbmmbTelemandoDestino.SelectedIndex = 0 And (rbnmmbTelemandoRadio_ResetSis.Checked Or rbnmmbTelemandoRadio_NewAutodetec.Checked Or rbnmmbTelemandoRadio_ModoSilent.Checked)) Or (cmbmmbTelemandoDestino.SelectedIndex <> 0 And (rbnmmbTelemando_ON.Checked Or rbnmmbTelemando_OFF.Checked))) Then
                 MostrarBarraProgreso(True)
 
                 ReDim TramasEnviar(0)
@@ -240,8 +241,8 @@ Partial Public Class frmMain
 
                 ' Index 0 takes its value from the radio group and any other index from the on/off
                 ' group, matching the group that cmbmmbTelemandoDestino_SelectedValueChanged makes
-                ' visible. A checked button from the other group adds no value after the last
-                ' comma.
+                ' visible. A checked button from the other group alone is refused at the check
+                ' above.
                 If cmbmmbTelemandoDestino.SelectedIndex = 0 Then
                     If rbnmmbTelemandoRadio_ResetSis.Checked Then
                         TramasEnviar(0) = TramasEnviar(0) & "0"

@@ -280,7 +280,7 @@ Public Class MMB02Tests
     End Sub
 
     <Fact>
-    Public Sub UnTelemandoAceptadoMuestra1040YUnoRechazado1041()
+    Public Sub UnTelemandoAceptadoMuestra1040YUnoSinOrdenDeSuDestinoMuestra1018()
         Programa.Conectar()
         Dim desde As Integer = Dispositivo.Lineas
         Dim aceptado = Programa.Ejecutar(Sub()
@@ -293,7 +293,8 @@ Public Class MMB02Tests
         Assert.Equal({mvarCadenasRecursos(1040)}, aceptado)
         Assert.Contains(TramasRecibidas(desde), Function(l) l.Contains("$MTUPC,05,MMB1,2,0,1*"))
 
-        ' An output's ON left ticked when the destination goes back to the station: no command.
+        ' An output's ON left ticked when the destination goes back to the station: no command
+        ' for that destination, so nothing is sent.
         desde = Dispositivo.Lineas
         Dim rechazado = Programa.Ejecutar(Sub()
                                               F.cmbmmbTelemandoDestino.SelectedIndex = 1
@@ -301,9 +302,10 @@ Public Class MMB02Tests
                                               F.cmbmmbTelemandoDestino.SelectedIndex = 0
                                               Programa.Pulsar(F.btnTelemandoEnviar_MMB02)
                                           End Sub)
-        Assert.Equal(mvarCadenasRecursos(1041), rechazado(0))
-        Assert.Contains(TramasRecibidas(desde), Function(l) l.Contains("$MTUPC,05,MMB1,2,0,*"))
+        Assert.Equal({mvarCadenasRecursos(1018)}, rechazado)
+        Assert.DoesNotContain(TramasRecibidas(desde), Function(l) l.Contains("$MTUPC,05,"))
         Programa.Ejecutar(Sub()
+                              F.rbnmmbTelemando_ON.Checked = False
                               F.txtTelmmbNombre.Text = ""
                               F.txtTelmmbNumeroBaliza.Text = ""
                           End Sub)
