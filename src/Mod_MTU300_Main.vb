@@ -379,7 +379,7 @@ Module Mod_MTU300_Main
                         'ncrementada en unos milisegundos (según el timeout nsertado) para que
                         'se produzca el desfase y que el transceiver "devuelva" por GoBoard.
                         'primera epoca vacia, activamos el timeout para cada reintento
-                        HoraPeticionDato = Now().AddMilliseconds(CDbl(TimeOutConexiones)).ToString("dd/MM/yyyy HH:mm:ss.fff")
+                        HoraPeticionDato = Now().AddMilliseconds(CDbl(TimeOutConexiones)).ToString("yyyy/MM/dd HH:mm:ss.fff")
                     End If
                     ' The deadline is set right after each send, so every attempt gets the full
                     ' timeout. The loop only reads the shared reply variables and the abort flag,
@@ -388,8 +388,8 @@ Module Mod_MTU300_Main
                     While IndicadorSuccess = False 'Bucle que espera una respuesta o provoca un Timeout.
                         'Miramos si hay algún mensaje nuevo...
                         Application.DoEvents()
-                        ' Exit For here ends the retries of the current frame only. The outer loop
-                        ' carries on with the next frame and does not stop the whole run.
+                        ' Exit For here ends the retries of the current frame. The outer loop
+                        ' then stops as well.
                         If mvarAbortarProcesoActualBP = True Then Exit For
                         'Comprobamos si la respuesta de la trama es la correcta.
                         If MTU300_ComprobarRespuestaTrama(VectorTramasMTU300(iCont), TipoTrama) = True Then
@@ -406,7 +406,7 @@ Module Mod_MTU300_Main
                             ' far are not reported.
                             If MTU300_ComprobarCondicionesParaContinuar(VectorTramasMTU300(iCont)) = False Then
                                 If MsgBox(mvarCadenasRecursos(1048), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                                    HoraPeticionDato = Now().AddMilliseconds(CDbl(TimeOutConexiones)).ToString("dd/MM/yyyy HH:mm:ss.fff")
+                                    HoraPeticionDato = Now().AddMilliseconds(CDbl(TimeOutConexiones)).ToString("yyyy/MM/dd HH:mm:ss.fff")
                                 Else
                                     MostrarBarraProgreso(False)
                                     Exit Sub
@@ -414,7 +414,7 @@ Module Mod_MTU300_Main
                             End If
                         End If
                         'Miramos el timeout.
-                        HoraActual = Now().ToString("dd/MM/yyyy HH:mm:ss.fff")
+                        HoraActual = Now().ToString("yyyy/MM/dd HH:mm:ss.fff")
                         ' The comparison is skipped once a reply has been accepted, because
                         ' IndicadorSuccess is already True by then.
                         If HoraActual > HoraPeticionDato And IndicadorSuccess = False Then
@@ -432,6 +432,7 @@ Module Mod_MTU300_Main
                     End While
                     RetardoGPRS(1000) 'Introducimos 1 seg de retardo, no queremos saturar la baliza.
                 Next
+                If mvarAbortarProcesoActualBP = True Then Exit For
             Next
             If NumFallos > 0 Then
                 MsgBox(mvarCadenasRecursos(1034) & vbCrLf & mvarCadenasRecursos(1035) & " " & NumFallos & vbCrLf & mvarCadenasRecursos(1036), MsgBoxStyle.Exclamation)
