@@ -319,6 +319,11 @@ Partial Public Class frmMain
                         MostrarBarraProgreso(False)
                         MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Critical, "Error") : Exit Sub
                     End If
+                    ' A comma in the new name would shift the fields of the frame below.
+                    If Nombre_Nlabeler.Contains(",") Then
+                        MostrarBarraProgreso(False)
+                        MsgBox(mvarCadenasRecursos(1014), MsgBoxStyle.Critical, mvarCadenasRecursos(1010)) : Exit Sub
+                    End If
                     Num_Nlabeler = InputBox(mvarCadenasRecursos(1012), mvarCadenasRecursos(1013))
                     If Num_Nlabeler = "" Then
                         MostrarBarraProgreso(False)
@@ -348,7 +353,7 @@ Partial Public Class frmMain
                     ReDim TramasEnviar(0)
                     ' Example: beacon OLD number 5 becoming NEW number 7 on channel 12 gives
                     ' "$MTUPC,80,OLD,5,NEW,7,12", with no comma at the end.
-                    TramasEnviar(0) = "$MTUPC,80," & Nombre_mmb & "," & Num_mmb & "," & Nombre_Nlabeler & "," & Num_Nlabeler & "," & Num_canalBal
+                    TramasEnviar(0) = "$MTUPC,80," & Nombre_mmb & "," & Num_mmb & "," & Nombre_Nlabeler & "," & Num_Nlabeler.Trim & "," & Num_canalBal.Trim
                     TramaMMB02_RespuestaCambioNumeroRed = ""
                     MMB02_Enviar_VectorTramasYProcesarRespuesta(TramasEnviar, "80")
                 Else
