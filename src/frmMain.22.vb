@@ -25,21 +25,20 @@ Partial Public Class frmMain
         End If
 
         'Como en el telemando MMB02: sin destino (SelectedItem Nothing equivale a "") o sin
-        'ninguna opción marcada, mensaje 1018
-        If cmbtrnsTelemandoDestino.SelectedItem = "" Or Not Opciones.Any(Function(o) o.Checked) Then
+        'ninguna opción marcada en el grupo que muestra el destino, mensaje 1018
+        If cmbtrnsTelemandoDestino.SelectedItem = "" Or Not If(cmbtrnsTelemandoDestino.SelectedIndex = 0, OpcionesSistema, OpcionesSalida).Any(Function(o) o.Checked) Then
             MsgBox(mvarCadenasRecursos(1018), MsgBoxStyle.Critical, "Error") : Exit Sub
         End If
 
         TramasEnviar(0) = "$MTUPC,21," & cmbtrnsTelemandoDestino.SelectedIndex & ","
 
-        'La orden sale del grupo que muestra el destino; una opción marcada del otro grupo
-        'no añade nada tras la última coma
+        'La orden sale del grupo que muestra el destino
         If cmbtrnsTelemandoDestino.SelectedIndex = 0 Then
             Orden = Array.FindIndex(OpcionesSistema, Function(o) o.Checked)
         Else
             Orden = Array.FindIndex(OpcionesSalida, Function(o) o.Checked)
         End If
-        If Orden >= 0 Then TramasEnviar(0) = TramasEnviar(0) & Orden
+        TramasEnviar(0) = TramasEnviar(0) & Orden
 
         MostrarBarraProgreso(True)
         TramaTRNS_RespuestaTelemando = ""

@@ -254,7 +254,7 @@ Public Class CoordinadorTests
     End Sub
 
     <Fact>
-    Public Sub UnTelemandoConLaOpcionDeOtroDestinoLoRechazaElCoordinador()
+    Public Sub UnTelemandoConLaOpcionDeOtroDestinoSeRechazaSinEnviarNada()
         Programa.Conectar()
         Dim f As frmMain = Programa.Form
         Dim desde As Integer = Dispositivo.Lineas
@@ -264,12 +264,11 @@ Public Class CoordinadorTests
                                            f.rbntrnsTelemandoResetGPS.Checked = True
                                            f.cmbtrnsTelemandoDestino.SelectedIndex = 1
                                            Programa.Pulsar(f.btnTelemandoEnviar_TRNS)
+                                           f.rbntrnsTelemandoResetGPS.Checked = False
                                        End Sub)
 
-        Assert.Equal({mvarCadenasRecursos(1050),
-                      mvarCadenasRecursos(1034) & vbNewLine & mvarCadenasRecursos(1035) & "1" & vbNewLine & mvarCadenasRecursos(1036)}, textos)
-        Assert.Equal({"$MTUPC,21,1,"}, Peticiones(desde, 1))
-        Assert.Contains(Dispositivo.LineasDesde(desde), Function(l) l.Contains(">> $MT300,21,9*"))
+        Assert.Equal({mvarCadenasRecursos(1018)}, textos)
+        Assert.Empty(Peticiones(desde, 0))
     End Sub
 
     <Fact>
