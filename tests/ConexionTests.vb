@@ -170,6 +170,18 @@ Public Class ConexionTests
         Assert.False(Programa.Leer(Function() Programa.Form.pnlBarraProgreso.Visible))
         Assert.True(CBool(Programa.Leer(Function() mvarAbortarProcesoActualBP)))
         Assert.True(Programa.Leer(Function() Programa.Form.tabCoordinador.Enabled))
+
+        ' Pressed while a read is under way, it stops the blocks still to be sent.
+        Programa.Conectar()
+        MTU300Tests.Preparar()
+        Dim desde As Integer = Dispositivo.Lineas
+        Programa.AbortarAlVer("\9", Sub() CoordinadorTests.LeerElCoordinador())
+        Programa.AbortarAlVer("\21", Sub() MMB02Tests.LeerMMB1())
+        Programa.AbortarAlVer("\4", Sub() MTU300Tests.LeerBALIZA1())
+        Dim pedidas As List(Of String) = CoordinadorTests.Peticiones(desde, 100)
+        Assert.Subset(pedidas.ToHashSet, {"$MTUPC,10,0,36", "$MTUPC,02,MMB1,2,1017,45", "$MTUPC,02,BALIZA1,1,0,35"}.ToHashSet)
+        Assert.DoesNotContain(pedidas, Function(p) p = "$MTUPC,10,256,30" OrElse p = "$MTUPC,02,MMB1,2,1131,16" OrElse p = "$MTUPC,02,BALIZA1,1,249,7")
+        Assert.True(Programa.Leer(Function() Programa.Form.tabCoordinador.Enabled))
     End Sub
 
 End Class

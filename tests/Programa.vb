@@ -198,6 +198,29 @@ Public NotInheritable Class Programa
         boton.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Runs the action while a timer on the program thread watches the progress panel and, once it
+    ''' shows a frame of the given count (e.g. "\9"), presses its close button, as a user would.
+    ''' </summary>
+    Public Shared Sub AbortarAlVer(ByVal deTramas As String, ByVal accion As Action)
+        Dim reloj As Windows.Forms.Timer = Nothing
+        Ejecutar(Sub()
+                     reloj = New Windows.Forms.Timer With {.Interval = 1}
+                     AddHandler reloj.Tick, Sub()
+                                                If Form.pnlBarraProgreso.Visible AndAlso Form.lblTextoProgreso.Text.Contains(deTramas) Then
+                                                    reloj.Stop()
+                                                    Pulsar(Form.btnCerrarBarraProgreso)
+                                                End If
+                                            End Sub
+                     reloj.Start()
+                 End Sub)
+        Try
+            accion()
+        Finally
+            Ejecutar(Sub() reloj.Dispose())
+        End Try
+    End Sub
+
     ''' <summary>Shows the superuser controls (radio tabs, debug panel): code 666/666 in the MMB02 telecommand.</summary>
     Public Shared Sub ModoSuperusuario()
         Ejecutar(Sub()
