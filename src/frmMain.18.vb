@@ -504,15 +504,15 @@ Partial Public Class frmMain
 
             If PuertoConectado = True Then
                 MostrarBarraProgreso(True)
-                Dim nombreCMT, nombreMMB, numeroMMB, numeroMTU, numeroCMT As String
+                Dim numeroNuevo, nombreActual, nombreNuevo, numeroActual, canalRed As String
                 Dim tramasTx() As String
 
 
-                numeroMTU = ""
-                nombreMMB = ""
-                numeroMMB = ""
-                nombreCMT = ""
-                numeroCMT = ""
+                numeroActual = ""
+                nombreActual = ""
+                nombreNuevo = ""
+                numeroNuevo = ""
+                canalRed = ""
                 Dim itemSeleccionado As Integer
 
                 itemSeleccionado = -1
@@ -521,49 +521,49 @@ Partial Public Class frmMain
                 itemSeleccionado = dgvEstado.CurrentRow.Index
 
                 If itemSeleccionado >= 0 Then
-                    numeroMTU = dgvEstado.Item("colNum", itemSeleccionado).Value
-                    nombreMMB = dgvEstado.Item("colNombre", itemSeleccionado).Value     ' TAMBIEN UTIL PARA SALVAR
+                    numeroActual = dgvEstado.Item("colNum", itemSeleccionado).Value
+                    nombreActual = dgvEstado.Item("colNombre", itemSeleccionado).Value     ' TAMBIEN UTIL PARA SALVAR
 
                     ' InputBox returns an empty string on Cancel too, so cancelling and leaving
                     ' the field blank both abort.
-                    numeroMMB = InputBox(mvarCadenasRecursos(1009), mvarCadenasRecursos(1010))
-                    If numeroMMB = "" Then
+                    nombreNuevo = InputBox(mvarCadenasRecursos(1009), mvarCadenasRecursos(1010))
+                    If nombreNuevo = "" Then
                         ' Every early exit hides the progress bar first, because Exit Sub skips
                         ' the hide after the If.
                         MostrarBarraProgreso(False) : MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Critical, "Error") : Exit Sub
                     End If
                     ' A comma in the new name would shift the fields of the frame below.
-                    If numeroMMB.Contains(",") Then
+                    If nombreNuevo.Contains(",") Then
                         MostrarBarraProgreso(False) : MsgBox(mvarCadenasRecursos(1014), MsgBoxStyle.Critical, mvarCadenasRecursos(1010)) : Exit Sub
                     End If
 
-                    nombreCMT = InputBox(mvarCadenasRecursos(1012), mvarCadenasRecursos(1013))
-                    If nombreCMT = "" Then
+                    numeroNuevo = InputBox(mvarCadenasRecursos(1012), mvarCadenasRecursos(1013))
+                    If numeroNuevo = "" Then
                         MostrarBarraProgreso(False) : MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Critical, "Error") : Exit Sub
                     Else
                         ' The limit is exclusive: 100 allows values up to 99, as the message
                         ' shows.
-                        If Not VerificarValor(nombreCMT.Trim, 100) Then
+                        If Not VerificarValor(numeroNuevo.Trim, 100) Then
                             MostrarBarraProgreso(False) : MsgBox(mvarCadenasRecursos(1014) & " (99).", MsgBoxStyle.Critical, mvarCadenasRecursos(1013)) : Exit Sub
                         End If
                     End If
 
-                    numeroCMT = InputBox(mvarCadenasRecursos(1015), mvarCadenasRecursos(1016))
-                    If numeroCMT = "" Then
+                    canalRed = InputBox(mvarCadenasRecursos(1015), mvarCadenasRecursos(1016))
+                    If canalRed = "" Then
                         MostrarBarraProgreso(False) : MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Critical, "Error") : Exit Sub
                     Else
                         ' Exclusive limit again: 256 allows values up to 255.
-                        If Not VerificarValor(numeroCMT.Trim, 256) Then
+                        If Not VerificarValor(canalRed.Trim, 256) Then
                             MostrarBarraProgreso(False) : MsgBox(mvarCadenasRecursos(1014) & " (255).", MsgBoxStyle.Critical, mvarCadenasRecursos(1016)) : Exit Sub
                         End If
                     End If
 
                     ReDim tramasTx(0)
                     ' Fields are comma-joined in exactly this order after code 80. For example,
-                    ' name A, MTU 5, MMB 7, CMT name 3 and CMT number 20 give
-                    ' "$MTUPC,80,A,5,7,3,20". The same "80" is passed as the response code to
+                    ' beacon A number 5 becoming B number 3 on channel 20 gives
+                    ' "$MTUPC,80,A,5,B,3,20". The same "80" is passed as the response code to
                     ' process.
-                    tramasTx(0) = "$MTUPC,80," & nombreMMB & "," & numeroMTU & "," & numeroMMB & "," & nombreCMT.Trim & "," & numeroCMT.Trim
+                    tramasTx(0) = "$MTUPC,80," & nombreActual & "," & numeroActual & "," & nombreNuevo & "," & numeroNuevo.Trim & "," & canalRed.Trim
                     ' Cleared before sending so that no earlier reply remains stored when this
                     ' request is processed.
                     LastTramaRespuestaCambioRedBaliza = ""

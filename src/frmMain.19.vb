@@ -287,8 +287,8 @@ Partial Public Class frmMain
             If PuertoConectado Then
                 Dim Nombre_mmb As String
                 Dim Num_mmb As String
-                Dim Nombre_Nlabeler As String
-                Dim Num_Nlabeler As String
+                Dim Nombre_Nuevo As String
+                Dim Num_Nuevo As String
                 Dim Num_canalBal As String
                 Dim i As Integer
 
@@ -297,8 +297,8 @@ Partial Public Class frmMain
                 MostrarBarraProgreso(True)
                 Nombre_mmb = ""
                 Num_mmb = ""
-                Nombre_Nlabeler = ""
-                Num_Nlabeler = ""
+                Nombre_Nuevo = ""
+                Num_Nuevo = ""
 
 
                 i = -1
@@ -312,26 +312,26 @@ Partial Public Class frmMain
 
 
                     'Pedimos el nombre y el numero de la nueva baliza
-                    Nombre_Nlabeler = InputBox(mvarCadenasRecursos(1009), mvarCadenasRecursos(1010))
+                    Nombre_Nuevo = InputBox(mvarCadenasRecursos(1009), mvarCadenasRecursos(1010))
                     ' InputBox returns "" both on Cancel and on an empty answer, so either one
                     ' stops the change with message 1011.
-                    If Nombre_Nlabeler = "" Then
+                    If Nombre_Nuevo = "" Then
                         MostrarBarraProgreso(False)
                         MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Critical, "Error") : Exit Sub
                     End If
                     ' A comma in the new name would shift the fields of the frame below.
-                    If Nombre_Nlabeler.Contains(",") Then
+                    If Nombre_Nuevo.Contains(",") Then
                         MostrarBarraProgreso(False)
                         MsgBox(mvarCadenasRecursos(1014), MsgBoxStyle.Critical, mvarCadenasRecursos(1010)) : Exit Sub
                     End If
-                    Num_Nlabeler = InputBox(mvarCadenasRecursos(1012), mvarCadenasRecursos(1013))
-                    If Num_Nlabeler = "" Then
+                    Num_Nuevo = InputBox(mvarCadenasRecursos(1012), mvarCadenasRecursos(1013))
+                    If Num_Nuevo = "" Then
                         MostrarBarraProgreso(False)
                         MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Critical, "Error") : Exit Sub
                     Else
                         ' The limit passed here is 100 while the message names 99 as the highest
                         ' number; the channel check below pairs 256 with 255 in the same way.
-                        If Not VerificarValor(Num_Nlabeler.Trim, 100) Then
+                        If Not VerificarValor(Num_Nuevo.Trim, 100) Then
                             MostrarBarraProgreso(False)
                             MsgBox(mvarCadenasRecursos(1014) & " (99).", MsgBoxStyle.Critical, mvarCadenasRecursos(1013))
                             Exit Sub
@@ -353,7 +353,7 @@ Partial Public Class frmMain
                     ReDim TramasEnviar(0)
                     ' Example: beacon OLD number 5 becoming NEW number 7 on channel 12 gives
                     ' "$MTUPC,80,OLD,5,NEW,7,12", with no comma at the end.
-                    TramasEnviar(0) = "$MTUPC,80," & Nombre_mmb & "," & Num_mmb & "," & Nombre_Nlabeler & "," & Num_Nlabeler.Trim & "," & Num_canalBal.Trim
+                    TramasEnviar(0) = "$MTUPC,80," & Nombre_mmb & "," & Num_mmb & "," & Nombre_Nuevo & "," & Num_Nuevo.Trim & "," & Num_canalBal.Trim
                     TramaMMB02_RespuestaCambioNumeroRed = ""
                     MMB02_Enviar_VectorTramasYProcesarRespuesta(TramasEnviar, "80")
                 Else
