@@ -72,7 +72,7 @@ Partial Module Mod_MMB02_LeerParametros
 
                         If vNombreBaliza.Length = 0 And vNumBaliza.Length = 0 Then
                             MostrarBarraProgreso(False)
-                            MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information)
+                            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information)
                         End If
                     End If
 
@@ -102,10 +102,10 @@ Partial Module Mod_MMB02_LeerParametros
                     ' Lanzamos la generación y comprobación de la trama MMB02.
                     MMB02_Enviar_VectorTramasYProcesarRespuesta(Vec_DatosSalida, "01")
                 Else
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information)
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information)
                 End If
             Else
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             End If
 
         Catch ex As Exception
@@ -144,7 +144,7 @@ Partial Module Mod_MMB02_LeerParametros
 
                         If vNombreBaliza.Length = 0 And vNumBaliza.Length = 0 Then
                             MostrarBarraProgreso(False)
-                            MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information)
+                            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information)
                         End If
                     End If
 
@@ -176,10 +176,10 @@ Partial Module Mod_MMB02_LeerParametros
                     ' Lanzamos la generación y comprobación de la trama MMB02.
                     MMB02_Enviar_VectorTramasYProcesarRespuesta(Vec_DatosSalida, "13")
                 Else
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information, "Error")
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information, "Error")
                 End If
             Else
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             End If
 
         Catch ex As Exception
@@ -207,10 +207,10 @@ Partial Module Mod_MMB02_LeerParametros
                     ' Lanzamos la generación y comprobación de la trama MMB02.
                     MMB02_Enviar_VectorTramasYProcesarRespuesta(Vec_DatosSalida, "12")
                 Else
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information)
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information)
                 End If
             Else
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             End If
 
         Catch ex As Exception

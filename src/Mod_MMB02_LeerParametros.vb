@@ -26,7 +26,7 @@ Partial Module Mod_MMB02_LeerParametros
                 If frmMain.txtmmbIDFaro.TextLength = 0 And frmMain.nudmmbNumDispositivoRed.Value = 0 Then
                     ' The read stops only when both the ID and the device number are empty or
                     ' zero. Either one is enough to go on.
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information, "Error") : Exit Sub
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information, "Error") : Exit Sub
                 End If
 
                 Faro = frmMain.txtmmbIDFaro.Text : NumDispositivo = CStr(frmMain.nudmmbNumDispositivoRed.Value)

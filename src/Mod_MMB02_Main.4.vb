@@ -250,7 +250,7 @@ Partial Module Mod_MMB02_Main
                 ' Over the network the beacon ID or the device number is enough; only when both
                 ' are missing does the read stop.
                 If frmMain.txtmmbIDFaro.Text.Length = 0 And frmMain.nudmmbNumDispositivoRed.Value = 0 Then
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information)
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information)
                     Exit Sub
                 Else
                     mID = frmMain.txtmmbIDFaro.Text

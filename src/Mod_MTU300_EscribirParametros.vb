@@ -8,7 +8,7 @@ Module Mod_MTU300_EscribirParametros
         Try
 
             If Not PuertoConectado Then
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
                 Exit Sub
             End If
 
@@ -29,7 +29,7 @@ Module Mod_MTU300_EscribirParametros
     ''' </summary>
     Sub MTU300_EscribirMemoriaRadio()
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
         ' From here on, a failing statement such as an unreadable grid cell is skipped and the
@@ -51,7 +51,7 @@ Module Mod_MTU300_EscribirParametros
             ' The frame is rejected only when both the name and the number are empty. Either one
             ' on its own is accepted.
             If (frmMain.txtTelemandoNombre.Text.Length = 0 And frmMain.txtTelemandoNumero.Text.Length = 0) Then
-                MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Exclamation)
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Exclamation)
                 Exit Sub
             Else
                 IdRemoto = frmMain.txtTelemandoNombre.Text
@@ -106,7 +106,7 @@ Module Mod_MTU300_EscribirParametros
     ''' </summary>
     Sub MTU300_EscribirCalibracionRadio()
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
         On Error Resume Next
@@ -121,7 +121,7 @@ Module Mod_MTU300_EscribirParametros
             NumRemoto = ""
         Else
             If (frmMain.txtTelemandoNombre.Text.Length = 0 And frmMain.txtTelemandoNumero.Text.Length = 0) Then
-                MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Exclamation)
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Exclamation)
                 Exit Sub
             Else
                 IdRemoto = frmMain.txtTelemandoNombre.Text
@@ -181,7 +181,7 @@ Module Mod_MTU300_EscribirParametros
             ' In remote mode the beacon ID and number serve as the frame's address and are also
             ' encoded into the data of frame 0.
             If Nombre.Text.Length = 0 And Numero.Text.Length = 0 Then
-                MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Exclamation, "Error")
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Exclamation, "Error")
                 Return False
             Else
                 IdRemoto = Nombre.Text

@@ -947,10 +947,10 @@ Module Mod_MTU300_Main
                     ' MTU300_ComprobarRespuestaTrama.
                     MTU300_Enviar_VectorTramasYProcesarRespuesta(sVectorTramasParaEnviar, "01")
                 Else
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information)
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information)
                 End If
             Else
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("1204 Error: " & Err.Description, MsgBoxStyle.Information)

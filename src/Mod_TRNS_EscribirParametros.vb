@@ -45,7 +45,7 @@ Module Mod_TRNS_EscribirParametros
 
         If Not PuertoConectado Then
 
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information)
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information)
 
             Exit Sub
 
@@ -105,7 +105,7 @@ Module Mod_TRNS_EscribirParametros
 
         If Not PuertoConectado Then
 
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information)
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information)
 
             Exit Sub
 

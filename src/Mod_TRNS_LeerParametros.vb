@@ -143,7 +143,7 @@ Module Mod_TRNS_LeerParametros
                 Call TRNS_Enviar_VectorTramasYProcesarRespuesta(vectorSolicitudes, "17")
 
             Else
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             Dim mensaje_error As String = "86 Error :" & Err.Description
@@ -186,10 +186,10 @@ Module Mod_TRNS_LeerParametros
                     Call MTU300_Enviar_VectorTramasYProcesarRespuesta(vectorTramas, "12")
 
                 Else
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information)
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information)
                 End If
             Else
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Information)

@@ -137,7 +137,7 @@ Module Mod_TRNS_Main
             ' The check runs before the progress bar is shown, so there is nothing to hide on this
             ' exit.
             If Not PuertoConectado Then
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error")
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
 

@@ -78,7 +78,7 @@ Partial Public Class frmMain
 
     Private Sub btnLeerMemoriaTransceiver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeerMemoriaTransceiver.Click
         If PuertoConectado = False Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
         ' Parameter discovery runs before the memory read, in this order.
@@ -95,7 +95,7 @@ Partial Public Class frmMain
         ' is connected. The configure option checks the port first.
         If MsgBox(mvarCadenasRecursos(1006), MsgBoxStyle.YesNo, mvarCadenasRecursos(1007)) = MsgBoxResult.No Then Exit Sub
         If PuertoConectado = False Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
         TRNS_EscribirMemoriaTransceiver()
@@ -175,7 +175,7 @@ Partial Public Class frmMain
             MostrarBarraProgreso(False)
 
         Else
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
         End If
 
     End Sub
@@ -239,7 +239,7 @@ Partial Public Class frmMain
             MTU300_EscribirMemoriaMTU300()
             MostrarBarraProgreso(False)
         Else
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
         End If
     End Sub
 
@@ -571,12 +571,12 @@ Partial Public Class frmMain
 
                 Else
                     MostrarBarraProgreso(False)
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Critical, "Error")
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Critical, "Error")
                 End If
 
             Else
                 MostrarBarraProgreso(False)
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error")
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Critical, "Error")
             End If
             MostrarBarraProgreso(False)
         Catch ex As Exception

@@ -155,7 +155,7 @@ Partial Public Class frmMain
 #Region "Control de Parametros MMB"
     Private Sub btnMMBLeerParametros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMMBLeerParametros.Click
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
 
@@ -170,7 +170,7 @@ Partial Public Class frmMain
     Private Sub btnmmbEscribirMemoria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmmbEscribirMemoria.Click
 
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
 
@@ -222,9 +222,9 @@ Partial Public Class frmMain
             End If
 
             If Not PuertoConectado Then
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error") : Exit Sub
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Critical, "Error") : Exit Sub
             ElseIf txtTelmmbNombre.TextLength = 0 And txtTelmmbNumeroBaliza.Text.Length = 0 Then
-                MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Critical, "Error") : Exit Sub
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Critical, "Error") : Exit Sub
             End If
 
             ' With Option Strict Off, a SelectedItem of Nothing compares equal to "", so having no
@@ -357,11 +357,11 @@ Partial Public Class frmMain
                     TramaMMB02_RespuestaCambioNumeroRed = ""
                     MMB02_Enviar_VectorTramasYProcesarRespuesta(TramasEnviar, "80")
                 Else
-                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Critical, "Error")
+                    MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Critical, "Error")
                 End If
 
             Else
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error")
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Critical, "Error")
             End If
 
         Catch ex As Exception
@@ -410,7 +410,7 @@ Partial Public Class frmMain
 
         Try
             If Not PuertoConectado Then
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error") : Exit Sub
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Critical, "Error") : Exit Sub
             End If
 
             If txtTramasdePruebas.TextLength = 0 Then Exit Sub
@@ -546,7 +546,7 @@ Partial Public Class frmMain
                 txtMMBEstadoNumero.Text = Trim(txtTelmmbNumeroBaliza.Text)
                 btnVerEstadoBaliza_MMB02_Click(Nothing, Nothing)
             Else
-                MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_ID), MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical)
@@ -592,7 +592,7 @@ Partial Public Class frmMain
 
     Private Sub btnMtu400LeerDispositivo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMtu400LeerDispositivo.Click
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
 
@@ -603,7 +603,7 @@ Partial Public Class frmMain
 
     Private Sub btnMtu400EscribirDispositivo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMtu400EscribirDispositivo.Click
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
 

@@ -21,7 +21,7 @@ Partial Public Class frmMain
         Dim Orden As Integer
 
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error") : Exit Sub
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Critical, "Error") : Exit Sub
         End If
 
         'Como en el telemando MMB02: sin destino (SelectedItem Nothing equivale a "") o sin
@@ -73,7 +73,7 @@ Partial Public Class frmMain
         btnLeerCalibracionRadioCoordinador.Click, btnEscribirMemoriaRadioCoordinador.Click, btnEscribirCalibracionRadioCalibracion.Click
 
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
 

@@ -14,7 +14,7 @@ Partial Public Class frmMain
         Dim Numero As String = ""
         Try
             If Not PuertoConectado Then
-                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error") : Exit Sub
+                MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Critical, "Error") : Exit Sub
             End If
             If Not MTU300_DestinoTramas(Nombre, Numero, chkConexionDirectaTelemando, txtTelemandoNombre, txtTelemandoNumero) Then Exit Sub
 
@@ -92,7 +92,7 @@ Partial Public Class frmMain
         Dim Nombre As String = ""
         Dim Numero As String = ""
         If Not PuertoConectado Then
-            MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
+            MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Information, "Error")
             Exit Sub
         End If
         If Not MTU300_DestinoTramas(Nombre, Numero, Directa, txtTelemandoNombre, txtTelemandoNumero) Then Exit Sub
