@@ -86,7 +86,7 @@ Partial Module Mod_MMB02_LeerParametros
             ' The last response is cleared so an older reply is not read as this one.
             TramaMMB02_RespuestaLecturaParametro = ""
 
-            MMB02_Enviar_VectorTramasYProcesarRespuesta(VectorTramas, CInt("02"))
+            MMB02_Enviar_VectorTramasYProcesarRespuesta(VectorTramas, 2)
 
         Catch ex As Exception
             MsgBox("83 Error:" & Err.Description, MsgBoxStyle.Critical, "Error")

@@ -49,7 +49,7 @@ Partial Module Mod_MMB02_Main
                     RespuestaObtenida = False
                     ' For the second of three frames on its first of three attempts, this shows
                     ' "<1032> 2\3 <1033> 1\3".
-                    frmMain.lblTextoProgreso.Text = mvarCadenasRecursos(1032) & " " & CType((i + 1), String) & "\" & CType(VectorTramasMMB02.Length, String) & " " & mvarCadenasRecursos(1033) & " " & CType((k + 1), String) & "\" & CType(ContReintentos, String)
+                    frmMain.lblTextoProgreso.Text = mvarCadenasRecursos(1032) & " " & (i + 1) & "\" & VectorTramasMMB02.Length & " " & mvarCadenasRecursos(1033) & " " & (k + 1) & "\" & ContReintentos
 
                     'Recupera el tiempo actual y le añade el timeout 
                     TiempoDeEspera = (Now.AddMilliseconds(TimeOut)).ToString("yyyy/MM/dd HH:mm:ss.fff")

@@ -96,8 +96,8 @@ Module Mod_MTU300_EscribirParametros
         Next
         Tramas(3) = Tramas(3).Substring(0, Tramas(3).Length - 1)
         LastTramaConfEscrituraMTU300 = ""
-        ' CInt("03") is 3, the same command code written in each frame header.
-        MTU300_Enviar_VectorTramasYProcesarRespuesta(Tramas, CInt("03"))
+        ' 3 is the command code written in each frame header.
+        MTU300_Enviar_VectorTramasYProcesarRespuesta(Tramas, 3)
     End Sub
 
     ''' <summary>
@@ -160,7 +160,7 @@ Module Mod_MTU300_EscribirParametros
         Next
         Tramas(3) = Tramas(3).Substring(0, Tramas(3).Length - 1)
         LastTramaConfEscrituraMTU300 = ""
-        MTU300_Enviar_VectorTramasYProcesarRespuesta(Tramas, CInt("03"))
+        MTU300_Enviar_VectorTramasYProcesarRespuesta(Tramas, 3)
     End Sub
 
 
@@ -632,7 +632,7 @@ Module Mod_MTU300_EscribirParametros
         ' Cleared before every send so no value from an earlier write remains when the reply is
         ' processed.
         LastTramaConfEscrituraMTU300 = ""
-        MTU300_Enviar_VectorTramasYProcesarRespuesta(Tramas, CInt("03"))
+        MTU300_Enviar_VectorTramasYProcesarRespuesta(Tramas, 3)
 
 
     End Sub

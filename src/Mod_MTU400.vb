@@ -29,9 +29,8 @@ Module Mod_MTU400
             TramaMTU400_RespuestaLecturaParametro = ""
 
             ' The stored answer is cleared just above, so only an answer arriving after this call
-            ' can complete a frame. "02" converts to 2 for the Integer parameter, matching Case
-            ' CInt("02").
-            MTU400_Enviar_VectorTramasYProcesarRespuesta(VectorTramas, CStr("02")) 'Lectura=02
+            ' can complete a frame.
+            MTU400_Enviar_VectorTramasYProcesarRespuesta(VectorTramas, 2) 'Lectura=02
         Catch ex As Exception
             MsgBox("34 Error: " & Err.Description, MsgBoxStyle.Critical)
             MostrarBarraProgreso(False)
@@ -79,7 +78,7 @@ Module Mod_MTU400
                 IndexReintento = 0
                 For IndexReintento = 0 To MaxReintentos - 1
                     ' An empty entry is skipped without being sent and never counts as unanswered.
-                    If VectorTramasMTU400(IndexTrama).Length = CInt(0) Then
+                    If VectorTramasMTU400(IndexTrama).Length = 0 Then
                         Exit For
                     End If
                     frmMain.EnviarTrama(VectorTramasMTU400(IndexTrama))
@@ -154,7 +153,7 @@ Sale:
             Trama = Trama.Replace(",,", ", ,") 'Para que queden las tramas separadas aunque sean null strings
             VectorCadenaDatos = Trama.Split(",")
             Select Case TipoTrama
-                Case CInt("02") 'Lectura
+                Case 2 'Lectura
                     Dim TamLectura As Integer
                     Dim TramaMTU400_RespuestaLectura_Temp As String
                     Dim VectorCadenaDatosRes() As String
@@ -178,7 +177,7 @@ Sale:
                         Return False 'Hasta que no obtenga respuesta afirmativa.
                     End If
 
-                Case CInt("03") 'Escritura
+                Case 3 'Escritura
                     Dim NumByteEnTramaRespuesta_Temp As Integer
                     Dim NumByteEnVectorTramaRespuesta_Temp As Integer
 
@@ -625,7 +624,7 @@ Sale:
         TramaMTU400_RespuestaEscrituraParametro = ""
         ' The write answer is cleared just above for the same reason as in the read, and "03"
         ' converts to 3.
-        MTU400_Enviar_VectorTramasYProcesarRespuesta(VectorTramas, CStr("03")) 'Escritura=03
+        MTU400_Enviar_VectorTramasYProcesarRespuesta(VectorTramas, 3) 'Escritura=03
 
     End Sub
 

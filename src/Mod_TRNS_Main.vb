@@ -340,7 +340,7 @@ salida:
 
                     Dim vTramaResp() As String = LastTramaConfLecturaMTU300.Split(",")
 
-                    If CInt(vTramaResp(2)) = CInt("1") Then
+                    If CInt(vTramaResp(2)) = 1 Then
                         'OK
                         MsgBox(mvarCadenasRecursos(1083), MsgBoxStyle.Information)
                     Else
