@@ -72,7 +72,7 @@ Partial Public Class frmMain
         Dim trama As String
         Try
             If chkProcesarTramasEstadoEthernet.Checked AndAlso InStr(datos, "$") = 0 AndAlso InStr(datos, " ") > 0 Then
-                datos = ReconvertirTramaEthernetaNemea(datos.Trim(vbCr, vbLf)) & vbCr
+                datos = ReconvertirTramaEthernetaNMEA(datos.Trim(vbCr, vbLf)) & vbCr
             End If
             SyncLock Me
                 mvarBufferEntrada = mvarBufferEntrada & datos

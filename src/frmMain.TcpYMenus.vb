@@ -23,8 +23,8 @@ Partial Public Class frmMain
     ''' index past the end of the frame or a non-numeric field in a numeric comparison or CInt, ends
     ''' in "".
     ''' </summary>
-    Private Function ReconvertirTramaEthernetaNemea(ByVal tramaEthernet As String) As String
-        Dim salidaNemea As String
+    Private Function ReconvertirTramaEthernetaNMEA(ByVal tramaEthernet As String) As String
+        Dim salidaNMEA As String
         Dim arrDatos() As String
         Dim Aux As String = ""
         Dim acs As String
@@ -42,33 +42,33 @@ Partial Public Class frmMain
 
             Select Case arrDatos(0)
                 Case "MMB02"
-                    salidaNemea = "$MMB02,01,," + arrDatos(1) + ","
+                    salidaNMEA = "$MMB02,01,," + arrDatos(1) + ","
                     ' Consecutive fields are joined with no separator, e.g. "12", "30", "45" ->
                     ' "123045".
-                    salidaNemea = salidaNemea + arrDatos(2) + arrDatos(3) + arrDatos(4) + ","
-                    salidaNemea = salidaNemea + arrDatos(5) + arrDatos(6) + arrDatos(7) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(2) + arrDatos(3) + arrDatos(4) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(5) + arrDatos(6) + arrDatos(7) + ","
                     ' The string field is converted to a number for this comparison. The valid
                     ' flag is 1 only for the values 8 and 9.
                     If arrDatos(28) = 8 Or arrDatos(28) = 9 Then
-                        salidaNemea = salidaNemea + "1,"
+                        salidaNMEA = salidaNMEA + "1,"
                     Else
-                        salidaNemea = salidaNemea + "0,"
+                        salidaNMEA = salidaNMEA + "0,"
                     End If
                     If arrDatos(10) = 1 Then
                         lat = "N"
                     Else
                         lat = "S"
                     End If
-                    salidaNemea = salidaNemea + arrDatos(8) + arrDatos(9) + "," + lat + ","
+                    salidaNMEA = salidaNMEA + arrDatos(8) + arrDatos(9) + "," + lat + ","
                     If arrDatos(13) = 2 Then
                         lon = "E"
                     Else
                         lon = "O"
                     End If
-                    salidaNemea = salidaNemea + arrDatos(11) + arrDatos(12) + "," + lon + ","
-                    salidaNemea = salidaNemea + arrDatos(14) + ","
-                    salidaNemea = salidaNemea + arrDatos(15) + ","
-                    salidaNemea = salidaNemea + arrDatos(16) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(11) + arrDatos(12) + "," + lon + ","
+                    salidaNMEA = salidaNMEA + arrDatos(14) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(15) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(16) + ","
 
                     'Alarmas
                     aco_h = Convert.ToString(CInt(arrDatos(17)), 2).PadLeft(8, "0")
@@ -113,7 +113,7 @@ Partial Public Class frmMain
                     Aux = Mod_Funciones.CharAt(alr_h, 0) + Aux 'A7
                     ' The 29 picked bits plus these four zeros give a 33-character field.
                     Aux = "0000" + Aux
-                    salidaNemea = salidaNemea + Aux + ","
+                    salidaNMEA = salidaNMEA + Aux + ","
                     ls1 = Convert.ToString(CInt(arrDatos(21)), 2).PadLeft(8, "0")
                     ls2 = Convert.ToString(CInt(arrDatos(22)), 2).PadLeft(8, "0")
                     Aux = Mod_Funciones.CharAt(ls1, 7)  'E1B
@@ -129,47 +129,47 @@ Partial Public Class frmMain
                     Aux = Mod_Funciones.CharAt(alr_h, 7) + Aux 'EYS
                     ' The 11 picked bits plus five zeros give a 16-character field.
                     Aux = "00000" + Aux
-                    salidaNemea = salidaNemea + Aux + ","
-                    salidaNemea = salidaNemea + arrDatos(24) + ","
-                    salidaNemea = salidaNemea + arrDatos(25) + ","
-                    salidaNemea = salidaNemea + arrDatos(26) + ","
-                    salidaNemea = salidaNemea + arrDatos(27) + ","
-                    salidaNemea = salidaNemea + arrDatos(28) + ","
-                    salidaNemea = salidaNemea + arrDatos(29) + ","
-                    salidaNemea = salidaNemea + arrDatos(30) + ","
-                    salidaNemea = salidaNemea + arrDatos(31) + ","
+                    salidaNMEA = salidaNMEA + Aux + ","
+                    salidaNMEA = salidaNMEA + arrDatos(24) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(25) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(26) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(27) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(28) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(29) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(30) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(31) + ","
                     ' Two fixed "0" fields sit between field 31 and field 32.
-                    salidaNemea = salidaNemea + "0,"
-                    salidaNemea = salidaNemea + "0,"
-                    salidaNemea = salidaNemea + arrDatos(32) + ","
-                    salidaNemea = salidaNemea + arrDatos(33) + ","
-                    salidaNemea = salidaNemea + arrDatos(34) 'd1
-                    salidaNemea = salidaNemea + Mod_Funciones.CheckSum(salidaNemea)
-                    Return salidaNemea
+                    salidaNMEA = salidaNMEA + "0,"
+                    salidaNMEA = salidaNMEA + "0,"
+                    salidaNMEA = salidaNMEA + arrDatos(32) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(33) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(34) 'd1
+                    salidaNMEA = salidaNMEA + Mod_Funciones.CheckSum(salidaNMEA)
+                    Return salidaNMEA
                 Case Else
-                    salidaNemea = "$MT300,01,," + arrDatos(1) + ","
-                    salidaNemea = salidaNemea + arrDatos(2) + arrDatos(3) + arrDatos(4) + "," 'bi
-                    salidaNemea = salidaNemea + arrDatos(5) + arrDatos(6) + arrDatos(7) + "," 'cm
+                    salidaNMEA = "$MT300,01,," + arrDatos(1) + ","
+                    salidaNMEA = salidaNMEA + arrDatos(2) + arrDatos(3) + arrDatos(4) + "," 'bi
+                    salidaNMEA = salidaNMEA + arrDatos(5) + arrDatos(6) + arrDatos(7) + "," 'cm
                     If arrDatos(28) = 8 Or arrDatos(28) = 9 Then
-                        salidaNemea = salidaNemea + "1,"  'VAL
+                        salidaNMEA = salidaNMEA + "1,"  'VAL
                     Else
-                        salidaNemea = salidaNemea + "0,"  'VAL
+                        salidaNMEA = salidaNMEA + "0,"  'VAL
                     End If
                     If arrDatos(10) = 1 Then
                         lat = "N"
                     Else
                         lat = "S"
                     End If
-                    salidaNemea = salidaNemea + arrDatos(8) + arrDatos(9) + "," + lat + "," 'Latitud
+                    salidaNMEA = salidaNMEA + arrDatos(8) + arrDatos(9) + "," + lat + "," 'Latitud
                     If arrDatos(13) = 2 Then
                         lon = "E"
                     Else
                         lon = "O"
                     End If
-                    salidaNemea = salidaNemea + arrDatos(11) + arrDatos(12) + "," + lon + "," 'Longitud
-                    salidaNemea = salidaNemea + arrDatos(14) + ","  'AMSL
-                    salidaNemea = salidaNemea + arrDatos(15) + ","  'IAS
-                    salidaNemea = salidaNemea + arrDatos(16) + ","  'HDG
+                    salidaNMEA = salidaNMEA + arrDatos(11) + arrDatos(12) + "," + lon + "," 'Longitud
+                    salidaNMEA = salidaNMEA + arrDatos(14) + ","  'AMSL
+                    salidaNMEA = salidaNMEA + arrDatos(15) + ","  'IAS
+                    salidaNMEA = salidaNMEA + arrDatos(16) + ","  'HDG
 
                     ' acs is built by appending: the 8 bits of field 17, then five picked bits,
                     ' then "000", for 16 characters in total.
@@ -182,27 +182,27 @@ Partial Public Class frmMain
                     acs = acs + Mod_Funciones.CharAt(alr, 5)  'FAC
                     acs = acs + Mod_Funciones.CharAt(alr, 6)  'GNS
                     acs = acs + "000"
-                    salidaNemea = salidaNemea + acs + ","  'ACS
+                    salidaNMEA = salidaNMEA + acs + ","  'ACS
                     altr_l = Convert.ToString(CInt(arrDatos(19)), 2).PadLeft(8, "0")
                     ' One bit followed by seven zeros, e.g. "1" -> "10000000".
-                    salidaNemea = salidaNemea + Mod_Funciones.CharAt(altr_l, 7).PadRight(8, "0") + ","  'ALR
-                    salidaNemea = salidaNemea + arrDatos(20) + ","  'G7
-                    salidaNemea = salidaNemea + arrDatos(21) + ","  'G8
-                    salidaNemea = salidaNemea + "000,"  'Vacio
-                    salidaNemea = salidaNemea + arrDatos(22) + ","  'DOP
+                    salidaNMEA = salidaNMEA + Mod_Funciones.CharAt(altr_l, 7).PadRight(8, "0") + ","  'ALR
+                    salidaNMEA = salidaNMEA + arrDatos(20) + ","  'G7
+                    salidaNMEA = salidaNMEA + arrDatos(21) + ","  'G8
+                    salidaNMEA = salidaNMEA + "000,"  'Vacio
+                    salidaNMEA = salidaNMEA + arrDatos(22) + ","  'DOP
                     ' Field 23 becomes seven binary digits, and one bit from field 19 is put in
                     ' front of them. The eight digits are then read back as a number: field 23 = 5
                     ' with a leading "1" gives "10000101" = 133. A field 23 above 127 adds extra
                     ' digits; a string too long for Int16 throws and the frame yields "".
                     ssg = Convert.ToString(CInt(arrDatos(23)), 2).PadLeft(7, "0")
                     ssg = Mod_Funciones.CharAt(altr_l, 4) + ssg
-                    salidaNemea = salidaNemea + CStr(CInt(Convert.ToInt16(ssg, 2))) + ","  'SSG
-                    salidaNemea = salidaNemea + arrDatos(24) + ","
+                    salidaNMEA = salidaNMEA + CStr(CInt(Convert.ToInt16(ssg, 2))) + ","  'SSG
+                    salidaNMEA = salidaNMEA + arrDatos(24) + ","
                     ' No comma goes after the last field; the CheckSum result for the text built
                     ' so far is appended right after it.
-                    salidaNemea = salidaNemea + arrDatos(25) 'SND
-                    salidaNemea = salidaNemea + Mod_Funciones.CheckSum(salidaNemea)
-                    Return salidaNemea
+                    salidaNMEA = salidaNMEA + arrDatos(25) 'SND
+                    salidaNMEA = salidaNMEA + Mod_Funciones.CheckSum(salidaNMEA)
+                    Return salidaNMEA
             End Select
             Return ""
         Catch ex As Exception
