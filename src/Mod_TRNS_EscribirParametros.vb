@@ -6,9 +6,6 @@
 ''' </summary>
 Module Mod_TRNS_EscribirParametros
 
-    Private blnFalloParametrosGenerales As Boolean
-
-
     ''' <summary>
     ''' The steps run in a fixed order: form check, parameter frames (command 11), then the command
     ''' 15 frame. A failed form check returns before any frame is built or sent.
@@ -23,9 +20,7 @@ Module Mod_TRNS_EscribirParametros
 
             End If
 
-            blnFalloParametrosGenerales = False
-            TRNS_EscribirMemoriaTransceiver_ParametrosGenerales()
-            If blnFalloParametrosGenerales Then Exit Sub
+            If Not TRNS_EscribirMemoriaTransceiver_ParametrosGenerales() Then Exit Sub
 
             TRNS_EnviarTramaConfirmacionActualizacionParametros()
 
@@ -154,9 +149,10 @@ Module Mod_TRNS_EscribirParametros
 
     ''' <summary>
     ''' All eight frames are built first and sent in one call at the end. An exception anywhere
-    ''' while building, such as CInt on non-numeric text, is reported here and sends none of them.
+    ''' while building, such as CInt on non-numeric text, is reported here, sends none of them and
+    ''' returns False.
     ''' </summary>
-    Private Sub TRNS_EscribirMemoriaTransceiver_ParametrosGenerales()
+    Private Function TRNS_EscribirMemoriaTransceiver_ParametrosGenerales() As Boolean
 
         Dim strPIN As String
         Dim strCadena As String
@@ -605,11 +601,12 @@ Module Mod_TRNS_EscribirParametros
 
             LastTramaConfEscrituraTRNS = ""
             TRNS_Enviar_VectorTramasYProcesarRespuesta(strParametros, "11")
+            Return True
         Catch ex As Exception
             MsgBox("649 Error:" & Err.Description, MsgBoxStyle.Critical)
-            blnFalloParametrosGenerales = True
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub TRNS_EnviarTramaConfirmacionActualizacionParametros()
 
