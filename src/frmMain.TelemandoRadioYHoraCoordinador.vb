@@ -18,7 +18,8 @@ Partial Public Class frmMain
         Dim OpcionesSalida() As RadioButton = {rbntrnsTelemandoOFF, rbntrnsTelemandoON}
         Dim Opciones() As RadioButton = OpcionesSistema.Concat(OpcionesSalida).ToArray
         Dim TramasEnviar(0) As String
-        Dim Orden As Integer
+        'La orden sale del grupo que muestra el destino
+        Dim Grupo() As RadioButton = If(cmbtrnsTelemandoDestino.SelectedIndex = 0, OpcionesSistema, OpcionesSalida)
 
         If Not PuertoConectado Then
             MsgBox(mvarCadenasRecursos(Idioma_Mensaje.MANTENIMIENTO_NO_PUERTO), MsgBoxStyle.Critical, "Error") : Exit Sub
@@ -26,19 +27,11 @@ Partial Public Class frmMain
 
         'Como en el telemando MMB02: sin destino (SelectedItem Nothing equivale a "") o sin
         'ninguna opción marcada en el grupo que muestra el destino, mensaje 1018
-        If cmbtrnsTelemandoDestino.SelectedItem = "" Or Not If(cmbtrnsTelemandoDestino.SelectedIndex = 0, OpcionesSistema, OpcionesSalida).Any(Function(o) o.Checked) Then
+        If cmbtrnsTelemandoDestino.SelectedItem = "" Or Not Grupo.Any(Function(o) o.Checked) Then
             MsgBox(mvarCadenasRecursos(1018), MsgBoxStyle.Critical, "Error") : Exit Sub
         End If
 
-        TramasEnviar(0) = "$MTUPC,21," & cmbtrnsTelemandoDestino.SelectedIndex & ","
-
-        'La orden sale del grupo que muestra el destino
-        If cmbtrnsTelemandoDestino.SelectedIndex = 0 Then
-            Orden = Array.FindIndex(OpcionesSistema, Function(o) o.Checked)
-        Else
-            Orden = Array.FindIndex(OpcionesSalida, Function(o) o.Checked)
-        End If
-        TramasEnviar(0) = TramasEnviar(0) & Orden
+        TramasEnviar(0) = "$MTUPC,21," & cmbtrnsTelemandoDestino.SelectedIndex & "," & Array.FindIndex(Grupo, Function(o) o.Checked)
 
         MostrarBarraProgreso(True)
         TramaTRNS_RespuestaTelemando = ""
