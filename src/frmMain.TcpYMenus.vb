@@ -180,7 +180,7 @@ Partial Public Class frmMain
                     acs = acs + Mod_Funciones.CharAt(alr, 6)  'RA2
                     acs = acs + Mod_Funciones.CharAt(alr, 3)  'BVR
                     acs = acs + Mod_Funciones.CharAt(alr, 5)  'FAC
-                    acs = acs + Mod_Funciones.CharAt(alr, 6)  'GNS
+                    acs = acs + Mod_Funciones.CharAt(alr, 4)  'GNS
                     acs = acs + "000"
                     salidaNMEA = salidaNMEA + acs + ","  'ACS
                     altr_l = Convert.ToString(CInt(arrDatos(19)), 2).PadLeft(8, "0")
