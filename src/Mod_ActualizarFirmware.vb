@@ -52,6 +52,7 @@ Module Mod_ActualizarFirmware
 
         Try
             mvarChecksumFileFirmware = 0
+            mvarAbortarProcesoActualBP = False
 
             If frmMain.txtRutaFicheroFirmware.Text = "" Then
                 MsgBox("Primero ebe seleccionar un fichero de firmware")
@@ -158,9 +159,9 @@ Module Mod_ActualizarFirmware
                 Num_bytes_buffer = 0
             End If
 
-            ' The file checksum is computed only after every frame has been sent. If the routine
-            ' exits early it stays 0 from the reset above, and Grabar_Firmware_EnDispositivo then
-            ' sends that 0.
+            ' The file checksum is computed only after every frame has been sent, or skipped after a
+            ' cancel. If the routine exits early it stays 0 from the reset above, and
+            ' Grabar_Firmware_EnDispositivo then sends that 0.
             mvarChecksumFileFirmware = Checksum_FileFirmware(Buffer_Total_Original_FicheroSrecord)
             'Cerrar el fichero en formato Srecord de firmware:
             SR.Close()
@@ -179,6 +180,8 @@ Module Mod_ActualizarFirmware
         Try
             '$MTUPC,03,nombre,número,dirección,numero_bytes,buffer           TRAMA DE GRABACIÓN
             If Buffer.Length = 0 Then Exit Sub
+            ' Una vez cancelada la transmisión no se envía ninguna trama más.
+            If mvarAbortarProcesoActualBP Then Exit Sub
 
             ReDim HDX(0)
             tmp_NombreDispositivo = frmMain.txtNombreFirmware.Text
@@ -196,7 +199,7 @@ Module Mod_ActualizarFirmware
             MTU300_Enviar_VectorTramasYProcesarRespuesta(HDX, "03")
 
         Catch ex As Exception
-            MsgBox("Error en")
+            Throw
         End Try
     End Sub
 

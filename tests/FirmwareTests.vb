@@ -107,6 +107,18 @@ Public Class FirmwareTests
     End Sub
 
     <Fact>
+    Public Sub UnaTransmisionCanceladaNoEnviaLasTramasQueQuedan()
+        ConexionNueva()
+        Dim ruta As String = FicheroMot("cancelado", "S107040001020304EA", "S2080F0000111213149E", "S309000F0100A0B1C2D300")
+        Dim enviadas As List(Of String) = Nothing
+        Programa.AbortarAlVer("\1", Sub() enviadas = Recibidas(Sub() Transmitir(ruta)))
+        Assert.InRange(enviadas.Count, 1, 2)
+        Assert.DoesNotContain(ConChecksum("$MTUPC,03,BALIZA1,1,1280,4,160,177,194,211"), enviadas)
+        Dim f As frmMain = Programa.Form
+        Assert.True(Programa.Leer(Function() Not f.pnlBarraProgreso.Visible AndAlso f.TabControlPrincipal.TabPages.Cast(Of TabPage).All(Function(p) p.Enabled)))
+    End Sub
+
+    <Fact>
     Public Sub UnFicheroConUnaLineaErroneaSeRechazaSinEnviarNada()
         Programa.Conectar()
         Dim malChecksum As String = "S2080F0000111213149F"
