@@ -422,7 +422,7 @@ Partial Public Class frmMain
         '
         Me.cmbFrecuenciaRadiocraft.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbFrecuenciaRadiocraft.FormattingEnabled = True
-        Me.cmbFrecuenciaRadiocraft.Items.AddRange(New Object() {"1 mW.", "10 mW.", "25 mW.", "316 mW.", "500 mW."})
+        Me.cmbFrecuenciaRadiocraft.Items.AddRange(New Object() {"169 MHz. (RC1701)", "433 MHz. (RC1740)", "868 MHz. (RC1181)", "868 MHz. (RC1780)", "904 MHz. (RC1191)"})
         Me.cmbFrecuenciaRadiocraft.Location = New System.Drawing.Point(129, 265)
         Me.cmbFrecuenciaRadiocraft.Name = "cmbFrecuenciaRadiocraft"
         Me.cmbFrecuenciaRadiocraft.Size = New System.Drawing.Size(130, 21)

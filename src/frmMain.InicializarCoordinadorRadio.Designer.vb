@@ -554,7 +554,7 @@ Partial Class frmMain
         '
         Me.cmbtrsFrecuenciaRadiocraft.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbtrsFrecuenciaRadiocraft.FormattingEnabled = True
-        Me.cmbtrsFrecuenciaRadiocraft.Items.AddRange(New Object() {"1 mW.", "10 mW.", "25 mW.", "316 mW.", "500 mW."})
+        Me.cmbtrsFrecuenciaRadiocraft.Items.AddRange(New Object() {"169 MHz. (RC1701)", "433 MHz. (RC1740)", "868 MHz. (RC1181)", "868 MHz. (RC1780)", "904 MHz. (RC1191)"})
         Me.cmbtrsFrecuenciaRadiocraft.Location = New System.Drawing.Point(143, 85)
         Me.cmbtrsFrecuenciaRadiocraft.Name = "cmbtrsFrecuenciaRadiocraft"
         Me.cmbtrsFrecuenciaRadiocraft.Size = New System.Drawing.Size(118, 21)
