@@ -181,7 +181,7 @@ Module Mod_ActualizarFirmware
             '$MTUPC,03,nombre,número,dirección,numero_bytes,buffer           TRAMA DE GRABACIÓN
             If Buffer.Length = 0 Then Exit Sub
             ' Una vez cancelada la transmisión no se envía ninguna trama más.
-            If mvarAbortarProcesoActualBP Then Exit Sub
+            If mvarAbortarProcesoActualBP = True Then Exit Sub
 
             ReDim HDX(0)
             tmp_NombreDispositivo = frmMain.txtNombreFirmware.Text

@@ -111,11 +111,12 @@ Public Class ConexionTests
                                          f.AnalizarDatosDeEntradaCOMoTCP(estado & vbCr)
                                      End Sub)
         Assert.Empty(sinConvertir)
-        Dim convertida = Recibidas(Sub()
-                                       f.chkProcesarTramasEstadoEthernet.Checked = True
-                                       f.AnalizarDatosDeEntradaCOMoTCP(estado & vbCr)
-                                       f.chkProcesarTramasEstadoEthernet.Checked = False
-                                   End Sub)
+        Dim convertir = Function(texto As String) Recibidas(Sub()
+                                                                f.chkProcesarTramasEstadoEthernet.Checked = True
+                                                                f.AnalizarDatosDeEntradaCOMoTCP(texto & vbCr)
+                                                                f.chkProcesarTramasEstadoEthernet.Checked = False
+                                                            End Sub)
+        Dim convertida = convertir(estado)
         Assert.Single(convertida)
         Assert.StartsWith("$MMB02,01,,7,151226,102030,1,41301234,N,002105678,E,", convertida(0))
         Dim sinSuma As String = convertida(0).Substring(0, convertida(0).Length - 3)
@@ -124,12 +125,7 @@ Public Class ConexionTests
         ' Any other first field gives an $MT300 frame; GNS, the value 8 of field 18, has its own
         ' place in the alarm field.
         campos(0) = "MT300" : campos(17) = "0" : campos(18) = "8"
-        Dim mt300 = Recibidas(Sub()
-                                  f.chkProcesarTramasEstadoEthernet.Checked = True
-                                  f.AnalizarDatosDeEntradaCOMoTCP(String.Join(" ", campos) & vbCr)
-                                  f.chkProcesarTramasEstadoEthernet.Checked = False
-                              End Sub)
-        Assert.Contains(",1,0000000000001000,", Assert.Single(mt300))
+        Assert.Contains(",1,0000000000001000,", Assert.Single(convertir(String.Join(" ", campos))))
     End Sub
 
     <Fact>

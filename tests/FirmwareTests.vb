@@ -59,6 +59,12 @@ Public Class FirmwareTests
                                  End Sub)
     End Function
 
+    ''' <summary>The window is usable again: progress panel hidden, every tab enabled.</summary>
+    Private Shared Function VentanaUsable() As Boolean
+        Dim f As frmMain = Programa.Form
+        Return Programa.Leer(Function() Not f.pnlBarraProgreso.Visible AndAlso f.TabControlPrincipal.TabPages.Cast(Of TabPage).All(Function(p) p.Enabled))
+    End Function
+
     ''' <summary>
     ''' Transmits the file and programs it on a new connection: the stand-in must receive these 03
     ''' frames, then this 81 frame, and the program must show the success message and be usable
@@ -73,8 +79,7 @@ Public Class FirmwareTests
         enviadas = Recibidas(Sub() textos = Grabar())
         Assert.Equal({ConChecksum(trama81)}, enviadas)
         Assert.Equal({GrabadoOK}, textos)
-        Dim f As frmMain = Programa.Form
-        Assert.True(Programa.Leer(Function() Not f.pnlBarraProgreso.Visible AndAlso f.TabControlPrincipal.TabPages.Cast(Of TabPage).All(Function(p) p.Enabled)))
+        Assert.True(VentanaUsable())
     End Sub
 
     <Fact>
@@ -114,8 +119,7 @@ Public Class FirmwareTests
         Programa.AbortarAlVer("\1", Sub() enviadas = Recibidas(Sub() Transmitir(ruta)))
         Assert.InRange(enviadas.Count, 1, 2)
         Assert.DoesNotContain(ConChecksum("$MTUPC,03,BALIZA1,1,1280,4,160,177,194,211"), enviadas)
-        Dim f As frmMain = Programa.Form
-        Assert.True(Programa.Leer(Function() Not f.pnlBarraProgreso.Visible AndAlso f.TabControlPrincipal.TabPages.Cast(Of TabPage).All(Function(p) p.Enabled)))
+        Assert.True(VentanaUsable())
     End Sub
 
     <Fact>
